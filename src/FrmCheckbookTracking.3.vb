@@ -1,0 +1,406 @@
+Imports System.Data.Common
+Imports System.Data.OleDb
+Imports CloudToolkitN6
+Imports System.Threading
+Imports Microsoft.VisualBasic.FileIO
+Imports System.Math
+Imports Microsoft.Reporting.WinForms
+
+
+Partial Public Class FrmCheckbookTracking
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents txt1 As TextBox
+    Private WithEvents txt2 As TextBox
+    Private WithEvents txt3 As TextBox
+
+    ''' <summary>
+    ''' Assigning the same text does not raise TextChanged. Clearing the box and restoring it forces
+    ''' the search to run again. This only happens when the box is not empty.
+    ''' </summary>
+    Private Sub CmbStatut_SelectedIndexChanged(sender As Object, e As EventArgs)
+        If TxtSearch.Text <> Nothing Then
+            Dim c As String = TxtSearch.Text
+            TxtSearch.Text = Nothing
+            TxtSearch.Text = c
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The grid reuses one editing TextBox across columns, so the same instance may end up in txt1,
+    ''' txt2 and txt3 at once. That is why each handler checks the current column again before
+    ''' acting.
+    ''' </summary>
+    Private Sub TblCheckDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 And e.Control IsNot Nothing Then
+                If TypeOf e.Control Is TextBox Then
+                    Me.txt1 = CType(e.Control, TextBox)
+                End If
+            End If
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 7 And e.Control IsNot Nothing Then
+                If TypeOf e.Control Is TextBox Then
+                    Me.txt2 = CType(e.Control, TextBox)
+                End If
+            End If
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 8 And e.Control IsNot Nothing Then
+                If TypeOf e.Control Is TextBox Then
+
+                    Me.txt3 = CType(e.Control, TextBox)
+                End If
+
+            End If
+        Catch ex As Exception
+        End Try
+        ' This tests column 4's header, not the cell being edited. Suggestions are attached to any
+        ' TextBox editor while that header reads "Bénéficiaire", and the list is queried again
+        ' each time editing starts.
+        Dim cell = TblCheckDataGridView.Columns(4).HeaderText
+        If cell.Equals("Bénéficiaire") Then
+            Dim tb As TextBox = TryCast(e.Control, TextBox)
+            If tb IsNot Nothing Then
+                tb.AutoCompleteMode = AutoCompleteMode.Suggest
+                tb.AutoCompleteSource = AutoCompleteSource.CustomSource
+
+                Dim col As AutoCompleteStringCollection = New AutoCompleteStringCollection()
+                addItems(col)
+                tb.AutoCompleteCustomSource = col
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Uses the shared mycommand and SQLread. Parameters are cleared in Finally so the next user of
+    ''' the command starts with none. Errors are swallowed, which can leave the list empty or partly
+    ''' filled.
+    ''' </summary>
+    Public Sub addItems(ByVal col As AutoCompleteStringCollection)
+        Try
+            With mycommand
+                .Connection = sqlcon
+                ' OleDb binds "?" placeholders by position, so the "@cod_soc" name plays no part
+                ' in matching.
+                .CommandText = "select DISTINCT beneficiaire from TblCheck where cod_soc = ?" & " and beneficiaire Is Not NULL ORDER BY beneficiaire"
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@cod_soc", Convert.ToString(LblCompany.Tag))
+            End With
+
+            SQLread = mycommand.ExecuteReader
+
+            While SQLread.Read
+                col.Add(SQLread(0).ToString)
+            End While
+
+            SQLread.Close()
+
+        Catch ex As Exception
+
+        Finally
+            mycommand.Parameters.Clear()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A non-blank amount moves a "Vierge" cheque to the default status from settings, and any
+    ''' other status is kept. A blank or whitespace-only amount always sets the status back to
+    ''' "Vierge".
+    ''' </summary>
+    Public Sub txt1_TextChanged(sender As Object, e As EventArgs) Handles txt1.TextChanged
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 Then
+                If ( _
+       TryCast(sender, TextBox).Text Is Nothing OrElse
+       TryCast(sender, TextBox).Text.Trim() = "") = False Then
+                    If TblCheckDataGridView.CurrentRow.Cells("statut").Value = "Vierge" Then TblCheckDataGridView.CurrentRow.Cells("statut").Value = My.Settings.default_statut
+                Else
+                    TblCheckDataGridView.CurrentRow.Cells("statut").Value = "Vierge"
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub txt1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt1.KeyPress
+        Dim sglKey As Int16
+
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 Then
+                ' Only digits, '.' and backspace (Chr(8)) are accepted. A typed ',' is rejected,
+                ' but '.' is turned into ','.
+                sglKey = Asc(e.KeyChar)
+                If InStr("0123456789." & Chr(8), Chr(sglKey)) = 0 Then
+
+                    e.Handled = True
+
+                End If
+                If e.KeyChar = "." Then
+                    e.KeyChar = ","
+                End If
+            End If
+
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub txt2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt2.KeyPress
+        Dim sglKey As Int16
+
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 7 Then
+                sglKey = Asc(e.KeyChar)
+                ' Only digits, '/' and backspace are accepted.
+                If InStr("0123456789/" & Chr(8), Chr(sglKey)) = 0 Then
+
+                    e.Handled = True
+
+                End If
+
+            End If
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub txt3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt3.KeyPress
+        Dim sglKey As Int16
+
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 8 Then
+                sglKey = Asc(e.KeyChar)
+                If InStr("0123456789/" & Chr(8), Chr(sglKey)) = 0 Then
+
+                    e.Handled = True
+
+                End If
+
+            End If
+
+        Catch ex As Exception
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Eight digits without slashes, such as "25122023", become "25/12/2023". Setting Text raises
+    ''' this handler again, and the value now has length 10, so it reaches the branch that copies it
+    ''' into the row.
+    ''' </summary>
+    Public Sub txt2_TextChanged(sender As Object, e As EventArgs) Handles txt2.TextChanged
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 7 Then
+                If ( _
+                     TryCast(sender, TextBox).Text Is Nothing OrElse _
+                     TryCast(sender, TextBox).Text.Trim() = "") = False Then
+                    If TryCast(sender, TextBox).Text.Length = 10 Then
+                        TblCheckDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn17").Value = TryCast(sender, TextBox).Text
+
+                        ' Reads the value back as a Date to write its short-date form. A text that
+                        ' is not a valid date throws here, and the Catch ignores it.
+                        Dim dt As Date = TblCheckDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn17").Value
+                        TblCheckDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn18").Value = dt.ToShortDateString
+                    ElseIf TryCast(sender, TextBox).Text.Length = 8 AndAlso Not TryCast(sender, TextBox).Text.Contains("/") Then
+                        Dim txtDate As TextBox = TryCast(sender, TextBox)
+                        txtDate.Text = TryCast(sender, TextBox).Text.Substring(0, 2) & "/" & TryCast(sender, TextBox).Text.Substring(2, 2) & "/" & TryCast(sender, TextBox).Text.Substring(4, 4)
+                        ' Assigning Text moves the caret to the start, so it is put back at the
+                        ' end to keep typing in order.
+                        TryCast(sender, TextBox).[Select](TryCast(sender, TextBox).Text.Length, 0)
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Does the same eight-digit to dd/MM/yyyy formatting as txt2, but copies nothing into other
+    ''' cells.
+    ''' </summary>
+    Public Sub txt3_TextChanged(sender As Object, e As EventArgs) Handles txt3.TextChanged
+        Try
+            If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 8 Then
+                If (TryCast(sender, TextBox).Text Is Nothing OrElse TryCast(sender, TextBox).Text.Trim() = "") = False Then
+                    If TryCast(sender, TextBox).Text.Length = 8 AndAlso Not TryCast(sender, TextBox).Text.Contains("/") Then
+                        Dim txtStartDate As TextBox = TryCast(sender, TextBox)
+                        txtStartDate.Text = TryCast(sender, TextBox).Text.Substring(0, 2) & "/" & TryCast(sender, TextBox).Text.Substring(2, 2) & "/" & TryCast(sender, TextBox).Text.Substring(4, 4)
+                        TryCast(sender, TextBox).[Select](TryCast(sender, TextBox).Text.Length, 0)
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Clears the search text and restores it, so the search runs again with the same text.
+    ''' </summary>
+    Private Sub CmdRefresh_Click(sender As Object, e As EventArgs)
+        If TxtSearch.Text <> Nothing Then
+            Dim c As String = TxtSearch.Text
+            TxtSearch.Text = Nothing
+            TxtSearch.Text = c
+        End If
+    End Sub
+
+    Private Sub CmdQuickCheck_Click(sender As Object, e As EventArgs)
+        FrmQuickCheck.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+        FrmSwitchCompany.ShowDialog()
+    End Sub
+
+
+    ''' <summary>
+    ''' Each tick toggles the label between yellow and white. After 30 ticks, which is 15 yellow
+    ''' phases, the timer stops with the label white. The counter is reset so the next start blinks
+    ''' again.
+    ''' </summary>
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs)
+        Try
+            Check_Empty_Count = Check_Empty_Count + 1
+
+            If Check_Empty = 0 Then
+                LblCompany.BackColor = Color.Yellow
+                Check_Empty = 1
+            Else
+                Check_Empty = 0
+                LblCompany.BackColor = Color.White
+            End If
+            If Check_Empty_Count = 30 Then
+                Timer2.Stop()
+                Check_Empty_Count = 0
+                LblCompany.BackColor = Color.White
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs)
+        FrmAdvancedSearch.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Index 0 is "Totalité", which leaves that criterion out of the filter. The company code is
+    ''' always part of the filter. ANNEE is compared as quoted text.
+    ''' </summary>
+    Private Sub CmbDate_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbDate.SelectedIndexChanged
+        TxtSearch.Text = ""
+        Try
+            CmbCheckBook.ComboBox.ValueMember = "SLIB"
+            CmbCheckBook.ComboBox.FormattingEnabled = True
+
+            CmbCheckBook.ComboBox.DataSource = VCHECKBOOKLIBBindingSource
+
+            If CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex = 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'"
+            ElseIf CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex <> 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'"
+            ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex = 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and ANNEE ='" & CmbDate.Text & "'"
+            ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex <> 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'" & " and ANNEE ='" & CmbDate.Text & "'"
+            End If
+            V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
+            ' Leaves no checkbook selected after the list is refilled.
+            Me.CmbCheckBook.SelectedIndex = -1
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Builds the same filter as CmbDate_SelectedIndexChanged. Both handlers must be changed
+    ''' together.
+    ''' </summary>
+    Private Sub CmbBanque_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbBanque.SelectedIndexChanged
+        TxtSearch.Text = ""
+        Try
+            CmbCheckBook.ComboBox.ValueMember = "SLIB"
+            CmbCheckBook.ComboBox.FormattingEnabled = True
+
+            CmbCheckBook.ComboBox.DataSource = VCHECKBOOKLIBBindingSource
+
+            If CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex = 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'"
+            ElseIf CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex <> 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'"
+            ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex = 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and ANNEE ='" & CmbDate.Text & "'"
+            ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex <> 0 Then
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'" & " and ANNEE ='" & CmbDate.Text & "'"
+            End If
+            V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
+            Me.CmbCheckBook.SelectedIndex = -1
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Public Sub Get_Year_Bank()
+        ' Clearing the combos resets their selection. "Totalité" is added first so that index 0
+        ' always means "all".
+        Me.CmbDate.Items.Clear()
+        Me.CmbBanque.Items.Clear()
+
+        Me.CmbDate.Items.Add("Totalité")
+
+        Try
+            With mycommand
+                .Connection = sqlcon
+                ' Returns year numbers only. Their text must match the ANNEE values used in the
+                ' filter.
+                .CommandText = "select DISTINCT Year(DATECHECKBOOK) from TblCheckbook where cod_soc= ?"
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@cod_soc", Convert.ToString(LblCompany.Tag))
+            End With
+
+            SQLread = mycommand.ExecuteReader
+
+            While SQLread.Read
+                CmbDate.Items.Add(SQLread(0).ToString)
+            End While
+
+            SQLread.Close()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+
+        Finally
+            mycommand.Parameters.Clear()
+        End Try
+
+        ' This raises CmbDate's SelectedIndexChanged while CmbBanque has no items and no
+        ' selection. The filter is built again once CmbBanque is set to index 0 below.
+        Me.CmbDate.SelectedIndex = 0
+
+        Me.CmbBanque.Items.Add("Totalité")
+
+        Try
+            With mycommand
+                .Connection = sqlcon
+                .CommandText = "select DISTINCT libbanc from V_CHECKBOOK where cod_soc= ?"
+                .Parameters.Clear()
+                .Parameters.AddWithValue("@cod_soc", Convert.ToString(LblCompany.Tag))
+            End With
+
+            SQLread = mycommand.ExecuteReader
+
+            While SQLread.Read
+                CmbBanque.Items.Add(SQLread(0).ToString)
+            End While
+
+            SQLread.Close()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+
+        Finally
+            mycommand.Parameters.Clear()
+        End Try
+
+        Me.CmbBanque.SelectedIndex = 0
+    End Sub
+
+End Class

@@ -1,0 +1,98 @@
+Namespace My
+
+    Partial Class MyApplication
+
+        Inherits Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase
+
+        Protected Overrides Function OnInitialize(commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
+
+            'database
+            Try
+                ' The default database is only written when no file is next to the executable and
+                ' no database path is set.
+                If (IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "CheckbookTracking.mdb")) Then
+
+                ElseIf MySettingsProperty.Settings.str_db_path = Nothing Then
+                    My.Computer.FileSystem.WriteAllBytes(AppDomain.CurrentDomain.BaseDirectory & "CheckbookTracking.mdb", My.Resources.CheckbookTracking, False)
+                End If
+            Catch ex As Exception
+
+            End Try
+
+            'écrire les paramètres enregistrés dans "SauveParam.log" dans Parameters.Settings
+            Try
+                If (IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")) Then
+
+                    Dim params As String() = Nothing
+                    Using reader As New IO.StreamReader(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
+
+                        Dim strfichier As String = reader.ReadToEnd
+                        ' A value that itself contains "|" shifts every later field by one
+                        ' position.
+                        params = strfichier.Split("|"c)
+
+                        reader.Close()
+                    End Using
+
+                    ' Fields are read by fixed position: 0 is the database path and 13 the startup
+                    ' path. A file with fewer than 14 fields throws, and the catch stops the
+                    ' restore, but fields already saved stay saved.
+                    MySettingsProperty.Settings.str_db_path = params(0)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.logo_sizemode = params(1)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.product_key = params(2)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.edit_db_location = params(3)
+                    MySettingsProperty.Settings.Save()
+                    ' A non-numeric value here or at index 5 makes CInt throw and stops the
+                    ' restore at that point. This value is in seconds: 3 gives a minimum splash
+                    ' time of 3000 ms.
+                    MySettingsProperty.Settings.splashscreen_timeout = CInt(params(4))
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.str_security = CInt(params(5))
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.str_init_sec = params(6)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.option_bin_oct_dec_hex = params(7)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.skin = params(8)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.auto_update = params(9)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.default_bank = params(10)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.default_company = params(11)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.default_statut = params(12)
+                    MySettingsProperty.Settings.Save()
+                    MySettingsProperty.Settings.str_startup_path = params(13)
+                    MySettingsProperty.Settings.Save()
+                End If
+            Catch ex As Exception
+
+            End Try
+            'FIN écrire les paramètres enregistrés dans "SauveParam.log" dans Parameters.Settings
+
+            'vérifier le chemin de démarrage
+            If MySettingsProperty.Settings.str_startup_path.ToString.Contains(":") Or MySettingsProperty.Settings.str_startup_path.ToString.Contains("\") Then
+            Else
+                ' This runs after the restore, so a restored path without ":" or "\" is replaced
+                ' here too.
+                MySettingsProperty.Settings.str_startup_path = "C:\CHECKBOOKTRACKING"
+                MySettingsProperty.Settings.Save()
+            End If
+            'FIN vérifier le chemin de démarrage
+
+            'durée d'affichage du flashscreen
+            MinimumSplashScreenDisplayTime = MySettingsProperty.Settings.splashscreen_timeout * 1000
+
+            ' The base call shows the splash screen, so the minimum display time must be set
+            ' first.
+            Return MyBase.OnInitialize(commandLineArgs)
+
+        End Function
+
+    End Class
+
+End Namespace
