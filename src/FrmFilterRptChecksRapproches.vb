@@ -1,0 +1,4 @@
+' Placeholder: issue 6 writes this form.
+Public Class FrmFilterRptChecksRapproches
+    Inherits System.Windows.Forms.Form
+End Class

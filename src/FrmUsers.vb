@@ -1,0 +1,4 @@
+' Placeholder: issue 7 writes this form.
+Public Class FrmUsers
+    Inherits System.Windows.Forms.Form
+End Class

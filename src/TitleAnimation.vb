@@ -1,0 +1,11 @@
+''' <summary>
+''' État partagé de l'animation des titres de FrmBank et FrmCheckBook.
+''' </summary>
+Module TitleAnimation
+
+    ''' <summary>
+    ''' Angle (en degrés) du dégradé du titre : chaque tic du minuteur l'augmente de 1.
+    ''' </summary>
+    Public a As Integer
+
+End Module

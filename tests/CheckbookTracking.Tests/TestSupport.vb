@@ -1,0 +1,113 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test bodies on one long-lived UI thread (the program's forms and their default instances
+''' live there), gives each test a fresh copy of the default database, and answers the message
+''' boxes and dialogs that the program's own handlers open.
+''' </summary>
+Public Module Ui
+
+    Private invoker As Control
+    Friend ReadOnly Property Settings As Global.CheckbookTracking.My.MySettings = Global.CheckbookTracking.My.MySettings.Default
+
+    ''' <summary>Texts of the message boxes answered since the last Fresh().</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
+    Private WithEvents answerTimer As Windows.Forms.Timer
+
+    ''' <summary>Runs the action on the UI thread, with a fresh database unless told otherwise.</summary>
+    Public Sub Run(action As Action, Optional freshDatabase As Boolean = True)
+        If invoker Is Nothing Then
+            ' Mono may run ClassCon's initializer as soon as a method naming it is compiled, so the
+            ' program's folder gets its database first, as My.MyApplication gives it one.
+            WriteDefaultDatabase(AppDomain.CurrentDomain.BaseDirectory)
+            Dim ready As New ManualResetEvent(False)
+            Dim t As New Thread(Sub()
+                                    invoker = New Control()
+                                    invoker.CreateControl()
+                                    answerTimer = New Windows.Forms.Timer With {.Interval = 50}
+                                    ready.Set()
+                                    Application.Run()
+                                End Sub)
+            t.SetApartmentState(ApartmentState.STA)
+            t.IsBackground = True
+            t.Start()
+            ready.WaitOne()
+        End If
+        Dim failure As Exception = Nothing
+        invoker.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 If freshDatabase Then Fresh()
+                                                 action()
+                                             Catch ex As Exception
+                                                 failure = ex
+                                             Finally
+                                                 answers.Clear()
+                                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                     f.Dispose()
+                                                 Next
+                                             End Try
+                                         End Sub))
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Default settings, and a new copy of the default database as the program's database.</summary>
+    Public Sub Fresh()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "cbt-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        WriteDefaultDatabase(folder)
+        Settings.Reset()
+        Settings.str_db_path = folder
+        ClassCon.sqlcon.Close()
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        ClassCon.sqlcon.Open()
+        Messages.Clear()
+    End Sub
+
+    Private Sub WriteDefaultDatabase(folder As String)
+        File.WriteAllBytes(Path.Combine(folder, "CheckbookTracking.mdb"), Global.CheckbookTracking.My.Resources.CheckbookTracking)
+    End Sub
+
+    ''' <summary>A System.Data.OleDb object of the program (the stand-in), which the tests cannot name.</summary>
+    Public Function OleDb(typeName As String, ParamArray args As Object()) As Object
+        Return Activator.CreateInstance(ClassCon.sqlcon.GetType().Assembly.GetType("System.Data.OleDb." & typeName), args)
+    End Function
+
+    ''' <summary>Clicks the button of the next message box that gives this result.</summary>
+    Public Sub AnswerMessage(result As DialogResult)
+        Answer(Function(f As Form)
+                   If Not f.GetType().Name.Contains("MessageBox") Then Return False
+                   Messages.Add(CStr(f.GetType().GetProperty("UIAMessage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                   For Each b As Button In f.Controls.OfType(Of Button)()
+                       If b.DialogResult = result Then b.PerformClick() : Return True
+                   Next
+                   f.DialogResult = result
+                   Return True
+               End Function)
+    End Sub
+
+    ''' <summary>Runs the handler on the next open form of type T (a dialog the code shows).</summary>
+    Public Sub AnswerDialog(Of T As Form)(handler As Action(Of T))
+        Answer(Function(f As Form)
+                   If Not TypeOf f Is T OrElse Not f.Visible Then Return False
+                   handler(DirectCast(f, T))
+                   Return True
+               End Function)
+    End Sub
+
+    Private Sub Answer(answer As Func(Of Form, Boolean))
+        answers.Enqueue(answer)
+        answerTimer.Start()
+    End Sub
+
+    Private Sub answerTimer_Tick(sender As Object, e As EventArgs) Handles answerTimer.Tick
+        If answers.Count = 0 Then answerTimer.Stop() : Return
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+            If answers.Peek()(f) Then answers.Dequeue() : Return
+        Next
+    End Sub
+
+End Module
