@@ -25,9 +25,18 @@ Namespace CheckbookTrackingDataSetTableAdapters
             Return a
         End Function
 
+        ''' <summary>
+        ''' Les lignes sont lues dans une copie de la table puis ajoutées une à une : la grille de Mono
+        ''' ne reprend pas les lignes qu'un Fill charge d'un bloc dans une table déjà liée.
+        ''' </summary>
         Public Function Fill(dataTable As DataTable) As Integer
             If ClearBeforeFill Then dataTable.Clear()
-            Return Adapter().Fill(dataTable)
+            Dim loaded As DataTable = dataTable.Clone()
+            Dim count As Integer = Adapter().Fill(loaded)
+            For Each row As DataRow In loaded.Rows
+                dataTable.ImportRow(row)
+            Next
+            Return count
         End Function
 
         Public Function Update(dataTable As DataTable) As Integer

@@ -79,6 +79,7 @@ Partial Class FrmStatut
         Me.TableAdapterManager.TblCheckTableAdapter = Nothing
         Me.TableAdapterManager.TblLogoTableAdapter = Nothing
         Me.TableAdapterManager.TblSocieteTableAdapter = Nothing
+        Me.TableAdapterManager.TblStatutTableAdapter = Me.TblStatutTableAdapter
         Me.TableAdapterManager.TblUserTableAdapter = Nothing
         Me.TableAdapterManager.UpdateOrder = CheckbookTracking.CheckbookTrackingDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '

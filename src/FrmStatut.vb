@@ -11,6 +11,9 @@ Public Class FrmStatut
 
     Private Sub FrmStatut_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so each Fill replaces the rows and drops unsaved changes.
+        ' Sous Mono, la ligne d'ajout d'une grille liée à une table encore vide cache la dernière
+        ' ligne chargée ensuite : les ajouts passent par le bouton du navigateur.
+        Me.TblStatutDataGridView.AllowUserToAddRows = False
         Me.TblStatutTableAdapter.Fill(Me.CheckbookTrackingDataSet.TblStatut)
 
     End Sub
