@@ -50,6 +50,7 @@ Partial Public Class FrmCheckbookTracking
         Me.Text = My.Application.Info.Title
         Me.TxtTitle.Text = My.Application.Info.Title & " " & String.Format("Version {0}", "{" + My.Application.Info.Version.ToString.Substring(0, 3) + "}")
         Me.TxtCopyright.Text = My.Application.Info.Copyright
+        FrmCheckUpdates.VerifierEnSilence(Me)
 
         LblDateTime.Text = Today.ToLongDateString.ToUpper & " - " & TimeOfDay.ToShortTimeString
 
