@@ -105,7 +105,8 @@ Public Class FrmAdmin
                 My.Settings.Save()
                 MsgBox("Pour changer l'emplacement de la base données il faut redémarrer l'application", MsgBoxStyle.Information, "Base de données")
                 ' End stops this process at once, without running the usual form closing events.
-                Process.Start(Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                ' Path.Combine : sous Mono, un "\" dans le chemin lancé fausse le dossier du nouveau processus.
+                Process.Start(IO.Path.Combine(Application.StartupPath, My.Application.Info.AssemblyName & ".exe"))
                 End
             Else
                 Exit Sub

@@ -104,7 +104,7 @@ Partial Class FrmCompany
         Me.TblSocieteBindingNavigator.Name = "TblSocieteBindingNavigator"
         Me.TblSocieteBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
         Me.TblSocieteBindingNavigator.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
-        Me.TblSocieteBindingNavigator.Size = New System.Drawing.Size(1000, 39)
+        Me.TblSocieteBindingNavigator.Size = New System.Drawing.Size(910, 39)
         Me.TblSocieteBindingNavigator.TabIndex = 0
         Me.TblSocieteBindingNavigator.Text = "BindingNavigator1"
         '
@@ -253,7 +253,7 @@ Partial Class FrmCompany
         Me.TblSocieteDataGridView.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
         Me.TblSocieteDataGridView.RowHeadersWidth = 25
         Me.TblSocieteDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.TblSocieteDataGridView.Size = New System.Drawing.Size(1000, 335)
+        Me.TblSocieteDataGridView.Size = New System.Drawing.Size(910, 335)
         Me.TblSocieteDataGridView.TabIndex = 1
         '
         'DataGridViewTextBoxColumn1
@@ -324,7 +324,7 @@ Partial Class FrmCompany
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 374)
+        Me.ClientSize = New System.Drawing.Size(910, 374)
         Me.Controls.Add(Me.TblSocieteDataGridView)
         Me.Controls.Add(Me.TblSocieteBindingNavigator)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
