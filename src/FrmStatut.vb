@@ -49,6 +49,12 @@ Public Class FrmStatut
         End If
     End Sub
 
+    Private Sub TblStatutBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblStatutBindingSource.ListChanged
+        ' Sous Mono, le bouton Ajouter laisse la position sur la ligne courante : elle passe sur la
+        ' ligne ajoutée, comme sous .NET, pour que la saisie ne modifie pas une autre ligne.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(TblStatutBindingSource(e.NewIndex), DataRowView).IsNew Then TblStatutBindingSource.Position = e.NewIndex
+    End Sub
+
     '@ Gestion du bug de RAM sur Windows 7 et .net 4
     Private Sub Form_Activated_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Deactivate
         Try

@@ -18,7 +18,7 @@ Public Class StatutAndShortcutTests
                    Dim again As New FrmStatut
                    again.Show()
                    Application.DoEvents()
-                   Assert.Contains("Retourné", again.CheckbookTrackingDataSet.TblStatut.Select(Function(r) r.libstatut))
+                   Assert.Equal({"Vierge", "Encaissé", "Instance", "Annulé", "Impayé", "Caution", "Préavis", "Retourné"}, again.CheckbookTrackingDataSet.TblStatut.Select(Function(r) r.libstatut))
                End Sub)
     End Sub
 
