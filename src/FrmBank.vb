@@ -25,6 +25,8 @@ Public Class FrmBank
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub FrmBank_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A bank without a logo is shown blank; Mono's binding cannot turn DBNull into an Image.
+        Logo_bancPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Call Load_Data()
         Try
             Call Load_Data_Document()
