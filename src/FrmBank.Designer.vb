@@ -83,6 +83,7 @@ Partial Class FrmBank
         Me.TblBancBindingNavigator.AddNewItem = Nothing
         Me.TblBancBindingNavigator.BindingSource = Me.TblBancBindingSource
         Me.TblBancBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblBancBindingNavigator.CountItemFormat = "de {0}"
         Me.TblBancBindingNavigator.DeleteItem = Nothing
         Me.TblBancBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblBancBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultBank, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

@@ -104,6 +104,7 @@ Partial Class FrmCheckBook
         Me.V_CHECKBOOKBindingNavigator.AddNewItem = Nothing
         Me.V_CHECKBOOKBindingNavigator.BindingSource = Me.V_CHECKBOOKBindingSource
         Me.V_CHECKBOOKBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.V_CHECKBOOKBindingNavigator.CountItemFormat = "de {0}"
         Me.V_CHECKBOOKBindingNavigator.DeleteItem = Nothing
         Me.V_CHECKBOOKBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.V_CHECKBOOKBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})
