@@ -201,4 +201,10 @@ Public Class FrmFilterRptChecksStatut
             CmbBank.Enabled = True
         End If
     End Sub
+
+    ' Mono : la liste des chéquiers perd sa sélection quand le Fill ajoute les lignes une à une ; elle
+    ' reprend ici la position de la source, comme sous Windows.
+    Private Sub VCHECKBOOKLIBBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VCHECKBOOKLIBBindingSource.ListChanged
+        If CmbCheckBook.Items.Count = VCHECKBOOKLIBBindingSource.Count Then CmbCheckBook.SelectedIndex = VCHECKBOOKLIBBindingSource.Position
+    End Sub
 End Class

@@ -239,6 +239,8 @@ Public Class FrmReportChecksEcheancier
         ' The report reads from the BindingSource, so pointing it at DefaultView makes the report
         ' show only the rows left by RowFilter, in the order set by Sort. Bound to the table
         ' directly, the report would list every loaded row unfiltered.
+        ' Mono : changer la source d'un BindingSource efface le RowFilter de la vue ; le BindingSource le reporte.
+        QueryCheckBindingSource.Filter = CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter
         QueryCheckBindingSource.DataSource = CheckbookTrackingDataSet.QueryCheck.DefaultView
         ReportViewer1.ShowParameterPrompts = True
         ReportViewer1.ZoomMode = ZoomMode.Percent

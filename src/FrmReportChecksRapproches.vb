@@ -149,6 +149,8 @@ Public Class FrmReportChecksRapproches
         ' The report reads the BindingSource, so it must point at the DefaultView. Pointing it at
         ' the table itself would drop the RowFilter and Sort set above. The Sort is CmbSort.Tag
         ' and CmbSortType.Tag joined by a space.
+        ' Mono : changer la source d'un BindingSource efface le RowFilter de la vue ; le BindingSource le reporte.
+        QueryCheckBindingSource.Filter = Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter
         QueryCheckBindingSource.DataSource = Me.CheckbookTrackingDataSet.QueryCheck.DefaultView
 
         ReportViewer1.ShowParameterPrompts = True

@@ -325,6 +325,8 @@ Public Class FrmReportChecksStatut
         ' The report data source CheckbookTrackingDataSet_QueryCheck points at this binding
         ' source. Switching it to the DefaultView is what makes the report see the filtered and
         ' sorted rows rather than the raw table.
+        ' Mono : changer la source d'un BindingSource efface le RowFilter de la vue ; le BindingSource le reporte.
+        Me.QueryCheckBindingSource.Filter = Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter
         Me.QueryCheckBindingSource.DataSource = Me.CheckbookTrackingDataSet.QueryCheck.DefaultView
 
         Me.ReportViewer1.ShowParameterPrompts = True
