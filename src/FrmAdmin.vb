@@ -39,44 +39,7 @@ Public Class FrmAdmin
     Private Sub LinkProductKey_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkProductKey.LinkClicked
         Try
             Dim ProductKey As String = InputBox("SVP insérer la clé de produit")
-            Dim isValid As String = Nothing
-            ' A cancelled or empty input box leaves the stored key and the main form unchanged.
-            If ProductKey <> Nothing Then
-                If ProductKey = "BF31-01DZ-ATR5-Q597" Then
-                    isValid = 1
-                ElseIf ProductKey = "MW37-97JI-EOR0-G184" Then
-                    isValid = 1
-                End If
-
-                ' Only a key that matches one of the listed keys is saved. Any other key is
-                ' rejected before the settings are touched.
-                If isValid = "1" Then
-                    My.Settings.product_key = ProductKey
-                    My.Settings.Save()
-
-                    ' The main form's banner and activation controls are switched here so they
-                    ' change without a restart.
-                    If My.Settings.product_key.Contains("TR") = True Then
-                        MsgBox("Application activée,Version d'essai", MsgBoxStyle.Information, "Activation")
-                        FrmCheckbookTracking.PicBeta.Image = My.Resources.Vbeta
-                        FrmCheckbookTracking.LinkActivate.Show()
-                        FrmCheckbookTracking.PicBetaActivation.Show()
-                        FrmCheckbookTracking.PicPanelTitle.Dock = DockStyle.Top
-                        FrmCheckbookTracking.PicPanelTitle.Height = 83
-                    Else
-                        MsgBox("Application activée,Version finale", MsgBoxStyle.Information, "Activation")
-                        FrmCheckbookTracking.PicBeta.Image = My.Resources.Logo_Priteno
-                        FrmCheckbookTracking.LinkActivate.Hide()
-                        FrmCheckbookTracking.PicBetaActivation.Hide()
-                        FrmCheckbookTracking.PicPanelTitle.Dock = DockStyle.Fill
-                    End If
-                Else
-                    MsgBox("vérifier la clé de produit !!!", MsgBoxStyle.Critical, "Activation")
-                    Exit Sub
-                End If
-            Else
-                Exit Sub
-            End If
+            If Not ActivateProductKey(ProductKey) Then Exit Sub
 
             ' Uses the same rules as the Load handler so the label matches the key just saved.
             If My.Settings.product_key = Nothing Then
@@ -92,6 +55,52 @@ Public Class FrmAdmin
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Accepts or refuses the product key, with its effects on the settings and the main form;
+    ''' FrmActivation uses it too. False when the key is empty or refused.
+    ''' </summary>
+    Friend Shared Function ActivateProductKey(ByVal ProductKey As String) As Boolean
+        Dim isValid As String = Nothing
+        ' An empty key (a cancelled or empty input box) leaves the stored key and the main form unchanged.
+        If ProductKey <> Nothing Then
+            If ProductKey = "BF31-01DZ-ATR5-Q597" Then
+                isValid = 1
+            ElseIf ProductKey = "MW37-97JI-EOR0-G184" Then
+                isValid = 1
+            End If
+
+            ' Only a key that matches one of the listed keys is saved. Any other key is
+            ' rejected before the settings are touched.
+            If isValid = "1" Then
+                My.Settings.product_key = ProductKey
+                My.Settings.Save()
+
+                ' The main form's banner and activation controls are switched here so they
+                ' change without a restart.
+                If My.Settings.product_key.Contains("TR") = True Then
+                    MsgBox("Application activée,Version d'essai", MsgBoxStyle.Information, "Activation")
+                    FrmCheckbookTracking.PicBeta.Image = My.Resources.Vbeta
+                    FrmCheckbookTracking.LinkActivate.Show()
+                    FrmCheckbookTracking.PicBetaActivation.Show()
+                    FrmCheckbookTracking.PicPanelTitle.Dock = DockStyle.Top
+                    FrmCheckbookTracking.PicPanelTitle.Height = 83
+                Else
+                    MsgBox("Application activée,Version finale", MsgBoxStyle.Information, "Activation")
+                    FrmCheckbookTracking.PicBeta.Image = My.Resources.Logo_Priteno
+                    FrmCheckbookTracking.LinkActivate.Hide()
+                    FrmCheckbookTracking.PicBetaActivation.Hide()
+                    FrmCheckbookTracking.PicPanelTitle.Dock = DockStyle.Fill
+                End If
+            Else
+                MsgBox("vérifier la clé de produit !!!", MsgBoxStyle.Critical, "Activation")
+                Return False
+            End If
+        Else
+            Return False
+        End If
+        Return True
+    End Function
 
     Private Sub LinkDatabase_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkDatabase.LinkClicked
         Try
