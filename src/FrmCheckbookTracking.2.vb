@@ -23,7 +23,9 @@ Partial Public Class FrmCheckbookTracking
         End Try
 
         ' Application.Exit ends the whole application, including any other open forms.
-        Application.Exit()
+        ' Sous Mono, Application.Exit déclenche de nouveau ce FormClosing (raison ApplicationExitCall) :
+        ' il n'est pas rappelé dans ce cas, sinon il boucle sans fin.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
 
@@ -70,6 +72,29 @@ Partial Public Class FrmCheckbookTracking
         ' column at position 5.
         statut.DisplayIndex = 3
         scomment.DisplayIndex = 5
+
+        'remplissage des statuts : "Totalité" puis ceux de TblStatut, et la colonne statut de la grille
+        Me.CmbStatut.Items.Add("Totalité")
+        Try
+            With mycommand
+                .Connection = sqlcon
+                .CommandText = "select libstatut from TblStatut"
+                .Parameters.Clear()
+            End With
+
+            SQLread = mycommand.ExecuteReader
+
+            While SQLread.Read
+                CmbStatut.Items.Add(SQLread(0).ToString)
+                statut.Items.Add(SQLread(0).ToString)
+            End While
+
+            SQLread.Close()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        Me.CmbStatut.SelectedIndex = 0
 
         Try
             CmbCheckBook.ComboBox.ValueMember = "SLIB"
@@ -130,7 +155,7 @@ Partial Public Class FrmCheckbookTracking
         End If
 
     End Sub
-    Private Sub TblCheckDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub TblCheckDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblCheckDataGridView.DataError
         If e.Context = (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize) Then
             MsgBox("Attention,erreur d'insertion ou commit...", vbCritical, My.Application.Info.Title)
             e.ThrowException = False
@@ -233,11 +258,11 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
 
-    Private Sub ÀProposToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ÀProposToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ÀProposToolStripMenuItem.Click
         FrmAbout.ShowDialog()
     End Sub
 
-    Private Sub MicrosoftOfficeWordToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MicrosoftOfficeWordToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftOfficeWordToolStripMenuItem.Click
         Try
             Process.Start("winword.exe")
 
@@ -246,7 +271,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub MicrosoftOfficeExcelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MicrosoftOfficeExcelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftOfficeExcelToolStripMenuItem.Click
         Try
             Process.Start("excel.exe")
 
@@ -255,7 +280,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub MicrosoftOfficeAccessToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MicrosoftOfficeAccessToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftOfficeAccessToolStripMenuItem.Click
         Try
             Process.Start("msaccess.exe")
 
@@ -264,7 +289,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub MicrosoftOfficePowerPointToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MicrosoftOfficePowerPointToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftOfficePowerPointToolStripMenuItem.Click
         Try
             Process.Start("Powerpnt.exe")
 
@@ -273,7 +298,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub MicrosoftOfficeOutLookToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MicrosoftOfficeOutLookToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MicrosoftOfficeOutLookToolStripMenuItem.Click
         Try
             Process.Start("outlook.exe")
 
@@ -282,7 +307,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub BlocnoteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BlocnoteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BlocnoteToolStripMenuItem.Click
         Try
             Process.Start("notepad.exe")
 
@@ -292,7 +317,7 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
 
-    Private Sub InviteDeCommandeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InviteDeCommandeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InviteDeCommandeToolStripMenuItem.Click
         Try
             Process.Start("cmd.exe")
 
@@ -301,15 +326,15 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         calculatrices.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         FrmCalendar.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         Try
             Process.Start("http://www.bing.com/")
         Catch ex As Exception
@@ -317,7 +342,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub CPUInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CPUInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CPUInformationToolStripMenuItem.Click
 
         Me.Cursor = Cursors.WaitCursor
         CPUInfos.ShowDialog()
@@ -326,15 +351,15 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
 
-    Private Sub CmdCheckBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdCheckBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCheckBook.Click
         FrmCheckBook.ShowDialog()
     End Sub
 
-    Private Sub TblCheckDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub TblCheckDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TblCheckDataGridView.CellClick
 
     End Sub
 
-    Private Sub TxtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TxtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSearch.KeyPress
         Dim KeyAsc As Short
         If e.KeyChar = ChrW(1) Then
             CType(sender, TextBox).SelectAll()
@@ -348,7 +373,7 @@ Partial Public Class FrmCheckbookTracking
         End If
     End Sub
 
-    Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
         'recherche suivant le numero de chèque '
         Try
             If TxtSearch.Text <> Nothing Then
@@ -417,15 +442,15 @@ Partial Public Class FrmCheckbookTracking
         strSearch = True   'boolean premettant de filtrer suivant idcheckbook'
     End Sub
 
-    Private Sub ÉtatDesChèquesParChéquiersEtParStatutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ÉtatDesChèquesParChéquiersEtParStatutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉtatDesChèquesParChéquiersEtParStatutToolStripMenuItem.Click
         FrmFilterRptChecksStatut.ShowDialog()
     End Sub
 
-    Private Sub ÉtatDesChèquesNonRapprochésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ÉtatDesChèquesNonRapprochésToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉtatDesChèquesNonRapprochésToolStripMenuItem.Click
         FrmFilterRptChecksRapproches.ShowDialog()
     End Sub
 
-    Private Sub ÉtatDesChèquesÉchéancierToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ÉtatDesChèquesÉchéancierToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉtatDesChèquesÉchéancierToolStripMenuItem.Click
         FrmFilterRptChecksEcheancier.ShowDialog()
     End Sub
 
@@ -445,15 +470,15 @@ Partial Public Class FrmCheckbookTracking
         End If
     End Sub
 
-    Private Sub CmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdit.Click
         TblCheckDataGridView.ReadOnly = False
     End Sub
 
-    Private Sub CmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdCancel.Click
         TblCheckDataGridView.ReadOnly = True
     End Sub
 
-    Private Sub CmbCheckBook_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmbCheckBook_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbCheckBook.SelectedIndexChanged
         ' strSearch only becomes True in the Shown handler, so the selection changes made while
         ' Load binds the DataSource and resets SelectedIndex do not run this query.
         If strSearch Then

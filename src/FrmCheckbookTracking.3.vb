@@ -18,7 +18,7 @@ Partial Public Class FrmCheckbookTracking
     ''' Assigning the same text does not raise TextChanged. Clearing the box and restoring it forces
     ''' the search to run again. This only happens when the box is not empty.
     ''' </summary>
-    Private Sub CmbStatut_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub CmbStatut_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbStatut.SelectedIndexChanged
         If TxtSearch.Text <> Nothing Then
             Dim c As String = TxtSearch.Text
             TxtSearch.Text = Nothing
@@ -31,7 +31,7 @@ Partial Public Class FrmCheckbookTracking
     ''' txt2 and txt3 at once. That is why each handler checks the current column again before
     ''' acting.
     ''' </summary>
-    Private Sub TblCheckDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+    Private Sub TblCheckDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles TblCheckDataGridView.EditingControlShowing
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 And e.Control IsNot Nothing Then
                 If TypeOf e.Control Is TextBox Then
@@ -236,7 +236,7 @@ Partial Public Class FrmCheckbookTracking
     ''' <summary>
     ''' Clears the search text and restores it, so the search runs again with the same text.
     ''' </summary>
-    Private Sub CmdRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub CmdRefresh_Click(sender As Object, e As EventArgs) Handles CmdRefresh.Click
         If TxtSearch.Text <> Nothing Then
             Dim c As String = TxtSearch.Text
             TxtSearch.Text = Nothing
@@ -244,11 +244,11 @@ Partial Public Class FrmCheckbookTracking
         End If
     End Sub
 
-    Private Sub CmdQuickCheck_Click(sender As Object, e As EventArgs)
+    Private Sub CmdQuickCheck_Click(sender As Object, e As EventArgs) Handles CmdQuickCheck.Click
         FrmQuickCheck.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
         FrmSwitchCompany.ShowDialog()
     End Sub
 
@@ -258,7 +258,7 @@ Partial Public Class FrmCheckbookTracking
     ''' phases, the timer stops with the label white. The counter is reset so the next start blinks
     ''' again.
     ''' </summary>
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Try
             Check_Empty_Count = Check_Empty_Count + 1
 
@@ -278,7 +278,7 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
         FrmAdvancedSearch.ShowDialog()
     End Sub
 

@@ -6,6 +6,10 @@ Namespace My
 
         Protected Overrides Function OnInitialize(commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
 
+            ' FrmAdmin pose ce marqueur avant de redémarrer le programme ; il est lu avant que
+            ' SauveParam.log ne remette les paramètres de la dernière fermeture.
+            Dim edit_db_location As Boolean = MySettingsProperty.Settings.edit_db_location <> Nothing
+
             'database
             Try
                 ' The default database is only written when no file is next to the executable and
@@ -26,7 +30,9 @@ Namespace My
                     Dim params As String() = Nothing
                     Using reader As New IO.StreamReader(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log")
 
-                        Dim strfichier As String = reader.ReadToEnd
+                        ' Only the first line: the file ends with a line break, which would
+                        ' otherwise stay at the end of the last field.
+                        Dim strfichier As String = reader.ReadLine
                         ' A value that itself contains "|" shifts every later field by one
                         ' position.
                         params = strfichier.Split("|"c)
@@ -83,6 +89,17 @@ Namespace My
                 MySettingsProperty.Settings.Save()
             End If
             'FIN vérifier le chemin de démarrage
+
+            'changer l'emplacement de la base de données
+            If edit_db_location Then
+                Dim dlg As New FolderBrowserDialog
+                dlg.Description = "Emplacement de la base de données"
+                If dlg.ShowDialog = DialogResult.OK Then
+                    MySettingsProperty.Settings.str_db_path = dlg.SelectedPath
+                End If
+                MySettingsProperty.Settings.edit_db_location = Nothing
+                MySettingsProperty.Settings.Save()
+            End If
 
             'durée d'affichage du flashscreen
             MinimumSplashScreenDisplayTime = MySettingsProperty.Settings.splashscreen_timeout * 1000

@@ -1,0 +1,110 @@
+Imports System.Reflection
+
+Friend Module Session
+
+    ''' <summary>The program's default form instances (My.Forms of the program).</summary>
+    Friend ReadOnly Property Forms As Global.CheckbookTracking.My.MyProject.MyForms
+        Get
+            Return Global.CheckbookTracking.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Connects through LoginForm's own button; the main window is then shown.</summary>
+    Friend Sub Login(user As String, password As String)
+        Forms.LoginForm.Show()
+        Application.DoEvents()
+        Forms.LoginForm.UsernameTextBox.Text = user
+        Forms.LoginForm.PasswordTextBox.Text = password
+        Forms.LoginForm.OK.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Friend Sub Sql(ParamArray statements As String())
+        For Each s As String In statements
+            Using cmd = OleDb("OleDbCommand", s, sqlcon)
+                cmd.ExecuteNonQuery()
+            End Using
+        Next
+    End Sub
+
+    ''' <summary>Two banks, chequebooks of 2025 and 2026 for the seeded company, one for a second company.</summary>
+    Friend Sub Seed()
+        Sql("insert into TblBanc(libbanc) values ('BNP'), ('SG')",
+            "insert into TblSociete(cod_soc, Lib_Soc) values ('S0002', 'Autre Société')",
+            "insert into TblCheckbook(libcheckbook,idbanc,datecheckbook,nbrcheck,firstcheck,lastcheck,cloture,cod_soc) values " &
+            "('Chéquier A',1,'02/03/2025','3','0000001','0000003','Non','S0001'), ('Chéquier B',2,'05/01/2026','1','0000010','0000010','Non','S0001'), " &
+            "('Chéquier C',1,'05/01/2026','1','0000020','0000020','Non','S0002')",
+            "insert into TblCheck(idcheckbook,numcheck,libbanc,statut,beneficiaire,mntcheck,datecheck,echdate,cod_soc) values " &
+            "(1,'0000001','BNP','Vierge',null,null,null,null,'S0001'), (1,'0000002','BNP','Encaissé','Dupont',100.5,'01/02/2025','01/02/2025','S0001'), " &
+            "(1,'0000003','BNP','Instance','Martin',200,'03/02/2025','03/03/2025','S0001'), (2,'0000010','SG','Encaissé','Durand',50,'06/01/2026','06/01/2026','S0001'), " &
+            "(3,'0000020','BNP','Encaissé','Autre',70,'06/01/2026','06/01/2026','S0002')")
+    End Sub
+
+    Friend Sub Press(f As Form, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+    End Sub
+
+    Friend Function Pick(combo As ToolStripComboBox, text As String) As Integer
+        combo.SelectedIndex = combo.FindStringExact(text)
+        Return combo.SelectedIndex
+    End Function
+
+End Module
+
+Public Class StartAndMainWindowTests
+
+    <Fact>
+    Public Sub LoginOpensTheMainWindowAndAWrongPasswordIsRefused()
+        Ui.Run(Sub()
+                   Seed()
+                   Settings.default_company = "Autre Société"
+                   Forms.LoginForm.Show()
+                   Assert.Equal("Autre Société", Forms.LoginForm.CmbCompany.Text)
+                   Forms.LoginForm.CmbCompany.SelectedIndex = Forms.LoginForm.CmbCompany.FindStringExact("Ma Société")
+                   Ui.AnswerMessage(DialogResult.OK)
+                   Login("admin", "faux")
+                   Assert.True(Forms.LoginForm.Visible)
+                   Assert.False(Forms.FrmCheckbookTracking.Visible)
+                   Assert.Equal({"Nom d'utilisateur ou mot de passe incorrect"}, Ui.Messages)
+
+                   Login("admin", "admin")
+                   Assert.False(Forms.LoginForm.Visible)
+                   Assert.True(Forms.FrmCheckbookTracking.Visible)
+                   Assert.Equal("admin", Forms.FrmCheckbookTracking.LblUsername.Text)
+                   Assert.Equal("Administrateur", Forms.FrmCheckbookTracking.LblRole.Text)
+                   Assert.Equal("Ma Société", Forms.FrmCheckbookTracking.LblCompany.Text)
+                   Assert.Equal("Ma Société", Settings.default_company)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAChequebookListsItsChequesWithCountAndTotal()
+        Ui.Run(Sub()
+                   Seed()
+                   Login("admin", "admin")
+                   Dim main = Forms.FrmCheckbookTracking
+                   Assert.Equal({"Totalité", "Vierge", "Encaissé", "Instance", "Annulé", "Impayé", "Caution", "Préavis"}, main.CmbStatut.Items.Cast(Of String))
+                   Assert.Equal(0, main.CmbStatut.SelectedIndex)
+                   Assert.Equal(7, main.statut.Items.Count)
+                   Assert.Equal(2, main.CmbCheckBook.Items.Count)
+
+                   Pick(main.CmbCheckBook, "Chéquier A - BNP")
+                   Assert.Equal(3, main.TblCheckDataGridView.Rows.Count)
+                   Assert.Equal("Nombre des chèques : 3", main.LblNbrChecks.Text)
+                   Assert.StartsWith("Total : 300,500", main.LblTotal.Text)
+
+                   Pick(main.CmbStatut, "Instance")
+                   Assert.Equal("Nombre des chèques : 1", main.LblNbrChecks.Text)
+                   Sql("update TblCheck set statut = 'Instance' where numcheck = '0000002'")
+                   Press(main, Keys.F5)
+                   Assert.Equal("Nombre des chèques : 2", main.LblNbrChecks.Text)
+
+                   Pick(main.CmbDate, "2026")
+                   Assert.Equal({"Chéquier B - SG"}, main.CmbCheckBook.Items.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
+                   Pick(main.CmbDate, "Totalité")
+                   Pick(main.CmbBanque, "BNP")
+                   Assert.Equal({"Chéquier A - BNP"}, main.CmbCheckBook.Items.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
+               End Sub)
+    End Sub
+
+End Class
