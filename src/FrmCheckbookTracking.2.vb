@@ -73,6 +73,10 @@ Partial Public Class FrmCheckbookTracking
         statut.DisplayIndex = 3
         scomment.DisplayIndex = 5
 
+        ' Le compteur du navigateur s'écrit "de {0}" en français ; Mono garde "of {0}", que
+        ' BindingNavigatorCountItem_TextChanged ne reconnaît pas.
+        TblCheckBindingNavigator.CountItemFormat = "de {0}"
+
         'remplissage des statuts : "Totalité" puis ceux de TblStatut, et la colonne statut de la grille
         Me.CmbStatut.Items.Add("Totalité")
         Try
@@ -376,6 +380,10 @@ Partial Public Class FrmCheckbookTracking
     Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
         'recherche suivant le numero de chèque '
         Try
+            ' Sous Mono, une cellule restée en édition (EditOnEnter) pendant que la liste est
+            ' rechargée laisse dans la grille des lignes qui ne sont plus liées : la saisie est
+            ' d'abord terminée.
+            TblCheckDataGridView.EndEdit()
             If TxtSearch.Text <> Nothing Then
                 ' Single quotes are doubled so the value stays inside the quoted literal of the
                 ' filter expression.

@@ -179,6 +179,13 @@ Namespace Global.System.Data.OleDb
         Public Function Update(dataRows As DataRow()) As Integer
             If Builder Is Nothing Then Throw New InvalidOperationException("Update requiert un OleDbCommandBuilder.")
             Using adapter As New SqliteDataAdapter(SelectCommand.ToSqlite()), cb As New SqliteCommandBuilder(adapter)
+                ' Les dates s'écrivent comme le programme les écrit (jj/mm/aaaa) : le WHERE des
+                ' UPDATE et DELETE du CommandBuilder retrouve ainsi le texte stocké.
+                AddHandler adapter.RowUpdating, Sub(sender As Object, e As RowUpdatingEventArgs)
+                                                    For Each p As SqliteParameter In e.Command.Parameters
+                                                        If TypeOf p.Value Is Date Then p.DbType = DbType.String : p.Value = CDate(p.Value).ToShortDateString
+                                                    Next
+                                                End Sub
                 Return adapter.Update(dataRows)
             End Using
         End Function

@@ -55,7 +55,7 @@ Public Class StartAndMainWindowTests
 
     <Fact>
     Public Sub LoginOpensTheMainWindowAndAWrongPasswordIsRefused()
-        Ui.Run(Sub()
+        Dim w = Diag.Watch : Ui.Run(Sub()
                    Seed()
                    Settings.default_company = "Autre Société"
                    Forms.LoginForm.Show()
@@ -79,7 +79,7 @@ Public Class StartAndMainWindowTests
 
     <Fact>
     Public Sub ChoosingAChequebookListsItsChequesWithCountAndTotal()
-        Ui.Run(Sub()
+        Dim w = Diag.Watch : Ui.Run(Sub()
                    Seed()
                    Login("admin", "admin")
                    Dim main = Forms.FrmCheckbookTracking
@@ -104,6 +104,62 @@ Public Class StartAndMainWindowTests
                    Pick(main.CmbDate, "Totalité")
                    Pick(main.CmbBanque, "BNP")
                    Assert.Equal({"Chéquier A - BNP"}, main.CmbCheckBook.Items.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditingAChequeInTheGridIsSavedByCtrlS()
+        Dim w = Diag.Watch : Ui.Run(Sub()
+                   Seed()
+                   Login("admin", "admin")
+                   Dim main = Forms.FrmCheckbookTracking
+                   Dim grid = main.TblCheckDataGridView
+                   Pick(main.CmbCheckBook, "Chéquier A - BNP")
+                   Assert.Equal("0000001", grid.Rows(0).Cells(1).Value)
+
+                   grid.CurrentCell = grid.Rows(0).Cells(4)
+                   grid.BeginEdit(True)
+                   Assert.Equal({"Dupont", "Durand", "Martin"}, CType(grid.EditingControl, TextBox).AutoCompleteCustomSource.Cast(Of String))
+
+                   grid.CurrentCell = grid.Rows(0).Cells(6)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "150"
+                   Assert.Equal("Encaissé", grid.Rows(0).Cells(3).Value)
+
+                   grid.CurrentCell = grid.Rows(0).Cells(7)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "15032025"
+                   Assert.Equal("15/03/2025", grid.EditingControl.Text)
+
+                   Press(main, Keys.Control Or Keys.S)
+                   Assert.Equal("Nombre des chèques : 3", main.LblNbrChecks.Text)
+                   Dim row = main.CheckbookTrackingDataSet.TblCheck.Single(Function(r) r.numcheck = "0000001")
+                   Assert.Equal(150D, row.mntcheck)
+                   Assert.Equal(New Date(2025, 3, 15), row.datecheck)
+                   Assert.Equal(New Date(2025, 3, 15), row.echdate)
+                   Assert.Equal("Encaissé", row.statut)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuickChequeFindsAChequeByNumberAndSavesIt()
+        Ui.Run(Sub()
+                   Seed()
+                   Login("admin", "admin")
+                   Ui.AnswerDialog(Of FrmQuickCheck)(Sub(q)
+                                                         q.TxtNumCheck.Text = "0000002"
+                                                         Assert.Equal("Dupont", q.BeneficiaireTextBox.Text)
+                                                         Assert.Equal("100,500", q.MntcheckTextBox.Text)
+                                                         q.BeneficiaireTextBox.Focus()
+                                                         q.BeneficiaireTextBox.Text = "Leroy"
+                                                         q.TxtComment.Focus()
+                                                         q.TblCheckBindingNavigatorSaveItem.PerformClick()
+                                                         q.CmdExit.PerformClick()
+                                                     End Sub)
+                   Forms.FrmCheckbookTracking.CmdQuickCheck.PerformClick()
+                   Dim checks As New CheckbookTrackingDataSet.TblCheckDataTable
+                   Call New CheckbookTrackingDataSetTableAdapters.TblCheckTableAdapter().Fill(checks)
+                   Assert.Equal("Leroy", checks.Single(Function(r) r.numcheck = "0000002").beneficiaire)
                End Sub)
     End Sub
 
