@@ -333,7 +333,6 @@ Partial Class FrmSaveCheckBook
         '
         Me.TblBancBindingSource.DataMember = "TblBanc"
         Me.TblBancBindingSource.DataSource = Me.CheckbookTrackingDataSet
-        Me.TblBancBindingSource.Sort = "libbanc"
         '
         'CheckbookTrackingDataSet
         '
@@ -467,6 +466,8 @@ Partial Class FrmSaveCheckBook
         CType(Me.PicMandatoryField5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblBancBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckbookTrackingDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sous Mono, le tri ne peut être posé qu'une fois la source initialisée (EndInit).
+        Me.TblBancBindingSource.Sort = "libbanc"
         CType(Me.PicMandatoryField4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

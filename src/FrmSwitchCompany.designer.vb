@@ -63,7 +63,6 @@ Partial Class FrmSwitchCompany
         '
         Me.TblSocieteBindingSource.DataMember = "TblSociete"
         Me.TblSocieteBindingSource.DataSource = Me.CheckbookTrackingDataSet
-        Me.TblSocieteBindingSource.Sort = "cod_soc asc"
         '
         'CheckbookTrackingDataSet
         '
@@ -178,6 +177,8 @@ Partial Class FrmSwitchCompany
         Me.Text = "Changer la société"
         CType(Me.TblSocieteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckbookTrackingDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sous Mono, le tri ne peut être posé qu'une fois la source initialisée (EndInit).
+        Me.TblSocieteBindingSource.Sort = "cod_soc asc"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)

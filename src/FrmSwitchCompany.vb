@@ -18,7 +18,8 @@ Public Class FrmSwitchCompany
         End Select
     End Sub
 
-    Private Sub CmbCompany_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbCompany.TextChanged
+    ' Sous Mono, un choix dans la liste change le texte sans déclencher TextChanged.
+    Private Sub CmbCompany_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbCompany.TextChanged, CmbCompany.SelectedIndexChanged
         If CmbCompany.Text = Nothing Then
             BtnSwitch.Enabled = False
         Else

@@ -44,6 +44,12 @@ Friend Module Session
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>The start of My.MyApplication up to its splash screen (OnInitialize, with /nosplash).</summary>
+    Friend Sub Start()
+        GetType(Global.CheckbookTracking.My.MyApplication).GetMethod("OnInitialize", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
+            New Global.CheckbookTracking.My.MyApplication, {New ObjectModel.ReadOnlyCollection(Of String)({"/nosplash"})})
+    End Sub
+
     Friend Function Pick(combo As ToolStripComboBox, text As String) As Integer
         combo.SelectedIndex = combo.FindStringExact(text)
         Return combo.SelectedIndex
@@ -55,7 +61,7 @@ Public Class StartAndMainWindowTests
 
     <Fact>
     Public Sub LoginOpensTheMainWindowAndAWrongPasswordIsRefused()
-        Dim w = Diag.Watch : Ui.Run(Sub()
+        Ui.Run(Sub()
                    Seed()
                    Settings.default_company = "Autre Société"
                    Forms.LoginForm.Show()
@@ -79,7 +85,7 @@ Public Class StartAndMainWindowTests
 
     <Fact>
     Public Sub ChoosingAChequebookListsItsChequesWithCountAndTotal()
-        Dim w = Diag.Watch : Ui.Run(Sub()
+        Ui.Run(Sub()
                    Seed()
                    Login("admin", "admin")
                    Dim main = Forms.FrmCheckbookTracking
@@ -109,7 +115,7 @@ Public Class StartAndMainWindowTests
 
     <Fact>
     Public Sub EditingAChequeInTheGridIsSavedByCtrlS()
-        Dim w = Diag.Watch : Ui.Run(Sub()
+        Ui.Run(Sub()
                    Seed()
                    Login("admin", "admin")
                    Dim main = Forms.FrmCheckbookTracking
@@ -161,6 +167,117 @@ Public Class StartAndMainWindowTests
                    Call New CheckbookTrackingDataSetTableAdapters.TblCheckTableAdapter().Fill(checks)
                    Assert.Equal("Leroy", checks.Single(Function(r) r.numcheck = "0000002").beneficiaire)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedSearchFindsByNumberBeneficiaryAndAmountRange()
+        Ui.Run(Sub()
+                   Seed()
+                   Login("admin", "admin")
+                   Dim main = Forms.FrmCheckbookTracking
+                   Dim search = Sub(number As String, benif As String, low As String, high As String)
+                                    Ui.AnswerDialog(Of FrmAdvancedSearch)(Sub(f)
+                                                                              f.TxtNumCheck.Text = number
+                                                                              f.CmbBenif.Text = benif
+                                                                              f.TxtMnt1.Text = low
+                                                                              f.TxtMnt2.Text = high
+                                                                              f.BtnOK.PerformClick()
+                                                                              f.BtnExit.PerformClick()
+                                                                          End Sub)
+                                    main.ToolStripMenuItem4.PerformClick()
+                                End Sub
+                   search("0000003", "", "", "")
+                   Assert.Equal("Nombre des chèques : 1", main.LblNbrChecks.Text)
+                   Assert.StartsWith("Total : 200,000", main.LblTotal.Text)
+                   search("", "Dupont", "", "")
+                   Assert.Equal("Nombre des chèques : 1", main.LblNbrChecks.Text)
+                   Assert.StartsWith("Total : 100,500", main.LblTotal.Text)
+                   search("", "", "60", "250")
+                   Assert.Equal("Nombre des chèques : 2", main.LblNbrChecks.Text)
+                   Assert.StartsWith("Total : 300,500", main.LblTotal.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingCompanyShowsTheOtherCompanysChequebooks()
+        Ui.Run(Sub()
+                   Seed()
+                   Login("admin", "admin")
+                   Dim main = Forms.FrmCheckbookTracking
+                   Ui.AnswerDialog(Of FrmSwitchCompany)(Sub(f)
+                                                            f.CmbCompany.SelectedIndex = f.CmbCompany.FindStringExact("Autre Société")
+                                                            f.BtnSwitch.PerformClick()
+                                                        End Sub)
+                   main.ToolStripMenuItem3.PerformClick()
+                   Assert.Equal("Autre Société", main.LblCompany.Text)
+                   Assert.Equal({"Chéquier C - BNP"}, main.CmbCheckBook.Items.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
+                   Assert.Equal({"Totalité", "2026"}, main.CmbDate.Items.Cast(Of String))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheMainWindowSavesTheSettingsThatTheNextStartRestores()
+        Dim log As String = AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log"
+        Try
+            Ui.Run(Sub()
+                       Login("admin", "admin")
+                       Settings.default_statut = "Instance"
+                       Forms.FrmCheckbookTracking.Close()
+                       Application.DoEvents()
+                       Assert.Contains("|Ma Société|Instance|", File.ReadAllText(log))
+
+                       Settings.default_statut = "Encaissé"
+                       Settings.default_company = ""
+                       Start()
+                       Assert.Equal("Instance", Settings.default_statut)
+                       Assert.Equal("Ma Société", Settings.default_company)
+                       Assert.Equal("C:\CHECKBOOKTRACKING", Settings.str_startup_path)
+                   End Sub)
+        Finally
+            File.Delete(log)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EveryFirstCommitFormOpens()
+        Ui.Run(Sub()
+                   Seed()
+                   Login("admin", "admin")
+                   For Each name As String In {"FrmAdmin", "FrmAdvancedSearch", "FrmBank", "FrmCheckBook", "FrmCheckbookTracking", "FrmFilterRptChecksStatut",
+                                               "FrmReportChecksStatut", "FrmQuickCheck", "FrmSaveBank", "FrmSaveCheckBook", "FrmStatut", "FrmSwitchCompany"}
+                       Dim f As Form = CType(CallByName(Forms, name, CallType.Get), Form)
+                       f.Show()
+                       Application.DoEvents()
+                       Assert.True(f.Visible, name)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AStartAfterFrmAdminAsksForTheDatabaseFolder()
+        Dim log As String = AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log"
+        ' The folder offered first (Desktop) is the test's bin folder, which holds a database.
+        Dim folder As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", folder)
+        Try
+            Ui.Run(Sub()
+                       Sauve_Param_Global()
+                       File.WriteAllText(log, strSauveParam)
+                       Settings.edit_db_location = "edit_db_location"
+                       Ui.AnswerDialog(Of Form)(Sub(f)
+                                                    Dim tree = f.Controls.OfType(Of TreeView).Single()
+                                                    tree.SelectedNode = tree.Nodes(0)
+                                                    f.AcceptButton.PerformClick()
+                                                End Sub)
+                       Start()
+                       Assert.Equal(folder, Settings.str_db_path)
+                       Assert.True(String.IsNullOrEmpty(Settings.edit_db_location))
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+            File.Delete(log)
+            Settings.Reset()
+        End Try
     End Sub
 
 End Class
