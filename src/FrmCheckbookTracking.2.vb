@@ -146,6 +146,8 @@ Partial Public Class FrmCheckbookTracking
         ' Validate commits the cell being edited and EndEdit pushes it into the DataTable before
         ' UpdateAll writes. Without these steps, the last typed value is not saved.
         Me.Validate()
+        ' Sous Mono, Validate n'est pas implémenté : la cellule en cours de saisie est validée ici.
+        Me.TblCheckDataGridView.EndEdit()
         Me.TblCheckBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CheckbookTrackingDataSet)
         'rafraichissement des données '

@@ -50,10 +50,9 @@ Friend Module Session
             New Global.CheckbookTracking.My.MyApplication, {New ObjectModel.ReadOnlyCollection(Of String)({"/nosplash"})})
     End Sub
 
-    Friend Function Pick(combo As ToolStripComboBox, text As String) As Integer
+    Friend Sub Pick(combo As ToolStripComboBox, text As String)
         combo.SelectedIndex = combo.FindStringExact(text)
-        Return combo.SelectedIndex
-    End Function
+    End Sub
 
 End Module
 
@@ -68,10 +67,12 @@ Public Class StartAndMainWindowTests
                    Assert.Equal("Autre Société", Forms.LoginForm.CmbCompany.Text)
                    Forms.LoginForm.CmbCompany.SelectedIndex = Forms.LoginForm.CmbCompany.FindStringExact("Ma Société")
                    Ui.AnswerMessage(DialogResult.OK)
+                   Login("admin", "")
+                   Ui.AnswerMessage(DialogResult.OK)
                    Login("admin", "faux")
                    Assert.True(Forms.LoginForm.Visible)
                    Assert.False(Forms.FrmCheckbookTracking.Visible)
-                   Assert.Equal({"Nom d'utilisateur ou mot de passe incorrect"}, Ui.Messages)
+                   Assert.Equal({"Veuillez saisir la société, le nom d'utilisateur et le mot de passe", "Nom d'utilisateur ou mot de passe incorrect"}, Ui.Messages)
 
                    Login("admin", "admin")
                    Assert.False(Forms.LoginForm.Visible)
@@ -127,15 +128,15 @@ Public Class StartAndMainWindowTests
                    grid.BeginEdit(True)
                    Assert.Equal({"Dupont", "Durand", "Martin"}, CType(grid.EditingControl, TextBox).AutoCompleteCustomSource.Cast(Of String))
 
-                   grid.CurrentCell = grid.Rows(0).Cells(6)
-                   grid.BeginEdit(True)
-                   grid.EditingControl.Text = "150"
-                   Assert.Equal("Encaissé", grid.Rows(0).Cells(3).Value)
-
                    grid.CurrentCell = grid.Rows(0).Cells(7)
                    grid.BeginEdit(True)
                    grid.EditingControl.Text = "15032025"
                    Assert.Equal("15/03/2025", grid.EditingControl.Text)
+
+                   grid.CurrentCell = grid.Rows(0).Cells(6)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "150"
+                   Assert.Equal("Encaissé", grid.Rows(0).Cells(3).Value)
 
                    Press(main, Keys.Control Or Keys.S)
                    Assert.Equal("Nombre des chèques : 3", main.LblNbrChecks.Text)
