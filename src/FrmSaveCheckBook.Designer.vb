@@ -466,6 +466,7 @@ Partial Class FrmSaveCheckBook
         CType(Me.PicMandatoryField5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblBancBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CheckbookTrackingDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Sous Mono, le tri ne peut être posé qu'une fois la source initialisée (EndInit).
         Me.TblBancBindingSource.Sort = "libbanc"
         CType(Me.PicMandatoryField4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
