@@ -1,21 +1,6 @@
 ''' <summary>FrmBank/FrmSaveBank and FrmCheckBook/FrmSaveCheckBook, through their own handlers.</summary>
 Public Class BankAndCheckbookTests
 
-    Shared Sub New()
-        ' Stop-gap until TestSupport provides it: FrmBank and FrmCheckBook open their icons from
-        ' Application.StartupPath, which under the test run is the test host's folder.
-        For Each ico As String In {"addico.ico", "editico.ico"}
-            If Not File.Exists(Path.Combine(Application.StartupPath, ico)) Then File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ico), Path.Combine(Application.StartupPath, ico))
-        Next
-    End Sub
-
-    ''' <summary>The program's default form instances (FrmSaveBank calls FrmBank.Action_Save on its own).</summary>
-    Private Shared ReadOnly Property Frm As Global.CheckbookTracking.My.MyProject.MyForms
-        Get
-            Return Global.CheckbookTracking.My.MyProject.Forms
-        End Get
-    End Property
-
     Private Shared Function Sql(text As String, ParamArray values As Object()) As Object
         Using cmd = OleDb("OleDbCommand", text, sqlcon)
             For Each v In values : cmd.Parameters.AddWithValue("?", v) : Next
@@ -48,9 +33,9 @@ Public Class BankAndCheckbookTests
 
     Private Shared Function OpenBanks(ParamArray labels As String()) As FrmBank
         For Each label In labels : Sql("insert into TblBanc(libbanc) values(?)", label) : Next
-        Frm.FrmBank.Show()
+        Forms.FrmBank.Show()
         Application.DoEvents()
-        Return Frm.FrmBank
+        Return Forms.FrmBank
     End Function
 
     Private Shared Sub SelectRow(grid As DataGridView, index As Integer)
@@ -177,10 +162,10 @@ Public Class BankAndCheckbookTests
         AddCheckbook("Chéquier Pro", 1, 25, 1, "Non", "S0001", "Vierge", "Encaissé")
         AddCheckbook("Chéquier Perso", 2, 50, 100, "Oui", "S0001", "Vierge", "Vierge")
         AddCheckbook("Autre société", 1, 25, 500, "Non", "S0002")
-        Frm.FrmCheckbookTracking.LblCompany.Tag = "S0001"
-        Frm.FrmCheckBook.Show()
+        Forms.FrmCheckbookTracking.LblCompany.Tag = "S0001"
+        Forms.FrmCheckBook.Show()
         Application.DoEvents()
-        Return Frm.FrmCheckBook
+        Return Forms.FrmCheckBook
     End Function
 
     <Fact>
@@ -272,7 +257,7 @@ Public Class BankAndCheckbookTests
         Ui.Run(Sub()
                    Dim f = OpenCheckbooks()
                    f.CmdExit.PerformClick()
-                   With Frm.FrmCheckbookTracking
+                   With Forms.FrmCheckbookTracking
                        Assert.Equal({"Chéquier Pro - BNP", "Chéquier Perso - CIC"}, .VCHECKBOOKLIBBindingSource.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
                        Assert.Equal({"Totalité", "2026"}, .CmbDate.Items.Cast(Of Object))
                    End With

@@ -1,5 +1,4 @@
 Imports Microsoft.Reporting.WinForms
-Imports CheckbookTracking.My.MyProject
 
 Public Class ReportsTests
 

@@ -2,13 +2,6 @@ Imports System.Reflection
 
 Friend Module Session
 
-    ''' <summary>The program's default form instances (My.Forms of the program).</summary>
-    Friend ReadOnly Property Forms As Global.CheckbookTracking.My.MyProject.MyForms
-        Get
-            Return Global.CheckbookTracking.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>Connects through LoginForm's own button; the main window is then shown.</summary>
     Friend Sub Login(user As String, password As String)
         Forms.LoginForm.Show()

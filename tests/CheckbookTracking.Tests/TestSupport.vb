@@ -11,11 +11,17 @@ Imports System.Threading
 Public Module Ui
 
     Private invoker As Control
+    ''' <summary>The program's default form instances (My.Forms, one set per thread), as its own code reaches them.</summary>
+    Friend ReadOnly Property Forms As Global.CheckbookTracking.My.MyProject.MyForms
+        Get
+            Return Global.CheckbookTracking.My.MyProject.Forms
+        End Get
+    End Property
     Friend ReadOnly Property Settings As Global.CheckbookTracking.My.MySettings = Global.CheckbookTracking.My.MySettings.Default
 
     ''' <summary>Texts of the message boxes answered since the last Fresh().</summary>
     Public ReadOnly Messages As New List(Of String)
-    Private ReadOnly answers As New Queue(Of Func(Of Form, Boolean))
+    Private ReadOnly answers As New Queue(Of Func(Of Form, Action))
     Private WithEvents answerTimer As Windows.Forms.Timer
 
     ''' <summary>Runs the action on the UI thread, with a fresh database unless told otherwise.</summary>
@@ -24,6 +30,11 @@ Public Module Ui
             ' Mono may run ClassCon's initializer as soon as a method naming it is compiled, so the
             ' program's folder gets its database first, as My.MyApplication gives it one.
             WriteDefaultDatabase(AppDomain.CurrentDomain.BaseDirectory)
+            ' FrmBank and FrmCheckBook open their icons from Application.StartupPath, which under the
+            ' test run is the test host's folder.
+            For Each ico As String In {"addico.ico", "editico.ico"}
+                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, ico), Path.Combine(Application.StartupPath, ico), True)
+            Next
             Dim ready As New ManualResetEvent(False)
             Dim t As New Thread(Sub()
                                     invoker = New Control()
@@ -78,35 +89,29 @@ Public Module Ui
 
     ''' <summary>Clicks the button of the next message box that gives this result.</summary>
     Public Sub AnswerMessage(result As DialogResult)
-        Answer(Function(f As Form)
-                   If Not f.GetType().Name.Contains("MessageBox") Then Return False
-                   Messages.Add(CStr(f.GetType().GetProperty("UIAMessage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                   For Each b As Button In f.Controls.OfType(Of Button)()
-                       If b.DialogResult = result Then b.PerformClick() : Return True
-                   Next
-                   f.DialogResult = result
-                   Return True
-               End Function)
+        answers.Enqueue(Function(f As Form)
+                            If Not f.GetType().Name.Contains("MessageBox") Then Return Nothing
+                            Return Sub()
+                                       Messages.Add(CStr(f.GetType().GetProperty("UIAMessage", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                       Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = result)
+                                       If button Is Nothing Then f.DialogResult = result Else button.PerformClick()
+                                   End Sub
+                        End Function)
+        answerTimer.Start()
     End Sub
 
     ''' <summary>Runs the handler on the next open form of type T (a dialog the code shows).</summary>
     Public Sub AnswerDialog(Of T As Form)(handler As Action(Of T))
-        Answer(Function(f As Form)
-                   If Not TypeOf f Is T OrElse Not f.Visible Then Return False
-                   handler(DirectCast(f, T))
-                   Return True
-               End Function)
-    End Sub
-
-    Private Sub Answer(answer As Func(Of Form, Boolean))
-        answers.Enqueue(answer)
+        answers.Enqueue(Function(f As Form) If(TypeOf f Is T AndAlso f.Visible, Sub() handler(DirectCast(f, T)), Nothing))
         answerTimer.Start()
     End Sub
 
+    ''' <summary>The answer is taken off the queue before it acts, so that a message box it opens gets the next one.</summary>
     Private Sub answerTimer_Tick(sender As Object, e As EventArgs) Handles answerTimer.Tick
         If answers.Count = 0 Then answerTimer.Stop() : Return
         For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-            If answers.Peek()(f) Then answers.Dequeue() : Return
+            Dim act As Action = answers.Peek()(f)
+            If act IsNot Nothing Then answers.Dequeue() : act() : Return
         Next
     End Sub
 
