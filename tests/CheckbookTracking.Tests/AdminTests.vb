@@ -23,7 +23,6 @@ Public Class AdminTests
         Return opened
     End Function
 
-    ' TODO after the merge with LoginForm (issue 4): look the company up in LoginForm.CmbCompany.
     <Fact>
     Public Sub FrmCompanyAddsACompanyOfferedAtLogin()
         Ui.Run(Sub()
@@ -35,10 +34,9 @@ Public Class AdminTests
                                                       f.TblSocieteBindingNavigatorSaveItem.PerformClick()
                                                       f.Close()
                                                   End Sub)
-                   Global.CheckbookTracking.My.MyProject.Forms.FrmCheckbookTracking.SociétéToolStripMenuItem.PerformClick()
-                   Dim societes As New CheckbookTrackingDataSet.TblSocieteDataTable
-                   Call New CheckbookTrackingDataSetTableAdapters.TblSocieteTableAdapter().Fill(societes)
-                   Assert.Equal({"Ma Société", "Autre Société"}, societes.Select(Function(r) r.Lib_Soc))
+                   Forms.FrmCheckbookTracking.SociétéToolStripMenuItem.PerformClick()
+                   Forms.LoginForm.Show()
+                   Assert.True(Forms.LoginForm.CmbCompany.FindStringExact("Autre Société") >= 0)
                End Sub)
     End Sub
 
@@ -50,19 +48,20 @@ Public Class AdminTests
                                                     Dim row = CType(f.TblUserBindingSource.Current, DataRowView)
                                                     row("User_Login") = "paul"
                                                     row("Pass") = "secret"
-                                                    row("Ty_pe") = "Administrateur"
+                                                    row("Ty_pe") = "Utilisateur"
                                                     f.TblUserBindingNavigatorSaveItem.PerformClick()
                                                     f.Close()
                                                 End Sub)
-                   Global.CheckbookTracking.My.MyProject.Forms.FrmCheckbookTracking.UsersToolStripMenuItem.PerformClick()
-                   Assert.True(OpensAdmin("paul", "secret"))
+                   Forms.FrmCheckbookTracking.UsersToolStripMenuItem.PerformClick()
+                   Login("paul", "secret")
+                   Assert.Equal("Utilisateur", Forms.FrmCheckbookTracking.LblRole.Text)
                End Sub)
     End Sub
 
     <Fact>
     Public Sub FrmChangePassRefusesBadInputThenOnlyTheNewPasswordLogsIn()
         Ui.Run(Sub()
-                   Global.CheckbookTracking.My.MyProject.Forms.FrmCheckbookTracking.LblUsername.Text = "admin"
+                   Forms.FrmCheckbookTracking.LblUsername.Text = "admin"
                    Dim f As New FrmChangePass
                    f.Show()
                    For Each entry In {"faux|neuf|neuf", "admin|neuf|autre", "admin||"}
@@ -75,8 +74,11 @@ Public Class AdminTests
                    f.TxtOldPass.Text = "admin" : f.TxtNewPass.Text = "neuf" : f.TxtConfirmPass.Text = "neuf"
                    Ui.AnswerMessage(DialogResult.OK)
                    f.CmdSave.PerformClick()
-                   Assert.False(OpensAdmin("admin", "admin"))
-                   Assert.True(OpensAdmin("admin", "neuf"))
+                   Ui.AnswerMessage(DialogResult.OK)
+                   Login("admin", "admin")
+                   Assert.False(Forms.FrmCheckbookTracking.Visible)
+                   Login("admin", "neuf")
+                   Assert.True(Forms.FrmCheckbookTracking.Visible)
                End Sub)
     End Sub
 
