@@ -238,11 +238,12 @@ Public Class StartAndMainWindowTests
                    Seed()
                    Login("admin", "admin")
                    For Each name As String In {"FrmAdmin", "FrmAdvancedSearch", "FrmBank", "FrmCheckBook", "FrmCheckbookTracking", "FrmFilterRptChecksStatut",
-                                               "FrmReportChecksStatut", "FrmQuickCheck", "FrmSaveBank", "FrmSaveCheckBook", "FrmStatut", "FrmSwitchCompany"}
+                                               "FrmReportChecksStatut", "FrmFilterRptChecksRapproches", "FrmReportChecksRapproches", "FrmFilterRptChecksEcheancier", "FrmReportChecksEcheancier", "FrmQuickCheck", "FrmSaveBank", "FrmSaveCheckBook", "FrmStatut", "FrmSwitchCompany"}
                        Dim f As Form = CType(CallByName(Forms, name, CallType.Get), Form)
                        f.Show()
                        Application.DoEvents()
                        Assert.True(f.Visible, name)
+                       If name = "FrmBank" OrElse name = "FrmCheckBook" Then f.Close() ' a stray double-click on their grid would open an edit dialog
                    Next
                End Sub)
     End Sub

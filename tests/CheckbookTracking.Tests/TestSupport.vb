@@ -60,6 +60,10 @@ Public Module Ui
                                                  For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                                      f.Dispose()
                                                  Next
+                                                 ' Default instances left hidden (closed dialogs) go too, so no test sees another's.
+                                                 For Each p As PropertyInfo In Forms.GetType().GetProperties()
+                                                     If GetType(Form).IsAssignableFrom(p.PropertyType) AndAlso Forms.GetType().GetField("m_" & p.Name)?.GetValue(Forms) IsNot Nothing Then p.SetValue(Forms, Nothing)
+                                                 Next
                                              End Try
                                          End Sub))
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
