@@ -40,7 +40,8 @@ Public Module Ui
                                     invoker = New Control()
                                     invoker.CreateControl()
                                     answerTimer = New Windows.Forms.Timer With {.Interval = 50}
-                                    ready.Set()
+                                    ' Ready once the message loop runs, so that the first Invoke finds it.
+                                    invoker.BeginInvoke(New MethodInvoker(Sub() ready.Set()))
                                     Application.Run()
                                 End Sub)
             t.SetApartmentState(ApartmentState.STA)
