@@ -369,7 +369,7 @@ Partial Public Class FrmCheckbookTracking
     Private Sub TxtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSearch.KeyPress
         Dim KeyAsc As Short
         If e.KeyChar = ChrW(1) Then
-            CType(sender, TextBox).SelectAll()
+            CType(sender, ToolStripTextBox).SelectAll()
             e.Handled = True
         End If
         KeyAsc = Asc(e.KeyChar)

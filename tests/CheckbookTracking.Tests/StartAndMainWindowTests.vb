@@ -108,6 +108,22 @@ Public Class StartAndMainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheSearchBoxTakesOnlyDigitsAndCtrlASelectsAll()
+        Ui.Run(Sub()
+                   Login("admin", "admin")
+                   Dim box As TextBox = Forms.FrmCheckbookTracking.TxtSearch.TextBox
+                   box.Text = "0000001"
+                   Dim keyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+                   For Each c As Char In {"5"c, "x"c, ChrW(1)}
+                       Dim e As New KeyPressEventArgs(c)
+                       keyPress.Invoke(box, {e})
+                       Assert.Equal(c <> "5"c, e.Handled)
+                   Next
+                   Assert.Equal(7, box.SelectionLength)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditingAChequeInTheGridIsSavedByCtrlS()
         Ui.Run(Sub()
                    Seed()
