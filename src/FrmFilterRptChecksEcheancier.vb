@@ -18,7 +18,7 @@ Public Class FrmFilterRptChecksEcheancier
         Catch ex As Exception
 
         End Try
-        CmbYear.SelectedIndex = 0
+        If CmbYear.Items.Count > 0 Then CmbYear.SelectedIndex = 0
 
         Try
             With ClassCon.MyCommand
@@ -34,7 +34,7 @@ Public Class FrmFilterRptChecksEcheancier
 
         End Try
 
-        CmbBank.SelectedIndex = 0
+        If CmbBank.Items.Count > 0 Then CmbBank.SelectedIndex = 0
 
         TblStatutTableAdapter.Fill(Me.CheckbookTrackingDataSet.TblStatut) 'remplissage de la combobox statut
         LibBenifBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"

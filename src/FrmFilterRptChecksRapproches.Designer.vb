@@ -41,10 +41,10 @@ Partial Class FrmFilterRptChecksRapproches
         Me.LibBenifBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Label6 = New System.Windows.Forms.Label
         Me.Lib_BenifTableAdapter = New CheckbookTracking.CheckbookTrackingDataSetTableAdapters.Lib_BenifTableAdapter
-        Me.CheckBox3 = New System.Windows.Forms.CheckBox
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox
         Me.CmbYear = New System.Windows.Forms.ComboBox
         Me.Label2 = New System.Windows.Forms.Label
-        Me.CheckBox4 = New System.Windows.Forms.CheckBox
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox
         Me.CmbBank = New System.Windows.Forms.ComboBox
         Me.Label7 = New System.Windows.Forms.Label
         Label5 = New System.Windows.Forms.Label
@@ -228,17 +228,17 @@ Partial Class FrmFilterRptChecksRapproches
         '
         Me.Lib_BenifTableAdapter.ClearBeforeFill = True
         '
-        'CheckBox3
+        'CheckBox4
         '
-        Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.Checked = True
-        Me.CheckBox3.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox3.Location = New System.Drawing.Point(343, 83)
-        Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(61, 17)
-        Me.CheckBox3.TabIndex = 740
-        Me.CheckBox3.Text = "Totalité"
-        Me.CheckBox3.UseVisualStyleBackColor = True
+        Me.CheckBox4.AutoSize = True
+        Me.CheckBox4.Checked = True
+        Me.CheckBox4.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox4.Location = New System.Drawing.Point(343, 83)
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Size = New System.Drawing.Size(61, 17)
+        Me.CheckBox4.TabIndex = 740
+        Me.CheckBox4.Text = "Totalité"
+        Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'CmbYear
         '
@@ -264,17 +264,17 @@ Partial Class FrmFilterRptChecksRapproches
         Me.Label2.Text = "&Année"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'CheckBox4
+        'CheckBox3
         '
-        Me.CheckBox4.AutoSize = True
-        Me.CheckBox4.Checked = True
-        Me.CheckBox4.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox4.Location = New System.Drawing.Point(343, 113)
-        Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Size = New System.Drawing.Size(61, 17)
-        Me.CheckBox4.TabIndex = 737
-        Me.CheckBox4.Text = "Totalité"
-        Me.CheckBox4.UseVisualStyleBackColor = True
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Checked = True
+        Me.CheckBox3.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckBox3.Location = New System.Drawing.Point(343, 113)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(61, 17)
+        Me.CheckBox3.TabIndex = 737
+        Me.CheckBox3.Text = "Totalité"
+        Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CmbBank
         '
@@ -306,10 +306,10 @@ Partial Class FrmFilterRptChecksRapproches
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.BtnExit
         Me.ClientSize = New System.Drawing.Size(414, 280)
-        Me.Controls.Add(Me.CheckBox3)
+        Me.Controls.Add(Me.CheckBox4)
         Me.Controls.Add(Me.CmbYear)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.CheckBox4)
+        Me.Controls.Add(Me.CheckBox3)
         Me.Controls.Add(Me.CmbBank)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.CheckBox2)
@@ -355,10 +355,10 @@ Partial Class FrmFilterRptChecksRapproches
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents LibBenifBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Lib_BenifTableAdapter As CheckbookTracking.CheckbookTrackingDataSetTableAdapters.Lib_BenifTableAdapter
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
     Friend WithEvents CmbYear As System.Windows.Forms.ComboBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents CmbBank As System.Windows.Forms.ComboBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
 End Class

@@ -18,7 +18,7 @@ Public Class FrmFilterRptChecksRapproches
         Catch ex As Exception
 
         End Try
-        CmbYear.SelectedIndex = 0
+        If CmbYear.Items.Count > 0 Then CmbYear.SelectedIndex = 0
 
         Try
             With ClassCon.MyCommand
@@ -34,18 +34,18 @@ Public Class FrmFilterRptChecksRapproches
 
         End Try
 
-        CmbBank.SelectedIndex = 0
+        If CmbBank.Items.Count > 0 Then CmbBank.SelectedIndex = 0
 
         LibBenifBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
         Lib_BenifTableAdapter.Fill(Me.CheckbookTrackingDataSet.Lib_Benif)
 
-        If CheckBox3.Checked = True And CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
-        ElseIf CheckBox3.Checked = False And CheckBox4.Checked = True Then
+        ElseIf CheckBox4.Checked = False And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
-        ElseIf CheckBox3.Checked = True And CheckBox4.Checked = False Then
+        ElseIf CheckBox4.Checked = True And CheckBox3.Checked = False Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
-        ElseIf CheckBox3.Checked = False And CheckBox4.Checked = False Then
+        ElseIf CheckBox4.Checked = False And CheckBox3.Checked = False Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
         End If
 
@@ -125,13 +125,13 @@ Public Class FrmFilterRptChecksRapproches
     End Sub
 
     Private Sub CmbYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbYear.SelectedIndexChanged
-        If CheckBox3.Checked = True And CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
-        ElseIf CheckBox3.Checked = False And CheckBox4.Checked = True Then
+        ElseIf CheckBox4.Checked = False And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
-        ElseIf CheckBox3.Checked = True And CheckBox4.Checked = False Then
+        ElseIf CheckBox4.Checked = True And CheckBox3.Checked = False Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
-        ElseIf CheckBox3.Checked = False And CheckBox4.Checked = False Then
+        ElseIf CheckBox4.Checked = False And CheckBox3.Checked = False Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
         End If
 
@@ -139,29 +139,29 @@ Public Class FrmFilterRptChecksRapproches
     End Sub
 
     Private Sub CmbBank_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbBank.SelectedIndexChanged
-        If CheckBox3.Checked = True And CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
-        ElseIf CheckBox3.Checked = False And CheckBox4.Checked = True Then
+        ElseIf CheckBox4.Checked = False And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
-        ElseIf CheckBox3.Checked = True And CheckBox4.Checked = False Then
+        ElseIf CheckBox4.Checked = True And CheckBox3.Checked = False Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
-        ElseIf CheckBox3.Checked = False And CheckBox4.Checked = False Then
+        ElseIf CheckBox4.Checked = False And CheckBox3.Checked = False Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
-        If CheckBox3.Checked = True Then
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+        If CheckBox4.Checked = True Then
             CmbYear.Enabled = False
         Else
             CmbYear.Enabled = True
         End If
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
-        If CheckBox4.Checked = True Then
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        If CheckBox3.Checked = True Then
             CmbBank.Enabled = False
         Else
             CmbBank.Enabled = True

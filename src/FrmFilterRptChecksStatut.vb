@@ -19,9 +19,9 @@ Public Class FrmFilterRptChecksStatut
 
         End Try
         ' Setting SelectedIndex raises CmbYear_SelectedIndexChanged, which sets the chequebook
-        ' filter and refills V_CHECKBOOK_LIB. CmbBank is still empty at this point. At least one
-        ' year must have been loaded, or this throws outside the Try.
-        CmbYear.SelectedIndex = 0
+        ' filter and refills V_CHECKBOOK_LIB. CmbBank is still empty at this point. With no
+        ' chequebook there is no year to select, and the list stays empty.
+        If CmbYear.Items.Count > 0 Then CmbYear.SelectedIndex = 0
 
         Try
             With ClassCon.MyCommand
@@ -37,9 +37,8 @@ Public Class FrmFilterRptChecksStatut
 
         End Try
 
-        ' This also raises the change handler and refills the chequebook list. It needs at least
-        ' one bank in CmbBank.
-        CmbBank.SelectedIndex = 0
+        ' This also raises the change handler and refills the chequebook list, when there is a bank.
+        If CmbBank.Items.Count > 0 Then CmbBank.SelectedIndex = 0
 
         TblStatutTableAdapter.Fill(Me.CheckbookTrackingDataSet.TblStatut) 'remplissage de la combobox statut
         ' The filter limits the payee list to the company whose code is held in LblCompany.Tag.

@@ -140,4 +140,39 @@ Public Class ReportsTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub UnreconciledReportByYearAloneOrBankAloneUsesTheBoxBesideEach()
+        Ui.Run(Sub()
+                   Seed()
+                   For book = 1 To 3
+                       Cheque(book, "0000001", "Instance", "10/01/2025")
+                   Next
+                   Dim f = Forms.FrmFilterRptChecksRapproches
+                   f.Show()
+                   Dim beside = Function(c As Control) f.Controls.OfType(Of CheckBox)().Single(Function(b) Math.Abs(b.Top - c.Top) < 10)
+                   Dim header As String = Nothing
+                   beside(f.CmbYear).Checked = False
+                   f.CmbYear.SelectedItem = "2024"
+                   Assert.Equal({"2 0000001 Instance 10/01/2025"}, Report(Of FrmReportChecksRapproches)(f.BtnValider, header))
+                   Assert.Contains("Chéquier : Tous les chéquiers en 2024", header)
+                   beside(f.CmbYear).Checked = True
+                   beside(f.CmbBank).Checked = False
+                   f.CmbBank.SelectedItem = "LCL"
+                   Assert.Equal({"3 0000001 Instance 10/01/2025"}, Report(Of FrmReportChecksRapproches)(f.BtnValider, header))
+                   Assert.Contains("Chéquier : Tous les chéquiers de la banque LCL", header)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReportScreensOpenWithNoChequebookAndSayThereIsNothingToPrint()
+        Ui.Run(Sub()
+                   For Each f As Form In {Forms.FrmFilterRptChecksStatut, Forms.FrmFilterRptChecksRapproches, Forms.FrmFilterRptChecksEcheancier}
+                       f.Show()
+                       Ui.AnswerMessage(DialogResult.OK)
+                       DirectCast(f.Controls("BtnValider"), Button).PerformClick()
+                   Next
+                   Assert.Equal({"Pas de chéquiers à imprimer", "Pas de chéquiers à imprimer", "Pas de chéquiers à imprimer"}, Ui.Messages)
+               End Sub)
+    End Sub
+
 End Class
