@@ -93,6 +93,8 @@ Partial Class FrmAdmin
         '
         'LblVersion
         '
+        ' Sous Mono, 13 px ne suffisent pas à la police : le libellé prend la taille de son texte.
+        Me.LblVersion.AutoSize = True
         Me.LblVersion.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LblVersion.ForeColor = System.Drawing.Color.Red
         Me.LblVersion.Location = New System.Drawing.Point(13, 37)

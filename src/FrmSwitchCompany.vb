@@ -7,6 +7,8 @@ Public Class FrmSwitchCompany
         Me.TblSocieteTableAdapter.Fill(Me.CheckbookTrackingDataSet.TblSociete)
         ' Starting empty keeps Switch disabled until a company is picked.
         Me.CmbCompany.Text = Nothing
+        ' Sous Mono, la liste (Simple, Dock Fill) n'a que la hauteur d'une ligne : elle prend celle du cadre.
+        Me.CmbCompany.Height = GroupBox1.DisplayRectangle.Height
     End Sub
 
     Private Sub CmbCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbCompany.KeyDown

@@ -101,8 +101,12 @@ Public Class AdminTests
                                                 box.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
                                             End Sub)
                    Ui.AnswerMessage(DialogResult.OK)
-                   Click(New FrmAdmin().LinkProductKey)
+                   Dim f As New FrmAdmin
+                   f.Show()
+                   Click(f.LinkProductKey)
                    Assert.Equal({"vérifier la clé de produit !!!"}, Ui.Messages)
+                   Assert.Equal("Application non activée", f.LblVersion.Text)
+                   Assert.True(f.LblVersion.Height >= f.LblVersion.PreferredHeight, "l'état d'activation se lit")
                    ClassCon.Sauve_Param_Global()
                    Assert.Equal(before, ClassCon.strSauveParam)
                End Sub)

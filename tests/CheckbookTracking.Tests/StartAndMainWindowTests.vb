@@ -215,6 +215,7 @@ Public Class StartAndMainWindowTests
                    Login("admin", "admin")
                    Dim main = Forms.FrmCheckbookTracking
                    Ui.AnswerDialog(Of FrmSwitchCompany)(Sub(f)
+                                                            Assert.True(f.CmbCompany.Height > 3 * f.CmbCompany.ItemHeight, "la liste des sociétés se voit")
                                                             f.CmbCompany.SelectedIndex = f.CmbCompany.FindStringExact("Autre Société")
                                                             f.BtnSwitch.PerformClick()
                                                         End Sub)
