@@ -163,6 +163,8 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
     Private Sub TblCheckDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblCheckDataGridView.DataError
+        ' Sous Mono, une cellule vidée ne prend pas la valeur vide (NullValue) : elle est posée ici et la saisie finie.
+        If e.Context = DataGridViewDataErrorContexts.Commit AndAlso TblCheckDataGridView.CurrentCell.EditedFormattedValue.Equals("") Then TblCheckDataGridView.CancelEdit() : TblCheckDataGridView.CurrentCell.Value = DBNull.Value
         If e.Context = (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize) Then
             MsgBox("Attention,erreur d'insertion ou commit...", vbCritical, My.Application.Info.Title)
             e.ThrowException = False

@@ -182,6 +182,8 @@ Namespace Global.System.Data.OleDb
                 ' Les dates s'écrivent comme le programme les écrit (jj/mm/aaaa) : le WHERE des
                 ' UPDATE et DELETE du CommandBuilder retrouve ainsi le texte stocké.
                 AddHandler adapter.RowUpdating, Sub(sender As Object, e As RowUpdatingEventArgs)
+                                                    ' Une ligne sans changement est sautée par le CommandBuilder, sans commande.
+                                                    If e.Command Is Nothing Then Return
                                                     For Each p As SqliteParameter In e.Command.Parameters
                                                         If TypeOf p.Value Is Date Then p.DbType = DbType.String : p.Value = CDate(p.Value).ToShortDateString
                                                     Next

@@ -132,6 +132,9 @@ Public Class StartAndMainWindowTests
                    Dim grid = main.TblCheckDataGridView
                    Pick(main.CmbCheckBook, "Chéquier A - BNP")
                    Assert.Equal("0000001", grid.Rows(0).Cells(1).Value)
+                   For Each c As Integer In {4, 6, 7} ' a filled cheque's cells, clicked without a change
+                       grid.CurrentCell = grid.Rows(1).Cells(c)
+                   Next
 
                    grid.CurrentCell = grid.Rows(0).Cells(4)
                    grid.BeginEdit(True)
@@ -154,6 +157,18 @@ Public Class StartAndMainWindowTests
                    Assert.Equal(New Date(2025, 3, 15), row.datecheck)
                    Assert.Equal(New Date(2025, 3, 15), row.echdate)
                    Assert.Equal("Encaissé", row.statut)
+
+                   grid.CurrentCell = grid.Rows(2).Cells(6)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = ""
+                   Ui.AnswerMessage(DialogResult.OK) ' an error box, should one come
+                   Press(main, Keys.Control Or Keys.S)
+                   Assert.Empty(Ui.Messages)
+                   Assert.Equal("Nombre des chèques : 3", main.LblNbrChecks.Text)
+                   Assert.StartsWith("Total : 250,500", main.LblTotal.Text)
+                   row = main.CheckbookTrackingDataSet.TblCheck.Single(Function(r) r.numcheck = "0000003")
+                   Assert.True(row.IsmntcheckNull())
+                   Assert.Equal("Vierge", row.statut)
                End Sub)
     End Sub
 
