@@ -4,6 +4,8 @@ Public Class FrmQuickCheck
         ' Validate pushes the focused control's pending value into its binding, and EndEdit
         ' commits the row. Both must run before UpdateAll or the last edit is not written.
         Me.Validate()
+        ' Sous Mono, Validate n'est pas implémenté : le champ en cours de saisie est reporté ici.
+        If ActiveControl IsNot Nothing Then ActiveControl.DataBindings.Cast(Of Binding).ToList().ForEach(Sub(b) b.WriteValue())
         Me.TblCheckBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CheckbookTrackingDataSet)
         TxtNumCheck.Focus()
@@ -26,6 +28,8 @@ Public Class FrmQuickCheck
         ' With ClearBeforeFill set, each refill drops any unsaved edits, so changing the number
         ' discards them. The filter set above then applies to the reloaded rows.
         Me.TblCheckTableAdapter.Fill(Me.CheckbookTrackingDataSet.TblCheck)
+        ' Sous Mono, les champs liés gardent le chèque précédent quand aucun ne correspond : ils sont vidés.
+        If TblCheckBindingSource.Count = 0 Then TblCheckBindingSource.CurrencyManager.Bindings.Cast(Of Binding).Where(Function(b) b.PropertyName = "Text").ToList().ForEach(Sub(b) b.Control.Text = "") : StatutComboBox.SelectedIndex = -1
         Try
             If MntcheckTextBox.Text <> Nothing Then
                 ' Shows the amount with three decimals, e.g. 12,5 becomes 12,500. Text that does

@@ -177,6 +177,7 @@ Public Class StartAndMainWindowTests
         Ui.Run(Sub()
                    Seed()
                    Login("admin", "admin")
+                   Dim unknown As String() = Nothing
                    Ui.AnswerDialog(Of FrmQuickCheck)(Sub(q)
                                                          q.TxtNumCheck.Text = "0000002"
                                                          Assert.Equal("Dupont", q.BeneficiaireTextBox.Text)
@@ -185,12 +186,19 @@ Public Class StartAndMainWindowTests
                                                          q.BeneficiaireTextBox.Text = "Leroy"
                                                          q.TxtComment.Focus()
                                                          q.TblCheckBindingNavigatorSaveItem.PerformClick()
+                                                         q.MntcheckTextBox.Focus()
+                                                         q.MntcheckTextBox.Text = "260"
+                                                         Press(q, Keys.Control Or Keys.S)
+                                                         q.TxtNumCheck.Text = "9999999"
+                                                         unknown = {q.StatutComboBox.Text, q.BeneficiaireTextBox.Text, q.MntcheckTextBox.Text}
                                                          q.CmdExit.PerformClick()
                                                      End Sub)
                    Forms.FrmCheckbookTracking.CmdQuickCheck.PerformClick()
                    Dim checks As New CheckbookTrackingDataSet.TblCheckDataTable
                    Call New CheckbookTrackingDataSetTableAdapters.TblCheckTableAdapter().Fill(checks)
                    Assert.Equal("Leroy", checks.Single(Function(r) r.numcheck = "0000002").beneficiaire)
+                   Assert.Equal(260D, checks.Single(Function(r) r.numcheck = "0000002").mntcheck)
+                   Assert.Equal({"", "", ""}, unknown)
                End Sub)
     End Sub
 
