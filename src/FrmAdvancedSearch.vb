@@ -10,6 +10,8 @@ Public Class FrmAdvancedSearch
         ' Start with no beneficiary selected; otherwise the first list item would fill
         ' CmbBenif.Text and the OK search would filter by it.
         CmbBenif.SelectedIndex = -1
+        ' Sous Mono, SelectedIndex = -1 laisse le texte du premier bénéficiaire : il est effacé.
+        CmbBenif.Text = ""
 
     End Sub
 

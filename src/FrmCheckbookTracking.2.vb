@@ -77,6 +77,8 @@ Partial Public Class FrmCheckbookTracking
         ' Le compteur du navigateur s'écrit "de {0}" en français ; Mono garde "of {0}", que
         ' BindingNavigatorCountItem_TextChanged ne reconnaît pas.
         TblCheckBindingNavigator.CountItemFormat = "de {0}"
+        ' Sous Mono, la zone de recherche (ToolStripTextBox) se dispose sur 1 pixel : elle garde ses 50 pixels.
+        TxtSearch.TextBox.MinimumSize = New Size(50, 0)
 
         'remplissage des statuts : "Totalité" puis ceux de TblStatut, et la colonne statut de la grille
         Me.CmbStatut.Items.Add("Totalité")

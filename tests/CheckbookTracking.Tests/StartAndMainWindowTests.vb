@@ -112,6 +112,7 @@ Public Class StartAndMainWindowTests
         Ui.Run(Sub()
                    Login("admin", "admin")
                    Dim box As TextBox = Forms.FrmCheckbookTracking.TxtSearch.TextBox
+                   Assert.Equal(50, box.Width)
                    box.Text = "0000001"
                    Dim keyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
                    For Each c As Char In {"5"c, "x"c, ChrW(1)}
@@ -211,7 +212,7 @@ Public Class StartAndMainWindowTests
                    Dim search = Sub(number As String, benif As String, low As String, high As String)
                                     Ui.AnswerDialog(Of FrmAdvancedSearch)(Sub(f)
                                                                               f.TxtNumCheck.Text = number
-                                                                              f.CmbBenif.Text = benif
+                                                                              If benif <> "" Then f.CmbBenif.Text = benif
                                                                               f.TxtMnt1.Text = low
                                                                               f.TxtMnt2.Text = high
                                                                               f.BtnOK.PerformClick()
