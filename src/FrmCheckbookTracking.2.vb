@@ -77,6 +77,8 @@ Partial Public Class FrmCheckbookTracking
         ' Le compteur du navigateur s'écrit "de {0}" en français ; Mono garde "of {0}", que
         ' BindingNavigatorCountItem_TextChanged ne reconnaît pas.
         TblCheckBindingNavigator.CountItemFormat = "de {0}"
+        ' Sous Mono, la zone de recherche (ToolStripTextBox) se dispose sur 1 pixel : elle garde ses 50 pixels.
+        TxtSearch.TextBox.MinimumSize = New Size(50, 0)
 
         'remplissage des statuts : "Totalité" puis ceux de TblStatut, et la colonne statut de la grille
         Me.CmbStatut.Items.Add("Totalité")
@@ -163,6 +165,8 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
     Private Sub TblCheckDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblCheckDataGridView.DataError
+        ' Sous Mono, une cellule vidée ne prend pas la valeur vide (NullValue) : elle est posée ici et la saisie finie.
+        If e.Context = DataGridViewDataErrorContexts.Commit AndAlso TblCheckDataGridView.CurrentCell.EditedFormattedValue.Equals("") Then TblCheckDataGridView.CancelEdit() : TblCheckDataGridView.CurrentCell.Value = DBNull.Value
         If e.Context = (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize) Then
             MsgBox("Attention,erreur d'insertion ou commit...", vbCritical, My.Application.Info.Title)
             e.ThrowException = False

@@ -112,6 +112,7 @@ Public Class StartAndMainWindowTests
         Ui.Run(Sub()
                    Login("admin", "admin")
                    Dim box As TextBox = Forms.FrmCheckbookTracking.TxtSearch.TextBox
+                   Assert.Equal(50, box.Width)
                    box.Text = "0000001"
                    Dim keyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
                    For Each c As Char In {"5"c, "x"c, ChrW(1)}
@@ -132,6 +133,9 @@ Public Class StartAndMainWindowTests
                    Dim grid = main.TblCheckDataGridView
                    Pick(main.CmbCheckBook, "Chéquier A - BNP")
                    Assert.Equal("0000001", grid.Rows(0).Cells(1).Value)
+                   For Each c As Integer In {4, 6, 7} ' a filled cheque's cells, clicked without a change
+                       grid.CurrentCell = grid.Rows(1).Cells(c)
+                   Next
 
                    grid.CurrentCell = grid.Rows(0).Cells(4)
                    grid.BeginEdit(True)
@@ -154,6 +158,18 @@ Public Class StartAndMainWindowTests
                    Assert.Equal(New Date(2025, 3, 15), row.datecheck)
                    Assert.Equal(New Date(2025, 3, 15), row.echdate)
                    Assert.Equal("Encaissé", row.statut)
+
+                   grid.CurrentCell = grid.Rows(2).Cells(6)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = ""
+                   Ui.AnswerMessage(DialogResult.OK) ' an error box, should one come
+                   Press(main, Keys.Control Or Keys.S)
+                   Assert.Empty(Ui.Messages)
+                   Assert.Equal("Nombre des chèques : 3", main.LblNbrChecks.Text)
+                   Assert.StartsWith("Total : 250,500", main.LblTotal.Text)
+                   row = main.CheckbookTrackingDataSet.TblCheck.Single(Function(r) r.numcheck = "0000003")
+                   Assert.True(row.IsmntcheckNull())
+                   Assert.Equal("Vierge", row.statut)
                End Sub)
     End Sub
 
@@ -162,6 +178,7 @@ Public Class StartAndMainWindowTests
         Ui.Run(Sub()
                    Seed()
                    Login("admin", "admin")
+                   Dim unknown As String() = Nothing
                    Ui.AnswerDialog(Of FrmQuickCheck)(Sub(q)
                                                          q.TxtNumCheck.Text = "0000002"
                                                          Assert.Equal("Dupont", q.BeneficiaireTextBox.Text)
@@ -170,12 +187,19 @@ Public Class StartAndMainWindowTests
                                                          q.BeneficiaireTextBox.Text = "Leroy"
                                                          q.TxtComment.Focus()
                                                          q.TblCheckBindingNavigatorSaveItem.PerformClick()
+                                                         q.MntcheckTextBox.Focus()
+                                                         q.MntcheckTextBox.Text = "260"
+                                                         Press(q, Keys.Control Or Keys.S)
+                                                         q.TxtNumCheck.Text = "9999999"
+                                                         unknown = {q.StatutComboBox.Text, q.BeneficiaireTextBox.Text, q.MntcheckTextBox.Text}
                                                          q.CmdExit.PerformClick()
                                                      End Sub)
                    Forms.FrmCheckbookTracking.CmdQuickCheck.PerformClick()
                    Dim checks As New CheckbookTrackingDataSet.TblCheckDataTable
                    Call New CheckbookTrackingDataSetTableAdapters.TblCheckTableAdapter().Fill(checks)
                    Assert.Equal("Leroy", checks.Single(Function(r) r.numcheck = "0000002").beneficiaire)
+                   Assert.Equal(260D, checks.Single(Function(r) r.numcheck = "0000002").mntcheck)
+                   Assert.Equal({"", "", ""}, unknown)
                End Sub)
     End Sub
 
@@ -188,7 +212,7 @@ Public Class StartAndMainWindowTests
                    Dim search = Sub(number As String, benif As String, low As String, high As String)
                                     Ui.AnswerDialog(Of FrmAdvancedSearch)(Sub(f)
                                                                               f.TxtNumCheck.Text = number
-                                                                              f.CmbBenif.Text = benif
+                                                                              If benif <> "" Then f.CmbBenif.Text = benif
                                                                               f.TxtMnt1.Text = low
                                                                               f.TxtMnt2.Text = high
                                                                               f.BtnOK.PerformClick()
