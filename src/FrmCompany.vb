@@ -4,6 +4,8 @@ Public Class FrmCompany
         ' Validate and EndEdit push the cell being edited into its row first, otherwise UpdateAll
         ' would not save that pending edit.
         Me.Validate()
+        ' Sous Mono, Validate n'est pas implémenté : la cellule en cours de saisie est validée ici.
+        Me.TblSocieteDataGridView.EndEdit()
         Me.TblSocieteBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CheckbookTrackingDataSet)
 

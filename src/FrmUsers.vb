@@ -4,6 +4,8 @@ Public Class FrmUsers
         ' Validate and EndEdit push the cell being edited into its row first, otherwise UpdateAll
         ' would not save that pending edit.
         Me.Validate()
+        ' Sous Mono, Validate n'est pas implémenté : la cellule en cours de saisie est validée ici.
+        Me.TblUserDataGridView.EndEdit()
         Me.TblUserBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CheckbookTrackingDataSet)
 

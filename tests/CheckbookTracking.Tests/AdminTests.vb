@@ -31,10 +31,14 @@ Public Class AdminTests
                                                       Dim row = CType(f.TblSocieteBindingSource.Current, DataRowView)
                                                       row("cod_soc") = "S0002"
                                                       row("Lib_Soc") = "Autre Société"
+                                                      f.TblSocieteDataGridView.CurrentCell = f.TblSocieteDataGridView.CurrentRow.Cells(4)
+                                                      f.TblSocieteDataGridView.BeginEdit(True)
+                                                      f.TblSocieteDataGridView.EditingControl.Text = "0522000000"
                                                       f.TblSocieteBindingNavigatorSaveItem.PerformClick()
                                                       f.Close()
                                                   End Sub)
                    Forms.FrmCheckbookTracking.SociétéToolStripMenuItem.PerformClick()
+                   Assert.Equal("0522000000", Ui.OleDb("OleDbCommand", "select Tel_Soc from TblSociete where cod_soc = 'S0002'", ClassCon.sqlcon).ExecuteScalar())
                    Forms.LoginForm.Show()
                    Assert.True(Forms.LoginForm.CmbCompany.FindStringExact("Autre Société") >= 0)
                End Sub)
@@ -48,7 +52,9 @@ Public Class AdminTests
                                                     Dim row = CType(f.TblUserBindingSource.Current, DataRowView)
                                                     row("User_Login") = "paul"
                                                     row("Pass") = "secret"
-                                                    row("Ty_pe") = "Utilisateur"
+                                                    f.TblUserDataGridView.CurrentCell = f.TblUserDataGridView.CurrentRow.Cells(3)
+                                                    f.TblUserDataGridView.BeginEdit(True)
+                                                    CType(f.TblUserDataGridView.EditingControl, ComboBox).SelectedItem = "Utilisateur"
                                                     f.TblUserBindingNavigatorSaveItem.PerformClick()
                                                     f.Close()
                                                 End Sub)

@@ -10,9 +10,13 @@ Public Class StatutAndShortcutTests
                    Assert.Equal({"Vierge", "Encaissé", "Instance", "Annulé", "Impayé", "Caution", "Préavis"}, statuts)
                    Assert.Equal("1,Vierge;2,Encaissé;3,Instance;4,Annulé;5,Impayé;6,Caution;7,Préavis", String.Join(";", f.TblStatutDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) "" & c.Value)))))
 
+                   ' Typed last, still in the cell's editor when saved.
                    f.BindingNavigatorAddNewItem.PerformClick()
-                   CType(f.TblStatutBindingSource.Current, DataRowView)("libstatut") = "Retourné"
+                   f.TblStatutDataGridView.CurrentCell = f.TblStatutDataGridView.CurrentRow.Cells(1)
+                   f.TblStatutDataGridView.BeginEdit(True)
+                   f.TblStatutDataGridView.EditingControl.Text = "Retourné"
                    f.TblStatutBindingNavigatorSaveItem.PerformClick()
+                   Assert.Equal("Retourné", Ui.OleDb("OleDbCommand", "select libstatut from TblStatut where idstatut = 8", ClassCon.sqlcon).ExecuteScalar())
                    f.Close()
 
                    Dim again As New FrmStatut
