@@ -40,11 +40,25 @@ Namespace CheckbookTrackingDataSetTableAdapters
         End Function
 
         Public Function Update(dataTable As DataTable) As Integer
-            Return Adapter().Update(dataTable)
+            Return Update(dataTable.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
         End Function
 
+        ''' <summary>
+        ''' Ligne par ligne : une ligne ajoutée prend le numéro que la base lui a donné, sans quoi
+        ''' l'UPDATE ou le DELETE suivant chercherait son numéro provisoire (-1).
+        ''' </summary>
         Public Function Update(dataRows As DataRow()) As Integer
-            Return If(dataRows.Length = 0, 0, Adapter().Update(dataRows))
+            Dim count As Integer = 0
+            For Each row As DataRow In dataRows
+                Dim added As Boolean = row.RowState = DataRowState.Added
+                count += Adapter().Update({row})
+                Dim id As DataColumn = row.Table.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.AutoIncrement)
+                If added AndAlso id IsNot Nothing Then
+                    row(id) = New OleDbCommand("select last_insert_rowid()", Connection).ExecuteScalar()
+                    row.AcceptChanges()
+                End If
+            Next
+            Return count
         End Function
     End Class
 

@@ -10,19 +10,21 @@ Public Class StatutAndShortcutTests
                    Assert.Equal({"Vierge", "Encaissé", "Instance", "Annulé", "Impayé", "Caution", "Préavis"}, statuts)
                    Assert.Equal("1,Vierge;2,Encaissé;3,Instance;4,Annulé;5,Impayé;6,Caution;7,Préavis", String.Join(";", f.TblStatutDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) "" & c.Value)))))
 
-                   ' Typed last, still in the cell's editor when saved.
+                   ' Typed last, still in the cell's editor when saved; then renamed and saved again.
                    f.BindingNavigatorAddNewItem.PerformClick()
                    f.TblStatutDataGridView.CurrentCell = f.TblStatutDataGridView.CurrentRow.Cells(1)
                    f.TblStatutDataGridView.BeginEdit(True)
                    f.TblStatutDataGridView.EditingControl.Text = "Retourné"
                    f.TblStatutBindingNavigatorSaveItem.PerformClick()
                    Assert.Equal("Retourné", Ui.OleDb("OleDbCommand", "select libstatut from TblStatut where idstatut = 8", ClassCon.sqlcon).ExecuteScalar())
+                   CType(f.TblStatutBindingSource.Current, DataRowView)("libstatut") = "Rejeté"
+                   f.TblStatutBindingNavigatorSaveItem.PerformClick()
                    f.Close()
 
                    Dim again As New FrmStatut
                    again.Show()
                    Application.DoEvents()
-                   Assert.Equal({"Vierge", "Encaissé", "Instance", "Annulé", "Impayé", "Caution", "Préavis", "Retourné"}, again.CheckbookTrackingDataSet.TblStatut.Select(Function(r) r.libstatut))
+                   Assert.Equal({"Vierge", "Encaissé", "Instance", "Annulé", "Impayé", "Caution", "Préavis", "Rejeté"}, again.CheckbookTrackingDataSet.TblStatut.Select(Function(r) r.libstatut))
                End Sub)
     End Sub
 
