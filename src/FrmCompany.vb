@@ -3,11 +3,15 @@ Public Class FrmCompany
     Private Sub TblSocieteBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblSocieteBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push the cell being edited into its row first, otherwise UpdateAll
         ' would not save that pending edit.
-        Me.Validate()
-        ' Sous Mono, Validate n'est pas implémenté : la cellule en cours de saisie est validée ici.
-        Me.TblSocieteDataGridView.EndEdit()
-        Me.TblSocieteBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.CheckbookTrackingDataSet)
+        Try
+            Me.Validate()
+            ' Sous Mono, Validate n'est pas implémenté : la cellule en cours de saisie est validée ici.
+            Me.TblSocieteDataGridView.EndEdit()
+            Me.TblSocieteBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.CheckbookTrackingDataSet)
+        Catch ex As Exception
+            MsgBox(ex.Message, vbCritical, My.Application.Info.Title)
+        End Try
 
     End Sub
 

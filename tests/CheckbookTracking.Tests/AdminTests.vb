@@ -39,6 +39,15 @@ Public Class AdminTests
                                                   End Sub)
                    Forms.FrmCheckbookTracking.SociétéToolStripMenuItem.PerformClick()
                    Assert.Equal("0522000000", Ui.OleDb("OleDbCommand", "select Tel_Soc from TblSociete where cod_soc = 'S0002'", ClassCon.sqlcon).ExecuteScalar())
+                   ' A code already used is refused with a message; the screen stays open.
+                   Dim again As New FrmCompany
+                   again.Show()
+                   again.BindingNavigatorAddNewItem.PerformClick()
+                   CType(again.TblSocieteBindingSource.Current, DataRowView)("cod_soc") = "S0001"
+                   Ui.AnswerMessage(DialogResult.OK)
+                   again.TblSocieteBindingNavigatorSaveItem.PerformClick()
+                   Assert.Contains("'S0001'", Assert.Single(Ui.Messages))
+                   Assert.True(again.Visible)
                    Forms.LoginForm.Show()
                    Assert.True(Forms.LoginForm.CmbCompany.FindStringExact("Autre Société") >= 0)
                End Sub)
