@@ -19,7 +19,7 @@ Public Class FrmReportChecksRapproches
         ' This builds the header text only; the row filter is built separately below, so the two
         ' ladders must be changed together. When CheckBox1 is unchecked, the header is always
         ' "CmbCheckBook.Tag - CmbCheckBook.Text", whatever the other boxes are. When CheckBox1 is
-        ' checked, unchecked CheckBox4 adds the bank and unchecked CheckBox3 adds the year. For
+        ' checked, unchecked CheckBox3 adds the bank and unchecked CheckBox4 adds the year. For
         ' example, with both unchecked, bank B and year 2024 give "Tous les chéquiers de la banque
         ' B en 2024".
         If FrmFilterRptChecksRapproches.CheckBox4.Checked = True AndAlso FrmFilterRptChecksRapproches.CheckBox3.Checked = True Then
@@ -58,8 +58,8 @@ Public Class FrmReportChecksRapproches
         'Application des filtres
         If FrmFilterRptChecksRapproches.CheckBox4.Checked = True AndAlso FrmFilterRptChecksRapproches.CheckBox3.Checked = True Then
             ' Each filter always keeps statut and cod_soc. CheckBox1 unchecked adds idcheckbook.
-            ' CheckBox2 unchecked adds beneficiaire. CheckBox3 unchecked adds the CmbYear date
-            ' range. CheckBox4 unchecked adds libbanc. The filter values come straight from the
+            ' CheckBox2 unchecked adds beneficiaire. CheckBox4 unchecked adds the CmbYear date
+            ' range. CheckBox3 unchecked adds libbanc. The filter values come straight from the
             ' filter form's controls, which must already be set when this form loads.
             If FrmFilterRptChecksRapproches.CheckBox2.Checked = True Then
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
