@@ -49,10 +49,12 @@ Namespace CheckbookTrackingDataSetTableAdapters
         ''' </summary>
         Public Function Update(dataRows As DataRow()) As Integer
             Dim count As Integer = 0
+            If dataRows.Length = 0 Then Return 0
+            Dim a As OleDbDataAdapter = Adapter()
+            Dim id As DataColumn = dataRows(0).Table.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.AutoIncrement)
             For Each row As DataRow In dataRows
                 Dim added As Boolean = row.RowState = DataRowState.Added
-                count += Adapter().Update({row})
-                Dim id As DataColumn = row.Table.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.AutoIncrement)
+                count += a.Update({row})
                 If added AndAlso id IsNot Nothing Then
                     row(id) = New OleDbCommand("select last_insert_rowid()", Connection).ExecuteScalar()
                     row.AcceptChanges()
