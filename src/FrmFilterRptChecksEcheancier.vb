@@ -16,7 +16,7 @@ Public Class FrmFilterRptChecksEcheancier
                 CmbYear.Items.Add(ClassCon.SQLRead(0).ToString())
             End While : ClassCon.SQLRead.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, My.Application.Info.Title)
         End Try
         If CmbYear.Items.Count > 0 Then CmbYear.SelectedIndex = 0
 
@@ -31,7 +31,7 @@ Public Class FrmFilterRptChecksEcheancier
                 CmbBank.Items.Add(ClassCon.SQLRead(0).ToString())
             End While : ClassCon.SQLRead.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, My.Application.Info.Title)
         End Try
 
         If CmbBank.Items.Count > 0 Then CmbBank.SelectedIndex = 0
@@ -45,9 +45,9 @@ Public Class FrmFilterRptChecksEcheancier
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -140,9 +140,9 @@ Public Class FrmFilterRptChecksEcheancier
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -154,9 +154,9 @@ Public Class FrmFilterRptChecksEcheancier
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -168,6 +168,7 @@ Public Class FrmFilterRptChecksEcheancier
         Else
             CmbYear.Enabled = True
         End If
+        CmbYear_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
@@ -176,6 +177,7 @@ Public Class FrmFilterRptChecksEcheancier
         Else
             CmbBank.Enabled = True
         End If
+        CmbYear_SelectedIndexChanged(sender, e)
     End Sub
 
     ' Mono : la liste des chéquiers perd sa sélection quand le Fill ajoute les lignes une à une ; elle

@@ -16,7 +16,7 @@ Public Class FrmFilterRptChecksRapproches
                 CmbYear.Items.Add(ClassCon.SQLRead(0).ToString())
             End While : ClassCon.SQLRead.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, My.Application.Info.Title)
         End Try
         If CmbYear.Items.Count > 0 Then CmbYear.SelectedIndex = 0
 
@@ -31,7 +31,7 @@ Public Class FrmFilterRptChecksRapproches
                 CmbBank.Items.Add(ClassCon.SQLRead(0).ToString())
             End While : ClassCon.SQLRead.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, My.Application.Info.Title)
         End Try
 
         If CmbBank.Items.Count > 0 Then CmbBank.SelectedIndex = 0
@@ -44,9 +44,9 @@ Public Class FrmFilterRptChecksRapproches
         ElseIf CheckBox4.Checked = False And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox3.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox3.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -130,9 +130,9 @@ Public Class FrmFilterRptChecksRapproches
         ElseIf CheckBox4.Checked = False And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox3.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox3.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -144,9 +144,9 @@ Public Class FrmFilterRptChecksRapproches
         ElseIf CheckBox4.Checked = False And CheckBox3.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox3.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox3.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -158,6 +158,7 @@ Public Class FrmFilterRptChecksRapproches
         Else
             CmbYear.Enabled = True
         End If
+        CmbYear_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
@@ -166,6 +167,7 @@ Public Class FrmFilterRptChecksRapproches
         Else
             CmbBank.Enabled = True
         End If
+        CmbYear_SelectedIndexChanged(sender, e)
     End Sub
 
     ' Mono : la liste des chéquiers perd sa sélection quand le Fill ajoute les lignes une à une ; elle

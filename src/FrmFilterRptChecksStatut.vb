@@ -16,7 +16,7 @@ Public Class FrmFilterRptChecksStatut
                 CmbYear.Items.Add(ClassCon.SQLRead(0).ToString())
             End While : ClassCon.SQLRead.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, My.Application.Info.Title)
         End Try
         ' Setting SelectedIndex raises CmbYear_SelectedIndexChanged, which sets the chequebook
         ' filter and refills V_CHECKBOOK_LIB. CmbBank is still empty at this point. With no
@@ -34,7 +34,7 @@ Public Class FrmFilterRptChecksStatut
                 CmbBank.Items.Add(ClassCon.SQLRead(0).ToString())
             End While : ClassCon.SQLRead.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.ApplicationModal, My.Application.Info.Title)
         End Try
 
         ' This also raises the change handler and refills the chequebook list, when there is a bank.
@@ -53,9 +53,9 @@ Public Class FrmFilterRptChecksStatut
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -156,16 +156,16 @@ Public Class FrmFilterRptChecksStatut
 
     Private Sub CmbYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbYear.SelectedIndexChanged
         ' This mirrors the filter built in Load and in CmbBank_SelectedIndexChanged, so all three
-        ' must be kept identical. Ticking a Totalité box does not rerun it; only a year or bank
-        ' change does.
+        ' must be kept identical. Ticking or unticking a Totalité box reruns it as a year or
+        ' bank change does.
         If CheckBox4.Checked = True And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -177,9 +177,9 @@ Public Class FrmFilterRptChecksStatut
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = True Then
             VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'"
         ElseIf CheckBox4.Checked = True And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         ElseIf CheckBox4.Checked = False And CheckBox5.Checked = False Then
-            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text & "'"
+            VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and ANNEE ='" & CmbYear.Text & "'" & " and libbanc ='" & CmbBank.Text.Replace("'", "''") & "'"
         End If
 
         V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
@@ -191,6 +191,7 @@ Public Class FrmFilterRptChecksStatut
         Else
             CmbYear.Enabled = True
         End If
+        CmbYear_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
@@ -199,6 +200,7 @@ Public Class FrmFilterRptChecksStatut
         Else
             CmbBank.Enabled = True
         End If
+        CmbYear_SelectedIndexChanged(sender, e)
     End Sub
 
     ' Mono : la liste des chéquiers perd sa sélection quand le Fill ajoute les lignes une à une ; elle

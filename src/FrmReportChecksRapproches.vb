@@ -73,10 +73,10 @@ Public Class FrmReportChecksRapproches
                 End If
             Else
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
-                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'"
+                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'"
                 Else
                     If FrmFilterRptChecksRapproches.CheckBox1.Checked = True Then
-                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'"
+                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'"
                     End If
                 End If
             End If
@@ -94,10 +94,10 @@ Public Class FrmReportChecksRapproches
                 End If
             Else
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
-                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'"
+                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'"
                 Else
                     If FrmFilterRptChecksRapproches.CheckBox1.Checked = True Then
-                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'"
+                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'"
                     End If
                 End If
             End If
@@ -106,18 +106,18 @@ Public Class FrmReportChecksRapproches
         ElseIf FrmFilterRptChecksRapproches.CheckBox4.Checked = True AndAlso FrmFilterRptChecksRapproches.CheckBox3.Checked = False Then
             If FrmFilterRptChecksRapproches.CheckBox2.Checked = True Then
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
-                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                 Else
                     If FrmFilterRptChecksRapproches.CheckBox1.Checked = True Then
-                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                     End If
                 End If
             Else
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
-                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                 Else
                     If FrmFilterRptChecksRapproches.CheckBox1.Checked = True Then
-                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                     End If
                 End If
             End If
@@ -125,18 +125,18 @@ Public Class FrmReportChecksRapproches
         ElseIf FrmFilterRptChecksRapproches.CheckBox4.Checked = False AndAlso FrmFilterRptChecksRapproches.CheckBox3.Checked = False Then
             If FrmFilterRptChecksRapproches.CheckBox2.Checked = True Then
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
-                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                 Else
                     If FrmFilterRptChecksRapproches.CheckBox1.Checked = True Then
-                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                     End If
                 End If
             Else
                 If FrmFilterRptChecksRapproches.CheckBox1.Checked = False Then
-                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                    Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksRapproches.CmbCheckBook.Tag & "'" & " and statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                 Else
                     If FrmFilterRptChecksRapproches.CheckBox1.Checked = True Then
-                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text & "'"
+                        Me.CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut in('Instance','Impayé')" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & " and beneficiaire ='" & FrmFilterRptChecksRapproches.CmbBenif.Text.Replace("'", "''") & "'" & " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " AND datecheckbook <= '31/12/" & FrmFilterRptChecksRapproches.CmbYear.Text & "'" & " and libbanc ='" & FrmFilterRptChecksRapproches.CmbBank.Text.Replace("'", "''") & "'"
                     End If
                 End If
             End If

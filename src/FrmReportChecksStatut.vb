@@ -98,34 +98,34 @@ Public Class FrmReportChecksStatut
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & _
-                    FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = _
-                    "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
+                    "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'"
                 End If
             Else
                 If FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & _
                     FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & _
-                    FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = _
-                    "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'"
+                    "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'"
                 End If
             End If
         ElseIf FrmFilterRptChecksStatut.CheckBox4.Checked = False AndAlso _
@@ -149,13 +149,13 @@ Public Class FrmReportChecksStatut
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
-                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
-                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
                         " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                         " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'"
@@ -165,28 +165,28 @@ Public Class FrmReportChecksStatut
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
-                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
-                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'"
                 End If
@@ -201,48 +201,48 @@ Public Class FrmReportChecksStatut
                     ' the libbanc text, not on an id.
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
-                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
-                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 End If
             Else
                 If FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
-                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
-                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 End If
             End If
         ElseIf FrmFilterRptChecksStatut.CheckBox4.Checked = False AndAlso _
@@ -256,62 +256,62 @@ Public Class FrmReportChecksStatut
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
                         " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
-                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
-                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
                         " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                         " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 End If
             Else
                 If FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                     " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                     " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = True Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                         " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                         " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = False AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
                     CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "idcheckbook='" & FrmFilterRptChecksStatut.CmbCheckBook.Tag & "'" & _
-                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    " and statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                         " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                         " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 ElseIf FrmFilterRptChecksStatut.CheckBox1.Checked = True AndAlso _
                     FrmFilterRptChecksStatut.CheckBox2.Checked = False Then
-                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text & "'" & _
+                    CheckbookTrackingDataSet.QueryCheck.DefaultView.RowFilter = "statut='" & FrmFilterRptChecksStatut.CmbStatut.Text.Replace("'", "''") & "'" & _
                     " and cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "'" & _
-                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text & "'" & _
+                    " and beneficiaire ='" & FrmFilterRptChecksStatut.CmbBenif.Text.Replace("'", "''") & "'" & _
                         " and datecheckbook >= '" & " 01/01/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
                         " AND datecheckbook <= '31/12/" & FrmFilterRptChecksStatut.CmbYear.Text & "'" & _
-                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text & "'"
+                    " and libbanc ='" & FrmFilterRptChecksStatut.CmbBank.Text.Replace("'", "''") & "'"
                 End If
             End If
         End If

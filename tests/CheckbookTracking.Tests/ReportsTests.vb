@@ -25,10 +25,10 @@ Public Class ReportsTests
         Forms.FrmCheckbookTracking.LblUsername.Text = "admin"
     End Sub
 
-    ''' <summary>A filled-in cheque of chequebook 1 or 2 (BNP) or 3 (LCL): number, status, due date (dd/MM/yyyy), company.</summary>
-    Private Shared Sub Cheque(book As Integer, num As String, statut As String, due As String, Optional soc As String = "S0001")
+    ''' <summary>A filled-in cheque of chequebook 1 or 2 (BNP), 3 (LCL) or 4 (Crédit d'Épargne): number, status, due date (dd/MM/yyyy), company, beneficiary.</summary>
+    Private Shared Sub Cheque(book As Integer, num As String, statut As String, due As String, Optional soc As String = "S0001", Optional benif As String = "Dupont")
         Using cmd = Ui.OleDb("OleDbCommand", "insert into TblCheck(idcheckbook,numcheck,libbanc,statut,beneficiaire,mntcheck,datecheck,echdate,cod_soc) values(?,?,?,?,?,?,?,?,?)", sqlcon)
-            For Each p As Object In {book, num, If(book = 3, "LCL", "BNP"), statut, "Dupont", 100.5D, "01/01/2025", due, soc}
+            For Each p As Object In {book, num, {"BNP", "BNP", "LCL", "Crédit d'Épargne"}(book - 1), statut, benif, 100.5D, "01/01/2025", due, soc}
                 cmd.Parameters.AddWithValue("?", p)
             Next
             cmd.ExecuteNonQuery()
@@ -172,6 +172,106 @@ Public Class ReportsTests
                        DirectCast(f.Controls("BtnValider"), Button).PerformClick()
                    Next
                    Assert.Equal({"Pas de chéquiers à imprimer", "Pas de chéquiers à imprimer", "Pas de chéquiers à imprimer"}, Ui.Messages)
+               End Sub)
+    End Sub
+
+    ''' <summary>The chequebooks a filter screen lists.</summary>
+    Private Shared Function Books(f As Form) As String()
+        Dim c = DirectCast(f.Controls("CmbCheckBook"), ComboBox)
+        Return c.Items.Cast(Of Object).Select(Function(i) c.GetItemText(i)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ReportsFilterOnABankBeneficiaryAndStatusWithAnApostrophe()
+        Ui.Run(Sub()
+                   Seed()
+                   For Each q As String In {"insert into TblBanc(libbanc) values('Crédit d''Épargne')",
+                                    "insert into TblCheckbook(libcheckbook,idbanc,datecheckbook,nbrcheck,firstcheck,lastcheck,cloture,cod_soc) values('Chéquier D',3,'09/09/2025','25','0000001','0000025','Non','S0001')",
+                                    "insert into TblStatut(libstatut) values('À l''encaissement')"}
+                       Using cmd = Ui.OleDb("OleDbCommand", q, sqlcon)
+                           cmd.ExecuteNonQuery()
+                       End Using
+                   Next
+                   Cheque(4, "0000001", "À l'encaissement", "20/09/2025", benif:="L'Atelier")
+                   Cheque(4, "0000002", "À l'encaissement", "20/09/2025")
+                   Cheque(1, "0000001", "À l'encaissement", "20/09/2025", benif:="L'Atelier")
+                   Cheque(4, "0000003", "Instance", "20/09/2025", benif:="L'Atelier")
+                   Cheque(4, "0000004", "Instance", "20/09/2025")
+                   Dim header As String = Nothing
+                   Dim s = Forms.FrmFilterRptChecksStatut
+                   s.Show()
+                   s.CheckBox5.Checked = False
+                   s.CmbBank.SelectedItem = "Crédit d'Épargne"
+                   Assert.Equal({"Chéquier D - Crédit d'Épargne"}, Books(s))
+                   s.CheckBox3.Checked = False
+                   s.CmbBenif.SelectedValue = "L'Atelier"
+                   s.CheckBox2.Checked = False
+                   s.CmbStatut.SelectedValue = "À l'encaissement"
+                   Assert.Equal({"4 0000001 À l'encaissement 20/09/2025"}, Report(Of FrmReportChecksStatut)(s.BtnValider, header))
+                   Assert.Contains("Chéquier : Tous les chéquiers de la banque Crédit d'Épargne", header)
+                   Dim d = Forms.FrmFilterRptChecksEcheancier
+                   d.Show()
+                   d.DTP1.Value = New Date(2025, 9, 1)
+                   d.CheckBox5.Checked = False
+                   d.CmbBank.SelectedItem = "Crédit d'Épargne"
+                   Assert.Equal({"Chéquier D - Crédit d'Épargne"}, Books(d))
+                   d.CheckBox3.Checked = False
+                   d.CmbBenif.SelectedValue = "L'Atelier"
+                   d.CheckBox2.Checked = False
+                   d.CmbStatut.SelectedValue = "À l'encaissement"
+                   Assert.Equal({"4 0000001 À l'encaissement 20/09/2025"}, Report(Of FrmReportChecksEcheancier)(d.BtnValider, header))
+                   Dim u = Forms.FrmFilterRptChecksRapproches
+                   u.Show()
+                   u.CheckBox3.Checked = False
+                   u.CmbBank.SelectedItem = "Crédit d'Épargne"
+                   Assert.Equal({"Chéquier D - Crédit d'Épargne"}, Books(u))
+                   u.CheckBox2.Checked = False
+                   u.CmbBenif.SelectedValue = "L'Atelier"
+                   Assert.Equal({"4 0000003 Instance 20/09/2025"}, Report(Of FrmReportChecksRapproches)(u.BtnValider, header))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChequebookListFollowsTheAllYearsAndAllBanksBoxes()
+        Ui.Run(Sub()
+                   Seed()
+                   For Each f As Form In {Forms.FrmFilterRptChecksStatut, Forms.FrmFilterRptChecksRapproches, Forms.FrmFilterRptChecksEcheancier}
+                       f.Show()
+                       Dim beside = Function(c As String) f.Controls.OfType(Of CheckBox)().Single(Function(b) Math.Abs(b.Top - f.Controls(c).Top) < 10)
+                       DirectCast(f.Controls("CmbYear"), ComboBox).SelectedItem = "2025"
+                       DirectCast(f.Controls("CmbBank"), ComboBox).SelectedItem = "BNP"
+                       Assert.Equal({"Chéquier A - BNP", "Chéquier B - BNP", "Chéquier C - LCL"}, Books(f))
+                       beside("CmbYear").Checked = False
+                       Assert.Equal({"Chéquier A - BNP", "Chéquier C - LCL"}, Books(f))
+                       beside("CmbBank").Checked = False
+                       Assert.Equal({"Chéquier A - BNP"}, Books(f))
+                       beside("CmbYear").Checked = True
+                       Assert.Equal({"Chéquier A - BNP", "Chéquier B - BNP"}, Books(f))
+                       beside("CmbBank").Checked = True
+                       Assert.Equal({"Chéquier A - BNP", "Chéquier B - BNP", "Chéquier C - LCL"}, Books(f))
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FilterScreensShowAFailedYearOrBankQuery()
+        Ui.Run(Sub()
+                   Seed()
+                   Dim good = sqlcon
+                   Try
+                       For Each f As Form In {Forms.FrmFilterRptChecksStatut, Forms.FrmFilterRptChecksRapproches, Forms.FrmFilterRptChecksEcheancier}
+                           ' The screen's table adapters keep the database; the shared connection its queries use is one that cannot open.
+                           sqlcon = Ui.OleDb("OleDbConnection", "Data Source=|DataDirectory|/absente/CheckbookTracking.mdb")
+                           Ui.AnswerMessage(DialogResult.OK)
+                           Ui.AnswerMessage(DialogResult.OK)
+                           f.Show()
+                           sqlcon = good
+                       Next
+                   Finally
+                       sqlcon = good
+                   End Try
+                   Assert.Equal(6, Ui.Messages.Count)
+                   Assert.DoesNotContain("", Ui.Messages)
                End Sub)
     End Sub
 
