@@ -46,7 +46,7 @@ Partial Public Class FrmCheckbookTracking
 
     Private Sub FrmCheckbookTracking_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Keeps only the company whose name was chosen on the login form.
-        TblSocieteBindingSource.Filter = "Lib_Soc ='" & LoginForm.CmbCompany.Text & "'"
+        TblSocieteBindingSource.Filter = "Lib_Soc ='" & Replace(LoginForm.CmbCompany.Text, "'", "''") & "'"
         TblSocieteTableAdapter.Fill(CheckbookTrackingDataSet.TblSociete)
 
         Me.Text = My.Application.Info.Title
@@ -99,6 +99,7 @@ Partial Public Class FrmCheckbookTracking
             SQLread.Close()
 
         Catch ex As Exception
+            If SQLread IsNot Nothing Then SQLread.Close()
             MsgBox(ex.Message)
         End Try
         Me.CmbStatut.SelectedIndex = 0
@@ -115,7 +116,7 @@ Partial Public Class FrmCheckbookTracking
             CmbCheckBook.SelectedIndex = -1
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbCritical, My.Application.Info.Title)
         End Try
 
     End Sub
@@ -166,8 +167,9 @@ Partial Public Class FrmCheckbookTracking
     End Sub
     Private Sub TblCheckDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblCheckDataGridView.DataError
         ' Sous Mono, une cellule vidée ne prend pas la valeur vide (NullValue) : elle est posée ici et la saisie finie.
-        If e.Context = DataGridViewDataErrorContexts.Commit AndAlso TblCheckDataGridView.CurrentCell.EditedFormattedValue.Equals("") Then TblCheckDataGridView.CancelEdit() : TblCheckDataGridView.CurrentCell.Value = DBNull.Value
-        If e.Context = (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize) Then
+        If e.Context = DataGridViewDataErrorContexts.Commit AndAlso TblCheckDataGridView.CurrentCell.EditedFormattedValue.Equals("") Then TblCheckDataGridView.CancelEdit() : TblCheckDataGridView.CurrentCell.Value = DBNull.Value : Exit Sub
+        ' Context is a set of flags: a value that fails to parse or commit carries Parsing or Commit among others.
+        If (e.Context And (DataGridViewDataErrorContexts.Parsing Or DataGridViewDataErrorContexts.Commit)) <> 0 OrElse (e.Context And (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize)) = (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize) Then
             MsgBox("Attention,erreur d'insertion ou commit...", vbCritical, My.Application.Info.Title)
             e.ThrowException = False
         End If
@@ -399,7 +401,7 @@ Partial Public Class FrmCheckbookTracking
                 If CmbStatut.SelectedIndex = 0 Then
                     TblCheckBindingSource.Filter = "idcheckbook = '" & strSearchAux & "'" + " and cod_soc ='" & LblCompany.Tag & "'"
                 Else
-                    TblCheckBindingSource.Filter = "idcheckbook = '" & strSearchAux & "'" + " and statut='" & CmbStatut.Text & "'" + " and cod_soc ='" & LblCompany.Tag & "'"
+                    TblCheckBindingSource.Filter = "idcheckbook = '" & strSearchAux & "'" + " and statut='" & Replace(CmbStatut.Text, "'", "''") & "'" + " and cod_soc ='" & LblCompany.Tag & "'"
                 End If
                 ' The filter is set before the refill, so it applies to the freshly loaded rows.
                 TblCheckTableAdapter.Fill(CheckbookTrackingDataSet.TblCheck)
@@ -519,7 +521,8 @@ Partial Public Class FrmCheckbookTracking
                 ClassCon.SQLread.Close()
                 ClassCon.mycommand.Parameters.Clear()
             Catch ex As Exception
-
+                If ClassCon.SQLread IsNot Nothing Then ClassCon.SQLread.Close()
+                MsgBox(ex.Message, vbCritical, My.Application.Info.Title)
             End Try
         End If
     End Sub

@@ -52,10 +52,9 @@ Partial Public Class FrmCheckbookTracking
             End If
         Catch ex As Exception
         End Try
-        ' This tests column 4's header, not the cell being edited. Suggestions are attached to any
-        ' TextBox editor while that header reads "Bénéficiaire", and the list is queried again
-        ' each time editing starts.
-        Dim cell = TblCheckDataGridView.Columns(4).HeaderText
+        ' Suggestions go to the beneficiary column's editor only, and the list is queried again
+        ' each time editing starts. The editor is shared, so other columns get them removed.
+        Dim cell = TblCheckDataGridView.Columns(TblCheckDataGridView.CurrentCell.ColumnIndex).HeaderText
         If cell.Equals("Bénéficiaire") Then
             Dim tb As TextBox = TryCast(e.Control, TextBox)
             If tb IsNot Nothing Then
@@ -66,6 +65,8 @@ Partial Public Class FrmCheckbookTracking
                 addItems(col)
                 tb.AutoCompleteCustomSource = col
             End If
+        ElseIf TypeOf e.Control Is TextBox Then
+            CType(e.Control, TextBox).AutoCompleteMode = AutoCompleteMode.None
         End If
     End Sub
 
@@ -94,6 +95,7 @@ Partial Public Class FrmCheckbookTracking
             SQLread.Close()
 
         Catch ex As Exception
+            If SQLread IsNot Nothing Then SQLread.Close()
 
         Finally
             mycommand.Parameters.Clear()
@@ -297,11 +299,11 @@ Partial Public Class FrmCheckbookTracking
             If CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex = 0 Then
                 VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'"
             ElseIf CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex <> 0 Then
-                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'"
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & Replace(CmbBanque.Text, "'", "''") & "'"
             ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex = 0 Then
                 VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and ANNEE ='" & CmbDate.Text & "'"
             ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex <> 0 Then
-                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'" & " and ANNEE ='" & CmbDate.Text & "'"
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & Replace(CmbBanque.Text, "'", "''") & "'" & " and ANNEE ='" & CmbDate.Text & "'"
             End If
             V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
             ' Leaves no checkbook selected after the list is refilled.
@@ -326,11 +328,11 @@ Partial Public Class FrmCheckbookTracking
             If CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex = 0 Then
                 VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'"
             ElseIf CmbDate.SelectedIndex = 0 And CmbBanque.SelectedIndex <> 0 Then
-                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'"
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & Replace(CmbBanque.Text, "'", "''") & "'"
             ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex = 0 Then
                 VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and ANNEE ='" & CmbDate.Text & "'"
             ElseIf CmbDate.SelectedIndex <> 0 And CmbBanque.SelectedIndex <> 0 Then
-                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & CmbBanque.Text & "'" & " and ANNEE ='" & CmbDate.Text & "'"
+                VCHECKBOOKLIBBindingSource.Filter = "cod_soc ='" & LblCompany.Tag & "'" & " and libbanc ='" & Replace(CmbBanque.Text, "'", "''") & "'" & " and ANNEE ='" & CmbDate.Text & "'"
             End If
             V_CHECKBOOK_LIBTableAdapter.Fill(Me.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
             Me.CmbCheckBook.SelectedIndex = -1
@@ -365,6 +367,7 @@ Partial Public Class FrmCheckbookTracking
             SQLread.Close()
 
         Catch ex As Exception
+            If SQLread IsNot Nothing Then SQLread.Close()
             MsgBox(ex.Message)
 
         Finally
@@ -394,6 +397,7 @@ Partial Public Class FrmCheckbookTracking
             SQLread.Close()
 
         Catch ex As Exception
+            If SQLread IsNot Nothing Then SQLread.Close()
             MsgBox(ex.Message)
 
         Finally

@@ -46,6 +46,8 @@ Public Class FrmSwitchCompany
             ' Leaves no cheque-book selected after the reload.
             FrmCheckbookTracking.CmbCheckBook.SelectedIndex = -1
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)
+            Exit Sub
         End Try
         Me.Close()
         FrmCheckbookTracking.Timer2.Start()

@@ -20,7 +20,7 @@ Namespace My
                     My.Computer.FileSystem.WriteAllBytes(AppDomain.CurrentDomain.BaseDirectory & "CheckbookTracking.mdb", My.Resources.CheckbookTracking, False)
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)
             End Try
 
             'écrire les paramètres enregistrés dans "SauveParam.log" dans Parameters.Settings

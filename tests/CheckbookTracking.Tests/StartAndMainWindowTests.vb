@@ -108,6 +108,37 @@ Public Class StartAndMainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ACompanyABankAndAStatusWithAnApostropheFilterTheLists()
+        Ui.Run(Sub()
+                   Seed()
+                   Sql("insert into TblBanc(libbanc) values ('L''Union')",
+                       "insert into TblSociete(cod_soc, Lib_Soc) values ('S0003', 'Crédit d''Épargne')",
+                       "insert into TblCheckbook(libcheckbook,idbanc,datecheckbook,nbrcheck,firstcheck,lastcheck,cloture,cod_soc) values " &
+                       "('Chéquier D',3,'05/01/2026','1','0000030','0000030','Non','S0003'), ('Chéquier E',1,'05/01/2025','1','0000040','0000040','Non','S0003')",
+                       "insert into TblStatut(libstatut) values ('Remis à l''agence')",
+                       "insert into TblCheck(idcheckbook,numcheck,libbanc,statut,beneficiaire,mntcheck,datecheck,echdate,cod_soc) values " &
+                       "(4,'0000030','L''Union','Remis à l''agence','Dupont',80,'06/01/2026','06/01/2026','S0003')")
+                   Settings.default_company = "Crédit d'Épargne"
+                   Login("admin", "admin")
+                   Dim main = Forms.FrmCheckbookTracking
+                   Assert.True(main.Visible)
+                   Assert.Equal("Crédit d'Épargne", main.LblCompany.Text)
+                   Assert.Equal(2, main.CmbCheckBook.Items.Count)
+                   Pick(main.CmbBanque, "L'Union")
+                   Assert.Equal({"Chéquier D - L'Union"}, main.CmbCheckBook.Items.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
+                   Pick(main.CmbDate, "2025")
+                   Assert.Empty(main.CmbCheckBook.Items)
+                   Pick(main.CmbDate, "2026")
+                   Assert.Equal({"Chéquier D - L'Union"}, main.CmbCheckBook.Items.Cast(Of DataRowView).Select(Function(r) r("SLIB")))
+                   Ui.AnswerMessage(DialogResult.OK) ' an error box, should one come
+                   Pick(main.CmbCheckBook, "Chéquier D - L'Union")
+                   Pick(main.CmbStatut, "Remis à l'agence")
+                   Assert.Equal("Nombre des chèques : 1", main.LblNbrChecks.Text)
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheSearchBoxTakesOnlyDigitsAndCtrlASelectsAll()
         Ui.Run(Sub()
                    Login("admin", "admin")
@@ -143,6 +174,7 @@ Public Class StartAndMainWindowTests
 
                    grid.CurrentCell = grid.Rows(0).Cells(7)
                    grid.BeginEdit(True)
+                   Assert.Equal(AutoCompleteMode.None, CType(grid.EditingControl, TextBox).AutoCompleteMode) ' suggestions: beneficiary only
                    grid.EditingControl.Text = "15032025"
                    Assert.Equal("15/03/2025", grid.EditingControl.Text)
 
@@ -170,6 +202,14 @@ Public Class StartAndMainWindowTests
                    row = main.CheckbookTrackingDataSet.TblCheck.Single(Function(r) r.numcheck = "0000003")
                    Assert.True(row.IsmntcheckNull())
                    Assert.Equal("Vierge", row.statut)
+
+                   grid.CurrentCell = grid.Rows(2).Cells(8)
+                   grid.BeginEdit(True)
+                   grid.EditingControl.Text = "31/02/2025"
+                   Ui.AnswerMessage(DialogResult.OK)
+                   Assert.False(grid.EndEdit())
+                   Assert.Equal({"Attention,erreur d'insertion ou commit..."}, Ui.Messages)
+                   grid.CancelEdit()
                End Sub)
     End Sub
 
