@@ -97,10 +97,10 @@ Public Class FrmBank
                     Try
                         With mycommand
                             .Connection = sqlcon
-                            ' The largest idbanc is reported as the new bank's code, because
-                            ' idbanc is never set here. If this query fails, id stays Nothing and
-                            ' the message shows an empty code.
-                            .CommandText = "select max(idbanc) from TblBanc"
+                            ' @@IDENTITY, the idbanc this connection just inserted, is reported as
+                            ' the new bank's code, because idbanc is never set here; a bank another
+                            ' user adds meanwhile is not taken.
+                            .CommandText = "select @@IDENTITY"
                         End With
 
                         SQLread = mycommand.ExecuteReader()
@@ -111,7 +111,8 @@ Public Class FrmBank
                         SQLread.Close()
 
                     Catch ex As Exception
-
+                        ' Rethrown, so the outer Catch shows the error instead of the success.
+                        Throw
                     End Try
                     MessageBox.Show("Banque ajoutée avec succès" & vbNewLine & "Code Banque : " & id, "Banques", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Call Load_Data()
@@ -146,7 +147,8 @@ Public Class FrmBank
                         End Using
 
                     Catch ex As Exception
-
+                        ' Rethrown, so a failed rename of the checks is not reported as success.
+                        Throw
                     End Try
 
                     ' The default bank is stored by label, not by code, so renaming the default
@@ -390,9 +392,13 @@ Public Class FrmBank
     ''' <remarks></remarks>
     Private Sub Rafraichisement(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim myRect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
-        Dim MyLinearBrush As New LinearGradientBrush(myRect, Color.White, Color.Red, LinearGradientMode.Vertical)
-        MyLinearBrush.RotateTransform(a)
-        e.Graphics.DrawString("Banques", New Font("Calibri", 38, FontStyle.Bold), MyLinearBrush, 0, 0)
+        ' The brush and the font are disposed after each paint, so the timer's repaints hold no GDI
+        ' handles.
+        Using MyLinearBrush As New LinearGradientBrush(myRect, Color.White, Color.Red, LinearGradientMode.Vertical),
+              MyFont As New Font("Calibri", 38, FontStyle.Bold)
+            MyLinearBrush.RotateTransform(a)
+            e.Graphics.DrawString("Banques", MyFont, MyLinearBrush, 0, 0)
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
 

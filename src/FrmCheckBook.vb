@@ -72,9 +72,10 @@ Public Class FrmCheckBook
                     Try
                         With mycommand
                             .Connection = sqlcon
-                            ' The highest idcheckbook is taken as the code of the checkbook just
-                            ' inserted. Every check row below is linked to this value.
-                            .CommandText = "select max(idcheckbook) from TblCheckbook"
+                            ' @@IDENTITY is the idcheckbook this connection just inserted, so a
+                            ' checkbook another user adds meanwhile is not taken. Every check row
+                            ' below is linked to this value.
+                            .CommandText = "select @@IDENTITY"
                         End With
                         SQLread = mycommand.ExecuteReader
                         While SQLread.Read
@@ -82,22 +83,24 @@ Public Class FrmCheckBook
                         End While
                         SQLread.Close()
                     Catch ex As Exception
-
+                        ' Rethrown, so the outer Catch shows the error instead of the success.
+                        Throw
                     End Try
                     Try
-                        Dim NumCheck, NumFinCheck As Integer
+                        ' Decimal holds the 20 digits TxtFirstCheck allows.
+                        Dim NumCheck, NumFinCheck As Decimal
 
-                        ' If either number is not numeric, CInt throws and no check rows are
+                        ' If either number is not numeric, CDec throws and no check rows are
                         ' created. The checkbook row inserted above stays in place, and the
-                        ' success message still shows.
-                        NumCheck = CInt(FrmSaveCheckBook.TxtFirstCheck.Text)
-                        NumFinCheck = CInt(FrmSaveCheckBook.TxtLastCheck.Text)
+                        ' error is shown instead of the success message.
+                        NumCheck = CDec(FrmSaveCheckBook.TxtFirstCheck.Text)
+                        NumFinCheck = CDec(FrmSaveCheckBook.TxtLastCheck.Text)
                         ' The range is inclusive. First 1000 and last 1024 create 25 blank check
                         ' rows. If last is below first, no rows are created.
                         While NumCheck <= NumFinCheck
                             Dim AffCheck As String
                             ' Only a 7-character first number is zero-padded back to 7 digits. For
-                            ' example, "0001234" becomes 1234 through CInt and is stored as
+                            ' example, "0001234" becomes 1234 through CDec and is stored as
                             ' "0001234". Any other length is stored unpadded, so "01234" is saved
                             ' as "1234".
                             If FrmSaveCheckBook.TxtFirstCheck.Text.Length = 7 Then
@@ -110,8 +113,6 @@ Public Class FrmCheckBook
                                 .Connection = sqlcon
                                 .Parameters.Clear()
                                 .CommandText = "Insert into TblCheck(idcheckbook,numcheck,libbanc,statut,cod_soc)values(?,?,?,?,?)"
-                                ' If the max query failed, CodeCheckBook is still Nothing when it
-                                ' is passed here.
                                 .Parameters.AddWithValue("@idcheckbook", CodeCheckBook)
                                 .Parameters.AddWithValue("@numcheck", AffCheck)
                                 .Parameters.AddWithValue("@libbanc", FrmSaveCheckBook.CmbBank.Text)
@@ -123,7 +124,9 @@ Public Class FrmCheckBook
                             NumCheck += 1
                         End While
                     Catch ex As Exception
-
+                        ' A failed conversion or check insert is shown by the outer Catch, not
+                        ' reported as success.
+                        Throw
                     End Try
                     MessageBox.Show("Chéquier ajouté avec succès" & vbNewLine & "Code Chéquier : " & CodeCheckBook, "Chéquiers", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Load_Data()
@@ -159,7 +162,8 @@ Public Class FrmCheckBook
                             .Parameters.Clear()
                         End With
                     Catch ex As Exception
-
+                        ' Rethrown, so a failed update of the checks is not reported as success.
+                        Throw
                     End Try
                     MessageBox.Show("Chéquier modifié avec succès", "Chéquiers", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Load_Data()
@@ -181,26 +185,26 @@ Public Class FrmCheckBook
                 ' Single quotes are doubled so that a value like O'Neil stays inside the filter
                 ' literal as O''Neil.
                 Dim LibRech As String = Regex.Replace(TxtSearch.Text, "'", "''")
+                ' Each search filter keeps the cod_soc filter of Load_Data, so only the current
+                ' company's checkbooks are searched.
+                Dim Societe As String = "cod_soc ='" & FrmCheckbookTracking.LblCompany.Tag & "' and "
                 If CmbSearchBy.Text <> Nothing Then
                     ' The two code fields, index 0 and index 2, always use equality. The other
                     ' fields use LIKE with the wildcard placement chosen by the radio buttons.
                     Select Case (CmbSearchBy.SelectedIndex = 0 _
                      Or CmbSearchBy.SelectedIndex = 2)
                         Case True
-                            ' Each search filter replaces the cod_soc filter set by Load_Data.
-                            ' While a search is active, rows are not limited to the current
-                            ' company.
-                            V_CHECKBOOKBindingSource.Filter = CmbSearchBy.Tag & " = '" & LibRech & "'"
+                            V_CHECKBOOKBindingSource.Filter = Societe & CmbSearchBy.Tag & " = '" & LibRech & "'"
                         Case Else
                             Select Case True
                                 Case StartWithRadioButton.Checked
-                                    V_CHECKBOOKBindingSource.Filter = CmbSearchBy.Tag & " like '" & LibRech & "%'"
+                                    V_CHECKBOOKBindingSource.Filter = Societe & CmbSearchBy.Tag & " like '" & LibRech & "%'"
                                 Case ContainsRadioButton.Checked
-                                    V_CHECKBOOKBindingSource.Filter = CmbSearchBy.Tag & " like '%" & LibRech & "%'"
+                                    V_CHECKBOOKBindingSource.Filter = Societe & CmbSearchBy.Tag & " like '%" & LibRech & "%'"
                                 Case ContainsExactRadioButton.Checked
-                                    V_CHECKBOOKBindingSource.Filter = CmbSearchBy.Tag & " like '" & LibRech & "'"
+                                    V_CHECKBOOKBindingSource.Filter = Societe & CmbSearchBy.Tag & " like '" & LibRech & "'"
                                 Case EndWithRadioButton.Checked
-                                    V_CHECKBOOKBindingSource.Filter = CmbSearchBy.Tag & " like '%" & LibRech & "'"
+                                    V_CHECKBOOKBindingSource.Filter = Societe & CmbSearchBy.Tag & " like '%" & LibRech & "'"
                             End Select
                     End Select
                 Else
@@ -396,9 +400,13 @@ Public Class FrmCheckBook
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim r As New System.Drawing.Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
-        Dim LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.White, Color.Red, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
-        LGBrush.RotateTransform(a)
-        e.Graphics.DrawString("Chéquiers", New System.Drawing.Font("Calibri", 38, FontStyle.Bold), LGBrush, 0, 0)
+        ' The brush and the font are disposed after each paint, so the 35 ms repaints hold no GDI
+        ' handles.
+        Using LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.White, Color.Red, System.Drawing.Drawing2D.LinearGradientMode.Vertical),
+              Police As New System.Drawing.Font("Calibri", 38, FontStyle.Bold)
+            LGBrush.RotateTransform(a)
+            e.Graphics.DrawString("Chéquiers", Police, LGBrush, 0, 0)
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
 

@@ -1,4 +1,6 @@
 Public Class FrmSaveBank
+    ''' <summary>The logo this dialog loaded from a file, released when replaced or on closing.</summary>
+    Private Logo As Image
 
     Private Sub CmdSave_Click(sender As System.Object, e As System.EventArgs) Handles CmdSave.Click
         'MXMandatory field
@@ -32,6 +34,12 @@ Public Class FrmSaveBank
         'MXControl
         ErrorProvider1.Clear()
         PicMandatoryField2.Show()
+        ' The bank's own logo shown on edit belongs to FrmBank's picture box and is left alone.
+        If Logo IsNot Nothing Then
+            If BtnBank.BackgroundImage Is Logo Then BtnBank.BackgroundImage = Nothing
+            Logo.Dispose()
+            Logo = Nothing
+        End If
     End Sub
 
     Private Sub TxtLibelle_TextChanged(sender As Object, e As System.EventArgs) Handles TxtLibelle.TextChanged
@@ -138,10 +146,16 @@ Public Class FrmSaveBank
 
         If resultaFileDialog = DialogResult.OK Then
             Try
-                ' The Bitmap is built straight from the file, so GDI+ keeps that file open while
-                ' the image lives; a file that is not an image throws and is reported below.
-                Dim Img As Image = New Bitmap(OpenFileDialog.FileName)
+                ' The Bitmap is copied from the file's own, which is disposed at once, so GDI+ does
+                ' not keep the file open; a file that is not an image throws and is reported below.
+                Dim Img As Image
+                Using Fichier As New Bitmap(OpenFileDialog.FileName)
+                    Img = New Bitmap(Fichier)
+                End Using
                 BtnBank.BackgroundImage = Img
+                ' A logo picked before is released once replaced.
+                If Logo IsNot Nothing Then Logo.Dispose()
+                Logo = Img
                 '---------------------------------------
                 'Keeping picture path on the button tag
                 '---------------------------------------

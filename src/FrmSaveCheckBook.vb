@@ -130,6 +130,7 @@ Public Class FrmSaveCheckBook
         'Clear ErrorProvider
         ErrorProvider1.Clear()
         ' Restores the icons that failed validation hid.
+        PicMandatoryField1.Show()
         PicMandatoryField2.Show()
         PicMandatoryField3.Show()
         PicMandatoryField4.Show()
@@ -230,8 +231,9 @@ Public Class FrmSaveCheckBook
 
                 Else
                     ' Any other length is shown unpadded: "1201" with 25 checks gives 1225.
-                    ' TxtFirstCheck allows 20 digits, but CInt throws above 2,147,483,647.
-                    TxtLastCheck.Text = CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1
+                    ' TxtFirstCheck allows 20 digits, which CDec holds (CInt throws above
+                    ' 2,147,483,647).
+                    TxtLastCheck.Text = CInt(CmbNbrChecks.Text) + CDec(TxtFirstCheck.Text) - 1
 
                 End If
 
@@ -265,7 +267,7 @@ Public Class FrmSaveCheckBook
                     TxtLastCheck.Text = CStr(CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1).ToString.PadLeft(7, "0")
 
                 Else
-                    TxtLastCheck.Text = CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1
+                    TxtLastCheck.Text = CInt(CmbNbrChecks.Text) + CDec(TxtFirstCheck.Text) - 1
 
                 End If
 

@@ -88,7 +88,8 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' La commande SQLite équivalente : les ? de Jet deviennent @p1, @p2... liés dans l'ordre des
-        ''' paramètres, et le + de Jet qui joint du texte à une chaîne littérale devient ||.
+        ''' paramètres, le + de Jet qui joint du texte à une chaîne littérale devient ||, et le
+        ''' @@IDENTITY de Jet (l'id que cette connexion vient d'insérer) devient last_insert_rowid().
         ''' </summary>
         Friend Function ToSqlite() As SqliteCommand
             If Connection.State <> ConnectionState.Open Then Connection.Open()
@@ -100,6 +101,7 @@ Namespace Global.System.Data.OleDb
                     Return "@p" & n
                 End Function)
             sql = Regex.Replace(sql, "\+\s*'|'\s*\+", Function(m As Match) m.Value.Replace("+", "||"))
+            sql = Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
             Dim cmd As New SqliteCommand(sql, Connection.Inner)
             For i As Integer = 0 To Parameters.Count - 1
                 cmd.Parameters.AddWithValue("@p" & (i + 1), If(Parameters(i).Value, DBNull.Value))

@@ -187,6 +187,13 @@ Public Class BankAndCheckbookTests
                        Assert.Equal("2", String.Join(";", f.V_CHECKBOOKDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).FormattedValue)))
                        f.TxtSearch.Text = Nothing
                    Next
+                   ' The other company's checkbook (3, BNP, "Autre société") is never found.
+                   For Each search In {(2, "1", "1"), (3, "BNP", "1"), (1, "Autre", "")}
+                       f.CmbSearchBy.SelectedIndex = search.Item1
+                       f.TxtSearch.Text = search.Item2
+                       Assert.Equal(search.Item3, String.Join(";", f.V_CHECKBOOKDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).FormattedValue)))
+                       f.TxtSearch.Text = Nothing
+                   Next
                    f.TxtSearch.Text = "Aucun"
                    Assert.False(f.CmdEdit.Enabled)
                End Sub)
@@ -213,6 +220,83 @@ Public Class BankAndCheckbookTests
                    Dim numbers = Enumerable.Range(991, 25).Select(Function(n) n.ToString("0000000") & " CIC Vierge S0001")
                    Assert.Equal(String.Join(";", numbers), Sql("select group_concat(numcheck||' '||libbanc||' '||statut||' '||cod_soc,';') from (select * from TblCheck where idcheckbook=4 order by numcheck)"))
                    Assert.Equal(3, f.V_CHECKBOOKDataGridView.Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACheckbookWithLongChequeNumbersIsAdded()
+        Ui.Run(Sub()
+                   Dim f = OpenCheckbooks()
+                   Dim lasts As New List(Of String)
+                   Save(Of FrmSaveCheckBook)(Sub(d)
+                                                 d.TxtCheckBook.Text = "Nouveau"
+                                                 d.CmbBank.Text = "BNP"
+                                                 d.TxtFirstCheck.Text = "12345678901"
+                                                 d.CmbNbrChecks.Text = "25"
+                                                 ' Mono raises no TextChanged for a DropDownList's selection, which .NET does.
+                                                 GetType(Control).GetMethod("OnTextChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.CmbNbrChecks, {EventArgs.Empty})
+                                                 lasts.Add(d.TxtLastCheck.Text)
+                                                 d.TxtFirstCheck.Text = "98765432109876543210"
+                                                 lasts.Add(d.TxtLastCheck.Text)
+                                             End Sub)
+                   f.CmdAdd.PerformClick()
+                   Assert.Equal({"12345678925", "98765432109876543234"}, lasts)
+                   Assert.Equal("Chéquier ajouté avec succès" & vbNewLine & "Code Chéquier : 4", Ui.Messages(1))
+                   Assert.Equal("25|98765432109876543210|98765432109876543234", Sql("select count(*)||'|'||min(numcheck)||'|'||max(numcheck) from TblCheck where idcheckbook=4"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNewCheckbookAndBankGetTheirOwnCodeWhileAnotherIsAdded()
+        Ui.Run(Sub()
+                   Dim f = OpenCheckbooks()
+                   ' Another user's checkbook and bank are added just after this one's.
+                   Sql("create trigger autre_chequier after insert on TblCheckbook when new.cod_soc = 'S0001' begin insert into TblCheckbook(libcheckbook,cod_soc) values('Autre poste','S0002'); end")
+                   Sql("create trigger autre_banque after insert on TblBanc when new.libbanc <> 'Autre poste' begin insert into TblBanc(libbanc) values('Autre poste'); end")
+                   Save(Of FrmSaveCheckBook)(Sub(d)
+                                                 d.TxtCheckBook.Text = "Nouveau"
+                                                 d.CmbBank.Text = "BNP"
+                                                 d.CmbNbrChecks.Text = "25"
+                                                 d.TxtFirstCheck.Text = "1"
+                                             End Sub)
+                   f.CmdAdd.PerformClick()
+                   Assert.Equal("Chéquier ajouté avec succès" & vbNewLine & "Code Chéquier : 4", Ui.Messages(1))
+                   Assert.Equal("4:25", Sql("select group_concat(idcheckbook||':'||n) from (select idcheckbook, count(*) n from TblCheck where idcheckbook>2 group by idcheckbook)"))
+                   Dim b = OpenBanks()
+                   Save(Of FrmSaveBank)(Sub(d) d.TxtLibelle.Text = "Crédit d'Épargne")
+                   b.CmdAdd.PerformClick()
+                   Assert.Equal("Banque ajoutée avec succès" & vbNewLine & "Code Banque : 3", Ui.Messages(3))
+                   Assert.Equal("Crédit d'Épargne", Sql("select libbanc from TblBanc where idbanc=3"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFailedChequeWriteIsShownNotReportedAsSuccess()
+        Ui.Run(Sub()
+                   Dim f = OpenCheckbooks()
+                   Sql("create trigger refus before insert on TblCheck when new.numcheck = '5' begin select raise(abort, 'Chèque refusé'); end")
+                   Sql("create trigger verrou before update of libbanc on TblCheck begin select raise(abort, 'Chèque verrouillé'); end")
+                   Save(Of FrmSaveCheckBook)(Sub(d)
+                                                 d.TxtCheckBook.Text = "Nouveau"
+                                                 d.CmbBank.Text = "BNP"
+                                                 d.CmbNbrChecks.Text = "25"
+                                                 d.TxtFirstCheck.Text = "1"
+                                             End Sub)
+                   Ui.AnswerDialog(Of FrmSaveCheckBook)(Sub(d) d.CmdCancel.PerformClick())
+                   f.CmdAdd.PerformClick()
+                   Assert.Contains("Chèque refusé", Ui.Messages(1))
+                   SelectRow(f.V_CHECKBOOKDataGridView, 0)
+                   Save(Of FrmSaveCheckBook)(Sub(d) d.CmbBank.Text = "CIC")
+                   Ui.AnswerDialog(Of FrmSaveCheckBook)(Sub(d) d.CmdCancel.PerformClick())
+                   f.CmdEdit.PerformClick()
+                   Assert.Contains("Chèque verrouillé", Ui.Messages(3))
+                   Dim b = OpenBanks()
+                   SelectRow(b.TblBancDataGridView, 1)
+                   Save(Of FrmSaveBank)(Sub(d) d.TxtLibelle.Text = "CIC Ouest")
+                   Ui.AnswerDialog(Of FrmSaveBank)(Sub(d) d.CmdCancel.PerformClick())
+                   b.CmdEdit.PerformClick()
+                   Assert.Contains("Chèque verrouillé", Ui.Messages(5))
+                   Assert.Equal(6, Ui.Messages.Count)
                End Sub)
     End Sub
 
