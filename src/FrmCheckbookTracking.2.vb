@@ -172,6 +172,8 @@ Partial Public Class FrmCheckbookTracking
         If (e.Context And (DataGridViewDataErrorContexts.Parsing Or DataGridViewDataErrorContexts.Commit)) <> 0 OrElse (e.Context And (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize)) = (DataGridViewDataErrorContexts.Formatting Or DataGridViewDataErrorContexts.PreferredSize) Then
             MsgBox("Attention,erreur d'insertion ou commit...", vbCritical, My.Application.Info.Title)
             e.ThrowException = False
+            ' The refused value is dropped, so the next EndEdit (the save ends the edit several times) does not show it again.
+            TblCheckDataGridView.CancelEdit()
         End If
     End Sub
 

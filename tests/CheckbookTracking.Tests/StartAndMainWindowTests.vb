@@ -206,10 +206,9 @@ Public Class StartAndMainWindowTests
                    grid.CurrentCell = grid.Rows(2).Cells(8)
                    grid.BeginEdit(True)
                    grid.EditingControl.Text = "31/02/2025"
-                   Ui.AnswerMessage(DialogResult.OK)
-                   Assert.False(grid.EndEdit())
+                   For i = 1 To 6 : Ui.AnswerMessage(DialogResult.OK) : Next ' one for each time the save ends the edit, so a repeated box fails instead of waiting
+                   main.TblCheckBindingNavigatorSaveItem.PerformClick()
                    Assert.Equal({"Attention,erreur d'insertion ou commit..."}, Ui.Messages)
-                   grid.CancelEdit()
                End Sub)
     End Sub
 
