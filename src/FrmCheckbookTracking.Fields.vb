@@ -120,17 +120,14 @@ Partial Public Class FrmCheckbookTracking
     Dim Py As Byte 'Paya au transfert
     Dim DCI As Byte 'Date Encaissement Differee
     Dim StrDec As String = Nothing 'Chaine decimal
-    ''' <summary>
-    ''' Despite the str prefix, this is a Boolean flag that starts False.
-    ''' </summary>
-    Dim strSearch As Boolean = False
+    Dim SearchReady As Boolean = False
     ''' <summary>
     ''' These widths are per-instance starting values. They are not shared between open copies of
     ''' the form.
     ''' </summary>
-    Dim strWidthBen As Integer = 180
-    Dim strWidthComment As Integer = 130
-    Dim strDGWidth As Integer = 1000
+    Dim WidthBen As Integer = 180
+    Dim WidthComment As Integer = 130
+    Dim DGWidth As Integer = 1000
     ''' <summary>
     ''' This field is Public, so other forms may read or set it. It starts as Nothing, not as an
     ''' empty string.
@@ -139,6 +136,6 @@ Partial Public Class FrmCheckbookTracking
     ''' <summary>
     ''' Both counters start at 0 for each new form instance.
     ''' </summary>
-    Dim Check_Empty As Integer
-    Dim Check_Empty_Count As Integer
+    Dim Blink_State As Integer
+    Dim Blink_Count As Integer
 End Class

@@ -10,9 +10,9 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class FrmCheckbookTracking
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents txt1 As TextBox
-    Private WithEvents txt2 As TextBox
-    Private WithEvents txt3 As TextBox
+    Private WithEvents TxtAmount As TextBox
+    Private WithEvents TxtIssueDate As TextBox
+    Private WithEvents TxtDueDate As TextBox
 
     ''' <summary>
     ''' Assigning the same text does not raise TextChanged. Clearing the box and restoring it forces
@@ -20,33 +20,33 @@ Partial Public Class FrmCheckbookTracking
     ''' </summary>
     Private Sub CmbStatut_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbStatut.SelectedIndexChanged
         If TxtSearch.Text <> Nothing Then
-            Dim c As String = TxtSearch.Text
+            Dim searchText As String = TxtSearch.Text
             TxtSearch.Text = Nothing
-            TxtSearch.Text = c
+            TxtSearch.Text = searchText
         End If
     End Sub
 
     ''' <summary>
-    ''' The grid reuses one editing TextBox across columns, so the same instance may end up in txt1,
-    ''' txt2 and txt3 at once. That is why each handler checks the current column again before
-    ''' acting.
+    ''' The grid reuses one editing TextBox across columns, so the same instance may end up in
+    ''' TxtAmount, TxtIssueDate and TxtDueDate at once. That is why each handler checks the current
+    ''' column again before acting.
     ''' </summary>
     Private Sub TblCheckDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles TblCheckDataGridView.EditingControlShowing
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 And e.Control IsNot Nothing Then
                 If TypeOf e.Control Is TextBox Then
-                    Me.txt1 = CType(e.Control, TextBox)
+                    Me.TxtAmount = CType(e.Control, TextBox)
                 End If
             End If
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 7 And e.Control IsNot Nothing Then
                 If TypeOf e.Control Is TextBox Then
-                    Me.txt2 = CType(e.Control, TextBox)
+                    Me.TxtIssueDate = CType(e.Control, TextBox)
                 End If
             End If
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 8 And e.Control IsNot Nothing Then
                 If TypeOf e.Control Is TextBox Then
 
-                    Me.txt3 = CType(e.Control, TextBox)
+                    Me.TxtDueDate = CType(e.Control, TextBox)
                 End If
 
             End If
@@ -54,8 +54,8 @@ Partial Public Class FrmCheckbookTracking
         End Try
         ' Suggestions go to the beneficiary column's editor only, and the list is queried again
         ' each time editing starts. The editor is shared, so other columns get them removed.
-        Dim cell = TblCheckDataGridView.Columns(TblCheckDataGridView.CurrentCell.ColumnIndex).HeaderText
-        If cell.Equals("Bénéficiaire") Then
+        Dim headerText = TblCheckDataGridView.Columns(TblCheckDataGridView.CurrentCell.ColumnIndex).HeaderText
+        If headerText.Equals("Bénéficiaire") Then
             Dim tb As TextBox = TryCast(e.Control, TextBox)
             If tb IsNot Nothing Then
                 tb.AutoCompleteMode = AutoCompleteMode.Suggest
@@ -107,12 +107,12 @@ Partial Public Class FrmCheckbookTracking
     ''' other status is kept. A blank or whitespace-only amount always sets the status back to
     ''' "Vierge".
     ''' </summary>
-    Public Sub txt1_TextChanged(sender As Object, e As EventArgs) Handles txt1.TextChanged
+    Public Sub TxtAmount_TextChanged(sender As Object, e As EventArgs) Handles TxtAmount.TextChanged
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 Then
-                If ( _
+                If Not ( _
        TryCast(sender, TextBox).Text Is Nothing OrElse
-       TryCast(sender, TextBox).Text.Trim() = "") = False Then
+       TryCast(sender, TextBox).Text.Trim() = "") Then
                     If TblCheckDataGridView.CurrentRow.Cells("statut").Value = "Vierge" Then TblCheckDataGridView.CurrentRow.Cells("statut").Value = My.Settings.default_statut
                 Else
                     TblCheckDataGridView.CurrentRow.Cells("statut").Value = "Vierge"
@@ -123,15 +123,15 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
 
-    Private Sub txt1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt1.KeyPress
-        Dim sglKey As Int16
+    Private Sub TxtAmount_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtAmount.KeyPress
+        Dim KeyAsc As Int16
 
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 6 Then
                 ' Only digits, '.' and backspace (Chr(8)) are accepted. A typed ',' is rejected,
                 ' but '.' is turned into ','.
-                sglKey = Asc(e.KeyChar)
-                If InStr("0123456789." & Chr(8), Chr(sglKey)) = 0 Then
+                KeyAsc = Asc(e.KeyChar)
+                If InStr("0123456789." & Chr(8), Chr(KeyAsc)) = 0 Then
 
                     e.Handled = True
 
@@ -145,14 +145,14 @@ Partial Public Class FrmCheckbookTracking
         End Try
     End Sub
 
-    Private Sub txt2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt2.KeyPress
-        Dim sglKey As Int16
+    Private Sub TxtIssueDate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIssueDate.KeyPress
+        Dim KeyAsc As Int16
 
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 7 Then
-                sglKey = Asc(e.KeyChar)
+                KeyAsc = Asc(e.KeyChar)
                 ' Only digits, '/' and backspace are accepted.
-                If InStr("0123456789/" & Chr(8), Chr(sglKey)) = 0 Then
+                If InStr("0123456789/" & Chr(8), Chr(KeyAsc)) = 0 Then
 
                     e.Handled = True
 
@@ -165,13 +165,13 @@ Partial Public Class FrmCheckbookTracking
 
     End Sub
 
-    Private Sub txt3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt3.KeyPress
-        Dim sglKey As Int16
+    Private Sub TxtDueDate_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDueDate.KeyPress
+        Dim KeyAsc As Int16
 
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 8 Then
-                sglKey = Asc(e.KeyChar)
-                If InStr("0123456789/" & Chr(8), Chr(sglKey)) = 0 Then
+                KeyAsc = Asc(e.KeyChar)
+                If InStr("0123456789/" & Chr(8), Chr(KeyAsc)) = 0 Then
 
                     e.Handled = True
 
@@ -188,12 +188,12 @@ Partial Public Class FrmCheckbookTracking
     ''' this handler again, and the value now has length 10, so it reaches the branch that copies it
     ''' into the row.
     ''' </summary>
-    Public Sub txt2_TextChanged(sender As Object, e As EventArgs) Handles txt2.TextChanged
+    Public Sub TxtIssueDate_TextChanged(sender As Object, e As EventArgs) Handles TxtIssueDate.TextChanged
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 7 Then
-                If ( _
+                If Not ( _
                      TryCast(sender, TextBox).Text Is Nothing OrElse _
-                     TryCast(sender, TextBox).Text.Trim() = "") = False Then
+                     TryCast(sender, TextBox).Text.Trim() = "") Then
                     If TryCast(sender, TextBox).Text.Length = 10 Then
                         TblCheckDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn17").Value = TryCast(sender, TextBox).Text
 
@@ -202,8 +202,7 @@ Partial Public Class FrmCheckbookTracking
                         Dim dt As Date = TblCheckDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn17").Value
                         TblCheckDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn18").Value = dt.ToShortDateString
                     ElseIf TryCast(sender, TextBox).Text.Length = 8 AndAlso Not TryCast(sender, TextBox).Text.Contains("/") Then
-                        Dim txtDate As TextBox = TryCast(sender, TextBox)
-                        txtDate.Text = TryCast(sender, TextBox).Text.Substring(0, 2) & "/" & TryCast(sender, TextBox).Text.Substring(2, 2) & "/" & TryCast(sender, TextBox).Text.Substring(4, 4)
+                        TryCast(sender, TextBox).Text = TryCast(sender, TextBox).Text.Substring(0, 2) & "/" & TryCast(sender, TextBox).Text.Substring(2, 2) & "/" & TryCast(sender, TextBox).Text.Substring(4, 4)
                         ' Assigning Text moves the caret to the start, so it is put back at the
                         ' end to keep typing in order.
                         TryCast(sender, TextBox).[Select](TryCast(sender, TextBox).Text.Length, 0)
@@ -216,16 +215,15 @@ Partial Public Class FrmCheckbookTracking
     End Sub
 
     ''' <summary>
-    ''' Does the same eight-digit to dd/MM/yyyy formatting as txt2, but copies nothing into other
-    ''' cells.
+    ''' Does the same eight-digit to dd/MM/yyyy formatting as TxtIssueDate, but copies nothing into
+    ''' other cells.
     ''' </summary>
-    Public Sub txt3_TextChanged(sender As Object, e As EventArgs) Handles txt3.TextChanged
+    Public Sub TxtDueDate_TextChanged(sender As Object, e As EventArgs) Handles TxtDueDate.TextChanged
         Try
             If Me.TblCheckDataGridView.CurrentCell.ColumnIndex = 8 Then
-                If (TryCast(sender, TextBox).Text Is Nothing OrElse TryCast(sender, TextBox).Text.Trim() = "") = False Then
+                If Not (TryCast(sender, TextBox).Text Is Nothing OrElse TryCast(sender, TextBox).Text.Trim() = "") Then
                     If TryCast(sender, TextBox).Text.Length = 8 AndAlso Not TryCast(sender, TextBox).Text.Contains("/") Then
-                        Dim txtStartDate As TextBox = TryCast(sender, TextBox)
-                        txtStartDate.Text = TryCast(sender, TextBox).Text.Substring(0, 2) & "/" & TryCast(sender, TextBox).Text.Substring(2, 2) & "/" & TryCast(sender, TextBox).Text.Substring(4, 4)
+                        TryCast(sender, TextBox).Text = TryCast(sender, TextBox).Text.Substring(0, 2) & "/" & TryCast(sender, TextBox).Text.Substring(2, 2) & "/" & TryCast(sender, TextBox).Text.Substring(4, 4)
                         TryCast(sender, TextBox).[Select](TryCast(sender, TextBox).Text.Length, 0)
                     End If
                 End If
@@ -240,9 +238,9 @@ Partial Public Class FrmCheckbookTracking
     ''' </summary>
     Private Sub CmdRefresh_Click(sender As Object, e As EventArgs) Handles CmdRefresh.Click
         If TxtSearch.Text <> Nothing Then
-            Dim c As String = TxtSearch.Text
+            Dim searchText As String = TxtSearch.Text
             TxtSearch.Text = Nothing
-            TxtSearch.Text = c
+            TxtSearch.Text = searchText
         End If
     End Sub
 
@@ -262,18 +260,18 @@ Partial Public Class FrmCheckbookTracking
     ''' </summary>
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Try
-            Check_Empty_Count = Check_Empty_Count + 1
+            Blink_Count = Blink_Count + 1
 
-            If Check_Empty = 0 Then
+            If Blink_State = 0 Then
                 LblCompany.BackColor = Color.Yellow
-                Check_Empty = 1
+                Blink_State = 1
             Else
-                Check_Empty = 0
+                Blink_State = 0
                 LblCompany.BackColor = Color.White
             End If
-            If Check_Empty_Count = 30 Then
+            If Blink_Count = 30 Then
                 Timer2.Stop()
-                Check_Empty_Count = 0
+                Blink_Count = 0
                 LblCompany.BackColor = Color.White
             End If
         Catch ex As Exception

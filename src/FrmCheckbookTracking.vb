@@ -31,15 +31,15 @@ Partial Public Class FrmCheckbookTracking
 
     Private Sub FrmCheckbookTracking_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
 
-        If (TblCheckDataGridView.Width > strDGWidth) Then
+        If (TblCheckDataGridView.Width > DGWidth) Then
             ' The extra width is split evenly between the beneficiary and comment columns. For
-            ' example, with strDGWidth 800 and a grid 1000 wide, each column gets 100 more. A
+            ' example, with DGWidth 800 and a grid 1000 wide, each column gets 100 more. A
             ' narrower grid leaves the widths unchanged.
-            TblCheckDataGridView.Columns(4).Width = strWidthBen + (TblCheckDataGridView.Width - strDGWidth) / 2
-            TblCheckDataGridView.Columns(5).Width = strWidthComment + (TblCheckDataGridView.Width - strDGWidth) / 2
-        ElseIf (TblCheckDataGridView.Width = strDGWidth) Then
-            TblCheckDataGridView.Columns(4).Width = strWidthBen
-            TblCheckDataGridView.Columns(5).Width = strWidthComment
+            TblCheckDataGridView.Columns(4).Width = WidthBen + (TblCheckDataGridView.Width - DGWidth) / 2
+            TblCheckDataGridView.Columns(5).Width = WidthComment + (TblCheckDataGridView.Width - DGWidth) / 2
+        ElseIf (TblCheckDataGridView.Width = DGWidth) Then
+            TblCheckDataGridView.Columns(4).Width = WidthBen
+            TblCheckDataGridView.Columns(5).Width = WidthComment
         End If
 
     End Sub
@@ -237,8 +237,7 @@ Partial Public Class FrmCheckbookTracking
             prtdlg.Document = PrintDocument1
 
             'execution de la boite de dialogue d'impression
-            Dim dlgRes As DialogResult = prtdlg.ShowDialog
-            If (dlgRes = Windows.Forms.DialogResult.OK) Then
+            If (prtdlg.ShowDialog = Windows.Forms.DialogResult.OK) Then
                 PrintDocument1.Print()
             End If
         Catch ex As Exception
@@ -418,10 +417,9 @@ Partial Public Class FrmCheckbookTracking
 
                             total += TblCheckDataGridView.Rows(i).Cells(6).Value
                             'trois chiffres apres la virgule '
-                            Dim myvalue As Decimal = Decimal.Round(total, 3)
                             ' The "f3" string is converted back to Decimal using the current
                             ' culture.
-                            total = myvalue.ToString("f3")
+                            total = Decimal.Round(total, 3).ToString("f3")
 
                         End If
                     Next
@@ -430,8 +428,7 @@ Partial Public Class FrmCheckbookTracking
                     ' A total of zero or below is shown as "0,000". FormatCurrency follows the
                     ' current culture, and the euro sign is removed.
                     If total > 0 Then
-                        Dim strTotal As String = Replace(FormatCurrency(total.ToString, 3), "€", "")
-                        LblTotal.Text = "Total : " & strTotal
+                        LblTotal.Text = "Total : " & Replace(FormatCurrency(total.ToString, 3), "€", "")
                     Else
                         LblTotal.Text = "Total : " & "0,000"
                     End If
@@ -458,7 +455,7 @@ Partial Public Class FrmCheckbookTracking
         TxtSearch.Focus()
         ' This is set last so that filling the combo boxes above does not trigger the chequebook
         ' lookup.
-        strSearch = True   'boolean premettant de filtrer suivant idcheckbook'
+        SearchReady = True   'boolean premettant de filtrer suivant idcheckbook'
     End Sub
 
     Private Sub ÉtatDesChèquesParChéquiersEtParStatutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÉtatDesChèquesParChéquiersEtParStatutToolStripMenuItem.Click
@@ -498,9 +495,9 @@ Partial Public Class FrmCheckbookTracking
     End Sub
 
     Private Sub CmbCheckBook_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbCheckBook.SelectedIndexChanged
-        ' strSearch only becomes True in the Shown handler, so the selection changes made while
+        ' SearchReady only becomes True in the Shown handler, so the selection changes made while
         ' Load binds the DataSource and resets SelectedIndex do not run this query.
-        If strSearch Then
+        If SearchReady Then
             Try
                 With ClassCon.mycommand
                     .Connection = ClassCon.sqlcon
