@@ -67,8 +67,7 @@ Public Class FrmAdvancedSearch
                         Total += FrmCheckbookTracking.TblCheckDataGridView.Rows(n).Cells(6).Value
                         ' The running total is rounded to 3 decimals after each addition, e.g.
                         ' 10.1234 then +5.0001 gives 10.123, then 15.123.
-                        Dim ArrondiTotal As Decimal = Decimal.Round(Total, 3)
-                        Total = ArrondiTotal.ToString("f3")
+                        Total = Decimal.Round(Total, 3).ToString("f3")
                     End If
                 Next
 

@@ -86,7 +86,7 @@ Public Class FrmBank
                     r.Item("libbanc") = FrmSaveBank.TxtLibelle.Text
 
                     If FrmSaveBank.BtnBank.Tag <> Nothing Then
-                        r.Item("logo_banc") = mybytes.ToArray
+                        r.Item("logo_banc") = mybytes
                     End If
 
                     DataTable1.Rows.Add(r)
@@ -128,7 +128,7 @@ Public Class FrmBank
 
                     r.Item("libbanc") = FrmSaveBank.TxtLibelle.Text
                     If FrmSaveBank.BtnBank.Tag <> Nothing Then
-                        r.Item("logo_banc") = mybytes.ToArray
+                        r.Item("logo_banc") = mybytes
                     End If
 
                     Application.DoEvents()
@@ -177,11 +177,11 @@ Public Class FrmBank
     ''' <remarks></remarks>
     Private Sub TxtSearch_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TxtSearch.TextChanged
         Try
-            Dim str As String
+            Dim LibRech As String
             If TxtSearch.Text <> Nothing Then
                 ' Single quotes are doubled so the text can sit inside a quoted filter literal.
                 ' For example, d'or becomes 'd''or'.
-                str = Regex.Replace(TxtSearch.Text, "'", "''")
+                LibRech = Regex.Replace(TxtSearch.Text, "'", "''")
 
                 ' With no field chosen, this message appears on every keystroke.
                 If CmbSearchBy.Text <> Nothing Then
@@ -189,17 +189,17 @@ Public Class FrmBank
                     ' A code search always uses equality on idbanc, whichever radio button is
                     ' checked.
                     If CmbSearchBy.SelectedIndex = 0 Then
-                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " = '" & str & "'"
+                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " = '" & LibRech & "'"
                     ElseIf StartWithRadioButton.Checked = True Then
                         ' With the text abc, this gives libbanc like 'abc%'. The next branches
                         ' give '%abc%', 'abc' and '%abc'.
-                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '" & str & "%'"
+                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '" & LibRech & "%'"
                     ElseIf ContainsRadioButton.Checked = True Then
-                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '%" & str & "%'"
+                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '%" & LibRech & "%'"
                     ElseIf ContainsExactRadioButton.Checked = True Then
-                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '" & str & "'"
+                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '" & LibRech & "'"
                     ElseIf EndWithRadioButton.Checked = True Then
-                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '%" & str & "'"
+                        TblBancBindingSource.Filter = CmbSearchBy.Tag & " like '%" & LibRech & "'"
                     End If
                 Else
                     MessageBox.Show("Sélectionner un champ de recherche", "Banques", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -303,9 +303,9 @@ Public Class FrmBank
     ''' <remarks></remarks>
     Private Sub CmdDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CmdDelete.Click
         Try
-            Dim bankdefault As String
+            Dim libbank As String
             If MsgBox("Etes-vous sûr que vous voulez supprimer la banque ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Banques") = MsgBoxResult.Yes Then
-                bankdefault = CStr(TblBancDataGridView.SelectedCells(1).Value)
+                libbank = CStr(TblBancDataGridView.SelectedCells(1).Value)
                 ' The row is deleted straight in the database. Load_Data then refreshes the grid,
                 ' because the dataset is not used for this.
                 Using cmdDelete As New OleDbCommand("Delete from TblBanc where idbanc=?", sqlcon)
@@ -314,7 +314,7 @@ Public Class FrmBank
                 End Using
                 ' Deleting the default bank clears the setting, so it never names a bank that no
                 ' longer exists.
-                If My.Settings.default_bank = bankdefault Then
+                If My.Settings.default_bank = libbank Then
                     My.Settings.default_bank = Nothing
                     My.Settings.Save()
                     CmdDefaultBank.Text = Nothing
@@ -380,7 +380,7 @@ Public Class FrmBank
     Private Sub AnimationPendu(ByVal sender As Object, ByVal e As EventArgs) Handles TimerAffichage.Tick
         ' The timer repaints the title every 35 ms, which drives the gradient animation.
         EtiPendu.Refresh()
-        a = a + 1
+        TitleAngle = TitleAngle + 1
     End Sub
 
 
@@ -396,7 +396,7 @@ Public Class FrmBank
         ' handles.
         Using MyLinearBrush As New LinearGradientBrush(myRect, Color.White, Color.Red, LinearGradientMode.Vertical),
               MyFont As New Font("Calibri", 38, FontStyle.Bold)
-            MyLinearBrush.RotateTransform(a)
+            MyLinearBrush.RotateTransform(TitleAngle)
             e.Graphics.DrawString("Banques", MyFont, MyLinearBrush, 0, 0)
         End Using
         e.Graphics.RotateTransform(-90)
@@ -442,17 +442,17 @@ Public Class FrmBank
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub FrmBank_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim bank As String = Nothing
+        Dim CheckBook As String = Nothing
         ' The current text is saved before Fill, because refilling the list can change the
         ' selection. It is then restored so the main form shows renamed or deleted banks.
-        bank = FrmCheckbookTracking.CmbCheckBook.Text
+        CheckBook = FrmCheckbookTracking.CmbCheckBook.Text
         FrmCheckbookTracking.V_CHECKBOOK_LIBTableAdapter.Fill(FrmCheckbookTracking.CheckbookTrackingDataSet.V_CHECKBOOK_LIB)
 
-        If bank <> Nothing Then
-            FrmCheckbookTracking.CmbCheckBook.Text = bank
+        If CheckBook <> Nothing Then
+            FrmCheckbookTracking.CmbCheckBook.Text = CheckBook
         Else
-            ' With no previous bank, the selection is cleared instead of defaulting to the first
-            ' item.
+            ' With no previous checkbook, the selection is cleared instead of defaulting to the
+            ' first item.
             FrmCheckbookTracking.CmbCheckBook.SelectedIndex = -1
         End If
     End Sub

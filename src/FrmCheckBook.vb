@@ -331,7 +331,7 @@ Public Class FrmCheckBook
 
     Private Sub CmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdDelete.Click
         Try
-            Dim codecheck As String = Nothing
+            Dim NbrUsedChecks As String = Nothing
             With mycommand
                 .Connection = sqlcon
                 .Parameters.Clear()
@@ -343,10 +343,10 @@ Public Class FrmCheckBook
             SQLread = mycommand.ExecuteReader
             mycommand.Parameters.Clear()
             While SQLread.Read
-                codecheck = SQLread(0).ToString
+                NbrUsedChecks = SQLread(0).ToString
             End While
             SQLread.Close()
-            If codecheck <> "0" Then
+            If NbrUsedChecks <> "0" Then
                 MsgBox("Vous pouvez pas supprimer ce chéquier", MsgBoxStyle.Exclamation, "Chéquiers")
                 Exit Sub
             End If
@@ -395,7 +395,7 @@ Public Class FrmCheckBook
         ' The timer fires every 35 ms. Forcing a repaint here is what animates the title drawn in
         ' Rafraichisement.
         EtiPendu.Refresh()
-        a += 1
+        TitleAngle += 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
@@ -404,7 +404,7 @@ Public Class FrmCheckBook
         ' handles.
         Using LGBrush As New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.White, Color.Red, System.Drawing.Drawing2D.LinearGradientMode.Vertical),
               Police As New System.Drawing.Font("Calibri", 38, FontStyle.Bold)
-            LGBrush.RotateTransform(a)
+            LGBrush.RotateTransform(TitleAngle)
             e.Graphics.DrawString("Chéquiers", Police, LGBrush, 0, 0)
         End Using
         e.Graphics.RotateTransform(-90)

@@ -47,9 +47,9 @@ Public Class FrmQuickCheck
         ' main form's search to rerun and show the saved values.
         If TxtNumCheck.Text <> Nothing Then
             If TxtNumCheck.Text = FrmCheckbookTracking.TxtSearch.Text Then
-                Dim str As String = FrmCheckbookTracking.TxtSearch.Text
+                Dim searchText As String = FrmCheckbookTracking.TxtSearch.Text
                 FrmCheckbookTracking.TxtSearch.Text = Nothing
-                FrmCheckbookTracking.TxtSearch.Text = str
+                FrmCheckbookTracking.TxtSearch.Text = searchText
 
             End If
         End If

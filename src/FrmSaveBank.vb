@@ -4,10 +4,10 @@ Public Class FrmSaveBank
 
     Private Sub CmdSave_Click(sender As System.Object, e As System.EventArgs) Handles CmdSave.Click
         'MXMandatory field
-        Dim Val0 As String
+        Dim LibBank As String
      
-        Val0 = Trim(TxtLibelle.Text)
-        If Val0 = String.Empty Then
+        LibBank = Trim(TxtLibelle.Text)
+        If LibBank = String.Empty Then
             ' The mandatory icon is hidden while the error icon shows; TextChanged and FormClosing
             ' show it again.
             PicMandatoryField2.Hide()
@@ -53,7 +53,7 @@ Public Class FrmSaveBank
     ''' <summary>
     ''' Focus is set in Shown because controls are not yet visible during Load.
     ''' </summary>
-    Private Sub FrmSaveType_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmSaveBank_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         'MXControl
         TxtLibelle.Focus()
     End Sub

@@ -167,7 +167,7 @@ Public Class FrmSaveCheckBook
     End Sub
 
 
-    Private Sub CmbCompany_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbBank.KeyDown
+    Private Sub CmbBank_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CmbBank.KeyDown
 
         Select Case e.KeyCode
 
@@ -196,9 +196,9 @@ Public Class FrmSaveCheckBook
     End Sub
 
     'Text box accept only figures
-    Private Sub TxtDepartement_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtFirstCheck.KeyPress
+    Private Sub TxtFirstCheck_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtFirstCheck.KeyPress
 
-        Dim UR As Short
+        Dim KeyAscii As Short
 
         ' Ctrl+A arrives as key char 1. It is handled here so it selects all the text and no
         ' character is inserted.
@@ -208,10 +208,10 @@ Public Class FrmSaveCheckBook
 
         End If
 
-        UR = Asc(e.KeyChar)
+        KeyAscii = Asc(e.KeyChar)
 
         ' Only digits and backspace (Chr(8)) get through. Every other character is swallowed.
-        If InStr("0123456789" & Chr(8), Chr(UR)) = 0 Then e.Handled = True
+        If InStr("0123456789" & Chr(8), Chr(KeyAscii)) = 0 Then e.Handled = True
 
     End Sub
 
@@ -227,7 +227,7 @@ Public Class FrmSaveCheckBook
                     ' A 7-character first number keeps its leading zeros in the result. For
                     ' example, "0001201" with 50 checks gives 1201 + 50 - 1 = 1250, shown as
                     ' "0001250".
-                    TxtLastCheck.Text = CStr(CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1).ToString.PadLeft(7, "0")
+                    TxtLastCheck.Text = CStr(CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1).PadLeft(7, "0")
 
                 Else
                     ' Any other length is shown unpadded: "1201" with 25 checks gives 1225.
@@ -264,7 +264,7 @@ Public Class FrmSaveCheckBook
                 If TxtFirstCheck.Text.Length = 7 Then
                     ' Same computation as in CmbNbrChecks_TextChanged, so either field can change
                     ' last and the result stays current.
-                    TxtLastCheck.Text = CStr(CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1).ToString.PadLeft(7, "0")
+                    TxtLastCheck.Text = CStr(CInt(CmbNbrChecks.Text) + CInt(TxtFirstCheck.Text) - 1).PadLeft(7, "0")
 
                 Else
                     TxtLastCheck.Text = CInt(CmbNbrChecks.Text) + CDec(TxtFirstCheck.Text) - 1

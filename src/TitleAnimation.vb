@@ -6,6 +6,6 @@ Module TitleAnimation
     ''' <summary>
     ''' Angle (en degrés) du dégradé du titre : chaque tic du minuteur l'augmente de 1.
     ''' </summary>
-    Public a As Integer
+    Public TitleAngle As Integer
 
 End Module
