@@ -196,8 +196,7 @@ Public Class FrmAdmin
             ' after an error.
             If myFolderBrowser.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Surrounding spaces are trimmed before the path is stored.
-                Dim selectedPath = Trim(myFolderBrowser.SelectedPath)
-                My.Settings.str_db_path = selectedPath
+                My.Settings.str_db_path = Trim(myFolderBrowser.SelectedPath)
                 My.Settings.Save()
             End If
         Catch ex As Exception

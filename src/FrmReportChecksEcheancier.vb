@@ -17,22 +17,20 @@ Public Class FrmReportChecksEcheancier
         ' DefaultView. ClearBeforeFill is set, so a refill replaces rows rather than appending
         ' them.
         Me.QueryCheckTableAdapter.Fill(Me.CheckbookTrackingDataSet.QueryCheck)
-        Dim p1 As ReportParameter
-        Dim p2 As ReportParameter
-        Dim p3 As ReportParameter
-        Dim p4 As ReportParameter
-        Dim p5 As ReportParameter
-        Dim p6 As ReportParameter
-        Dim p7 As ReportParameter
-        Dim p8 As ReportParameter
+        Dim RpDate_Time As ReportParameter
+        Dim RpPage_Number As ReportParameter
+        Dim RpCompany As ReportParameter
+        Dim RpUser As ReportParameter
+        Dim RpCheckbook As ReportParameter
+        Dim RpStatut As ReportParameter
+        Dim RpPeriode As ReportParameter
+        Dim RpLogo As ReportParameter
 
         ' Print stamp in the current culture: "Edité le : ", the long date, " à ", then the short
         ' time.
         Dim str_Date_Time As String = ("Edité le : " + _
                                         Today.ToLongDateString() + " à " + _
                                TimeOfDay.ToShortTimeString())
-        Dim str_Page_Number As String
-        str_Page_Number = Nothing
 
 
         ' The user name is read from the main window's label as it stands when this window loads.
@@ -245,21 +243,21 @@ Public Class FrmReportChecksEcheancier
         ReportViewer1.ShowParameterPrompts = True
         ReportViewer1.ZoomMode = ZoomMode.Percent
 
-        p1 = New ReportParameter("Date_Time", str_Date_Time)
+        RpDate_Time = New ReportParameter("Date_Time", str_Date_Time)
         ' The page number is sent as an empty string, so the report does not get it from this
         ' window.
-        p2 = New ReportParameter("Page_Number", "")
+        RpPage_Number = New ReportParameter("Page_Number", "")
         ' This also writes the company name into the shared ClassCon.str_company, so other code
         ' reading it afterwards sees this value.
         ClassCon.str_company = FrmCheckbookTracking.LblCompany.Text
-        p3 = New ReportParameter("str_company", ClassCon.str_company)
-        p4 = New ReportParameter("str_user", str_USER)
-        p5 = New ReportParameter("str_checkbook", str_Checkbook)
-        p6 = New ReportParameter("str_statut", str_Statut)
-        p7 = New ReportParameter("str_periode", str_PERIODE)
+        RpCompany = New ReportParameter("str_company", ClassCon.str_company)
+        RpUser = New ReportParameter("str_user", str_USER)
+        RpCheckbook = New ReportParameter("str_checkbook", str_Checkbook)
+        RpStatut = New ReportParameter("str_statut", str_Statut)
+        RpPeriode = New ReportParameter("str_periode", str_PERIODE)
         ' The logo is expected as logo.jpg in the application base directory, next to the
         ' executable, not in the working directory.
-        p8 = New ReportParameter("str_img", AppDomain.CurrentDomain.BaseDirectory + "logo.jpg")
+        RpLogo = New ReportParameter("str_img", AppDomain.CurrentDomain.BaseDirectory + "logo.jpg")
 
         ' The logo is loaded from a file path, not from the report resources, so external images
         ' must be enabled before the report renders. Without this the logo does not appear.
@@ -267,7 +265,7 @@ Public Class FrmReportChecksEcheancier
 
         ' Every name here must match a parameter declared in RptChecksEcheancier.rdlc, or
         ' SetParameters fails. All eight are passed in one call.
-        ReportViewer1.LocalReport.SetParameters(New ReportParameter() {p1, p2, p3, p4, p5, p6, p7, p8})
+        ReportViewer1.LocalReport.SetParameters(New ReportParameter() {RpDate_Time, RpPage_Number, RpCompany, RpUser, RpCheckbook, RpStatut, RpPeriode, RpLogo})
 
         Me.ReportViewer1.RefreshReport()
     End Sub

@@ -14,7 +14,6 @@ Public Class FrmReportChecksRapproches
         ' printed.
         Dim str_user As String = FrmCheckbookTracking.LblUsername.Text
         Dim str_statut As String = Nothing
-        Dim str_full_checkbook As String = Nothing
 
         ' This builds the header text only; the row filter is built separately below, so the two
         ' ladders must be changed together. When CheckBox1 is unchecked, the header is always

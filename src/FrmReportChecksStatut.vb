@@ -348,13 +348,13 @@ Public Class FrmReportChecksStatut
         Dim RpStatut As New ReportParameter("str_statut", str_statut)
         ' The logo is expected as logo.jpg in the application base folder. The path is passed to
         ' the report rather than embedded, which is why external images are enabled below.
-        Dim RpNoLogo As New ReportParameter("str_img", AppDomain.CurrentDomain.BaseDirectory + "logo.jpg")
+        Dim RpLogo As New ReportParameter("str_img", AppDomain.CurrentDomain.BaseDirectory + "logo.jpg")
 
         ' This must be set before the report renders, or the viewer refuses to load the logo from
         ' outside the report.
         Me.ReportViewer1.LocalReport.EnableExternalImages = True
         ' All parameters go in one call, so the report receives a complete set before the refresh.
-        ReportViewer1.LocalReport.SetParameters(New ReportParameter() {RpDate_Time, RpPage_Number, RpCompany, RpUser, RpCheckbook, RpStatut, RpNoLogo})
+        ReportViewer1.LocalReport.SetParameters(New ReportParameter() {RpDate_Time, RpPage_Number, RpCompany, RpUser, RpCheckbook, RpStatut, RpLogo})
 
         ' This renders with the data source, filter, sort and parameters set above. Any change to
         ' them after this point needs another refresh.
