@@ -60,7 +60,7 @@ Public Class FrmSwitchCompany
             .CommandText = "select * from TblSociete where cod_soc <> ?"
             .Parameters.Clear()
             ' Appending "" turns a Nothing tag into an empty string.
-            .Parameters.AddWithValue("@cod_soc", CStr(FrmCheckbookTracking.LblCompany.Tag & ""))
+            .Parameters.AddWithValue("@cod_soc", FrmCheckbookTracking.LblCompany.Tag & "")
         End With
         ClassCon.SQLread = ClassCon.MyCommand.ExecuteReader
         ' The shared command is reused elsewhere, so its parameters are cleared right after the

@@ -8,7 +8,7 @@ Namespace My
 
             ' FrmAdmin pose ce marqueur avant de redémarrer le programme ; il est lu avant que
             ' SauveParam.log ne remette les paramètres de la dernière fermeture.
-            Dim edit_db_location As Boolean = MySettingsProperty.Settings.edit_db_location <> Nothing
+            Dim edit_db_location As Boolean = My.Settings.edit_db_location <> Nothing
 
             'database
             Try
@@ -16,7 +16,7 @@ Namespace My
                 ' no database path is set.
                 If (IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "CheckbookTracking.mdb")) Then
 
-                ElseIf MySettingsProperty.Settings.str_db_path = Nothing Then
+                ElseIf My.Settings.str_db_path = Nothing Then
                     My.Computer.FileSystem.WriteAllBytes(AppDomain.CurrentDomain.BaseDirectory & "CheckbookTracking.mdb", My.Resources.CheckbookTracking, False)
                 End If
             Catch ex As Exception
@@ -32,10 +32,9 @@ Namespace My
 
                         ' Only the first line: the file ends with a line break, which would
                         ' otherwise stay at the end of the last field.
-                        Dim strfichier As String = reader.ReadLine
                         ' A value that itself contains "|" shifts every later field by one
                         ' position.
-                        params = strfichier.Split("|"c)
+                        params = reader.ReadLine.Split("|"c)
 
                         reader.Close()
                     End Using
@@ -43,37 +42,37 @@ Namespace My
                     ' Fields are read by fixed position: 0 is the database path and 13 the startup
                     ' path. A file with fewer than 14 fields throws, and the catch stops the
                     ' restore, but fields already saved stay saved.
-                    MySettingsProperty.Settings.str_db_path = params(0)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.logo_sizemode = params(1)
-                    MySettingsProperty.Settings.Save()
+                    My.Settings.str_db_path = params(0)
+                    My.Settings.Save()
+                    My.Settings.logo_sizemode = params(1)
+                    My.Settings.Save()
                     MySettingsProperty.Settings.product_key = params(2)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.edit_db_location = params(3)
-                    MySettingsProperty.Settings.Save()
+                    My.Settings.Save()
+                    My.Settings.edit_db_location = params(3)
+                    My.Settings.Save()
                     ' A non-numeric value here or at index 5 makes CInt throw and stops the
                     ' restore at that point. This value is in seconds: 3 gives a minimum splash
                     ' time of 3000 ms.
-                    MySettingsProperty.Settings.splashscreen_timeout = CInt(params(4))
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.str_security = CInt(params(5))
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.str_init_sec = params(6)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.option_bin_oct_dec_hex = params(7)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.skin = params(8)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.auto_update = params(9)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.default_bank = params(10)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.default_company = params(11)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.default_statut = params(12)
-                    MySettingsProperty.Settings.Save()
-                    MySettingsProperty.Settings.str_startup_path = params(13)
-                    MySettingsProperty.Settings.Save()
+                    My.Settings.splashscreen_timeout = CInt(params(4))
+                    My.Settings.Save()
+                    My.Settings.str_security = CInt(params(5))
+                    My.Settings.Save()
+                    My.Settings.str_init_sec = params(6)
+                    My.Settings.Save()
+                    My.Settings.option_bin_oct_dec_hex = params(7)
+                    My.Settings.Save()
+                    My.Settings.skin = params(8)
+                    My.Settings.Save()
+                    My.Settings.auto_update = params(9)
+                    My.Settings.Save()
+                    My.Settings.default_bank = params(10)
+                    My.Settings.Save()
+                    My.Settings.default_company = params(11)
+                    My.Settings.Save()
+                    My.Settings.default_statut = params(12)
+                    My.Settings.Save()
+                    My.Settings.str_startup_path = params(13)
+                    My.Settings.Save()
                 End If
             Catch ex As Exception
 
@@ -81,12 +80,12 @@ Namespace My
             'FIN écrire les paramètres enregistrés dans "SauveParam.log" dans Parameters.Settings
 
             'vérifier le chemin de démarrage
-            If MySettingsProperty.Settings.str_startup_path.ToString.Contains(":") Or MySettingsProperty.Settings.str_startup_path.ToString.Contains("\") Then
+            If My.Settings.str_startup_path.Contains(":") Or My.Settings.str_startup_path.Contains("\") Then
             Else
                 ' This runs after the restore, so a restored path without ":" or "\" is replaced
                 ' here too.
-                MySettingsProperty.Settings.str_startup_path = "C:\CHECKBOOKTRACKING"
-                MySettingsProperty.Settings.Save()
+                My.Settings.str_startup_path = "C:\CHECKBOOKTRACKING"
+                My.Settings.Save()
             End If
             'FIN vérifier le chemin de démarrage
 
@@ -95,14 +94,14 @@ Namespace My
                 Dim dlg As New FolderBrowserDialog
                 dlg.Description = "Emplacement de la base de données"
                 If dlg.ShowDialog = DialogResult.OK Then
-                    MySettingsProperty.Settings.str_db_path = dlg.SelectedPath
+                    My.Settings.str_db_path = dlg.SelectedPath
                 End If
-                MySettingsProperty.Settings.edit_db_location = Nothing
-                MySettingsProperty.Settings.Save()
+                My.Settings.edit_db_location = Nothing
+                My.Settings.Save()
             End If
 
             'durée d'affichage du flashscreen
-            MinimumSplashScreenDisplayTime = MySettingsProperty.Settings.splashscreen_timeout * 1000
+            MinimumSplashScreenDisplayTime = My.Settings.splashscreen_timeout * 1000
 
             ' The base call shows the splash screen, so the minimum display time must be set
             ' first.
